@@ -1,0 +1,4 @@
+Partial Class frmI2CBasicConfiguration
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmNcdAdmin
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ASM18 As Button
+    Friend WithEvents ASM17 As Button
+    Friend WithEvents ASM16 As Button
+    Friend WithEvents ASM15 As Button
+    Friend WithEvents ASM14 As Button
+    Friend WithEvents ASM13 As Button
+    Friend WithEvents ASM12 As Button
+    Friend WithEvents ASM11 As Button
+    Friend WithEvents Push As TabPage
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents MirCC8x_Ethernet_Push As Button
+    Friend WithEvents MirCC4x_Ethernet_Push As Button
+    Friend WithEvents MirCC2x_Ethernet_Push As Button
+    Friend WithEvents MirCC1x_Ethernet_Push As Button
+    Friend WithEvents MirCC8x_WiFi_Push As Button
+    Friend WithEvents MirCC4x_WiFi_Push As Button
+    Friend WithEvents MirCC2x_WiFi_Push As Button
+    Friend WithEvents MirCC1x_WiFi_Push As Button
+    Friend WithEvents MirCC8x_USB_Push As Button
+    Friend WithEvents MirCC4x_USB_Push As Button
+    Friend WithEvents MirCC2x_USB_Push As Button
+    Friend WithEvents MirCC1x_USB_Push As Button
+    Friend WithEvents MirCC8x_Serial_Push As Button
+    Friend WithEvents MirCC4x_Serial_Push As Button
+    Friend WithEvents MirCC2x_Serial_Push As Button
+    Friend WithEvents MirCC1x_Serial_Push As Button
+    Friend WithEvents MirCC8x_S3B_Push As Button
+    Friend WithEvents MirCC4x_S3B_Push As Button
+    Friend WithEvents MirCC2x_S3B_Push As Button
+    Friend WithEvents MirCC1x_S3B_Push As Button
+    Friend WithEvents Mirror As TabPage
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents Fusion_S3B_MirW_Receiver As Button
+    Friend WithEvents MIRCC8x_S3B_MirW As Button
+    Friend WithEvents MIRCC2x_S3B_MirW As Button
+    Friend WithEvents MIRCC4x_S3B_MirW As Button
+    Friend WithEvents MIRCC1x_S3B_MirW As Button
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents MirM_Inputs As Button
+    Friend WithEvents MirCCR8x_802154 As Button
+    Friend WithEvents MirCCR2x_802154 As Button
+    Friend WithEvents MirCCR4x_802154 As Button
+    Friend WithEvents MirCCR1x_802154 As Button
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents MirXR8x_Wired As Button
+    Friend WithEvents MirXR2x_Wired As Button
+    Friend WithEvents MirXR4x_Wired As Button
+End Class

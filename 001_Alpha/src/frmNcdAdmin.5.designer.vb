@@ -1,0 +1,50 @@
+Partial Class frmNcdAdmin
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents R1xPL_WiFi As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents ProXR_Group As GroupBox
+    Friend WithEvents ProXRUXP_ZigBee As Button
+    Friend WithEvents ProXRAD8_ZigBee As Button
+    Friend WithEvents ProXR_AD8_Ethernet As Button
+    Friend WithEvents ProXRUXP_WiFi As Button
+    Friend WithEvents ProXRAD8_WiFi As Button
+    Friend WithEvents ProXRUXP_WebI As Button
+    Friend WithEvents ProXRAD8_WebI As Button
+    Friend WithEvents ProXRUXP_RS485 As Button
+    Friend WithEvents ProXRAD8_RS485 As Button
+    Friend WithEvents ProXRUXP_RS232 As Button
+    Friend WithEvents ProXRAD8_RS232 As Button
+    Friend WithEvents ProXRUXP_Ethernet As Button
+    Friend WithEvents ProXR_AD8_802154 As Button
+    Friend WithEvents ProXRUXP_802154 As Button
+    Friend WithEvents ProXRUXP_Bluetooth As Button
+    Friend WithEvents ProXR_AD8_Bluetooth As Button
+End Class

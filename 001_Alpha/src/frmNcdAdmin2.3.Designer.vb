@@ -1,0 +1,50 @@
+Partial Class frmNcdAdmin2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents R8xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_WebI As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_RS485 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_RS232 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_802154 As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents R8xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R4xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R2xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents R1xPL_USB As System.Windows.Forms.Button
+    Friend WithEvents ProXR_Group As System.Windows.Forms.GroupBox
+    Friend WithEvents ProXRUXP_ZigBee As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD8_ZigBee As System.Windows.Forms.Button
+    Friend WithEvents ProXR_AD8_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_WiFi As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD8_WiFi As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_WebI As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD8_WebI As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_RS485 As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD8_RS485 As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_RS232 As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD8_RS232 As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_Ethernet As System.Windows.Forms.Button
+    Friend WithEvents ProXR_AD8_802154 As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_802154 As System.Windows.Forms.Button
+    Friend WithEvents ProXRUXP_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents ProXR_AD8_Bluetooth As System.Windows.Forms.Button
+    Friend WithEvents ProXRAD1216 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmNcdAdmin2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Testing As System.Windows.Forms.TabPage
+    Friend WithEvents Channels As System.Windows.Forms.ComboBox
+    Friend WithEvents Test As System.Windows.Forms.DataGridViewCheckBoxColumn
+    Friend WithEvents ManualTest As System.Windows.Forms.DataGridViewButtonColumn
+    Friend WithEvents TestResult As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PrintDocument1 As System.Drawing.Printing.PrintDocument
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM16 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM15 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM14 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM13 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM12 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM11 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM10 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM3 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents XBCOM1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents LabelPrinter As System.Windows.Forms.Button
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents QuickPrintBox As System.Windows.Forms.TextBox
+    Friend WithEvents Print3 As System.Windows.Forms.Button
+    Friend WithEvents Burn_endNode As System.Windows.Forms.Button
+    Friend WithEvents Burn_Sensors As System.Windows.Forms.Button
+    Friend WithEvents I2CScanButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents MirCC8x_Ethernet_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC4x_Ethernet_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC2x_Ethernet_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC1x_Ethernet_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC8x_WiFi_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC4x_WiFi_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC2x_WiFi_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC1x_WiFi_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC8x_USB_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC4x_USB_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC2x_USB_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC1x_USB_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC8x_Serial_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC4x_Serial_Push As System.Windows.Forms.Button
+    Friend WithEvents MirCC2x_Serial_Push As System.Windows.Forms.Button
+
+End Class

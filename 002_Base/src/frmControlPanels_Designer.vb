@@ -1,0 +1,4 @@
+Partial Class frmControlPanels
+    Inherits System.Windows.Forms.Form
+
+End Class

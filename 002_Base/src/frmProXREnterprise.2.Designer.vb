@@ -1,0 +1,4 @@
+Partial Class frmProXREnterprise
+    Inherits System.Windows.Forms.Form
+
+End Class

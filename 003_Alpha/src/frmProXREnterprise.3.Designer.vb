@@ -1,0 +1,63 @@
+Partial Class frmProXREnterprise
+    Inherits System.Windows.Forms.Form
+
+	Friend WithEvents Reverse As System.Windows.Forms.Button
+    Friend WithEvents Invert As System.Windows.Forms.Button
+    Friend WithEvents AllOff As System.Windows.Forms.Button
+    Friend WithEvents AllOn As System.Windows.Forms.Button
+    Friend WithEvents DriverMap As System.Windows.Forms.Button
+    Friend WithEvents Driver As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Bank As System.Windows.Forms.NumericUpDown
+	Friend WithEvents Port As System.Windows.Forms.NumericUpDown
+	Friend WithEvents Label1 As System.Windows.Forms.Label
+	Private WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+	Friend WithEvents Refresh As System.Windows.Forms.Button
+	Friend WithEvents Powerup As System.Windows.Forms.Button
+	Friend WithEvents Timers As System.Windows.Forms.Button
+	Friend WithEvents Counters As System.Windows.Forms.Button
+	Friend WithEvents Status As System.Windows.Forms.Button
+	Friend WithEvents Macros As System.Windows.Forms.Button
+	Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+	Friend WithEvents Label7 As System.Windows.Forms.Label
+	Friend WithEvents Label6 As System.Windows.Forms.Label
+	Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+	Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+	Friend WithEvents Rotate_Right_8 As System.Windows.Forms.Button
+	Friend WithEvents Rotate_Left_8 As System.Windows.Forms.Button
+	Friend WithEvents Reverse_8 As System.Windows.Forms.Button
+	Friend WithEvents Label8 As System.Windows.Forms.Label
+	Friend WithEvents Pulse16 As System.Windows.Forms.Button
+	Friend WithEvents Pulse15 As System.Windows.Forms.Button
+	Friend WithEvents Pulse14 As System.Windows.Forms.Button
+	Friend WithEvents Pulse13 As System.Windows.Forms.Button
+	Friend WithEvents Pulse12 As System.Windows.Forms.Button
+	Friend WithEvents Pulse11 As System.Windows.Forms.Button
+	Friend WithEvents Pulse10 As System.Windows.Forms.Button
+	Friend WithEvents Pulse9 As System.Windows.Forms.Button
+	Friend WithEvents Pulse8 As System.Windows.Forms.Button
+	Friend WithEvents Pulse7 As System.Windows.Forms.Button
+	Friend WithEvents Pulse6 As System.Windows.Forms.Button
+	Friend WithEvents Pulse5 As System.Windows.Forms.Button
+	Friend WithEvents Pulse4 As System.Windows.Forms.Button
+	Friend WithEvents Pulse3 As System.Windows.Forms.Button
+	Friend WithEvents Pulse2 As System.Windows.Forms.Button
+	Friend WithEvents Pulse1 As System.Windows.Forms.Button
+	Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+	Friend WithEvents GroupSize As System.Windows.Forms.NumericUpDown
+	Friend WithEvents Randomize As System.Windows.Forms.Button
+	Friend WithEvents EmergencyOn As System.Windows.Forms.Button
+	Friend WithEvents EmergencyOff As System.Windows.Forms.Button
+	Friend WithEvents GroupMarker8 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker7 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker6 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker5 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker4 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker3 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker2 As System.Windows.Forms.PictureBox
+	Friend WithEvents GroupMarker1 As System.Windows.Forms.PictureBox
+	Friend WithEvents RefreshAll As System.Windows.Forms.Button
+	Friend WithEvents UpdateUI As System.Windows.Forms.Button
+	Friend WithEvents AutoRefreshOn As System.Windows.Forms.Button
+
+End Class
