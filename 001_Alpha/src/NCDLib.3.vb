@@ -302,7 +302,7 @@ Partial Public Class NCDLib
             ' The frame is 0, 4, block ID low byte, block ID high byte, 16 data bytes, checksum:
             ' 21 bytes in all. _BlockID must be 0 to 65535 to fit the UInt16 parameter of GetLSB
             ' and GetMSB.
-            WriteBytesAPI(_ncd, True, {&H0, &H4, Math.GetLSB(_BlockID), Math.GetMSB(_BlockID), CByte(F(0)), CByte(F(1)), CByte(F(2)), CByte(F(3)), CByte(F(4)), CByte(F(5)), CByte(F(6)), CByte(F(7)), CByte(F(8)), CByte(F(9)), CByte(F(10)), CByte(F(11)), CByte(F(12)), CByte(F(13)), CByte(F(14)), CByte(F(15)), CKSUM})
+            WriteBytesAPI(_ncd, True, New Byte() {&H0, &H4, Math.GetLSB(_BlockID), Math.GetMSB(_BlockID), CByte(F(0)), CByte(F(1)), CByte(F(2)), CByte(F(3)), CByte(F(4)), CByte(F(5)), CByte(F(6)), CByte(F(7)), CByte(F(8)), CByte(F(9)), CByte(F(10)), CByte(F(11)), CByte(F(12)), CByte(F(13)), CByte(F(14)), CByte(F(15)), CKSUM})
             Debug.Print("END SaveTLEEBlock")
         End Sub
         Shared Function LoadTLEEBlock(ByRef _ncd As NCDController, ByVal _BlockID As Integer)

@@ -633,7 +633,7 @@ TOCHIP2:
                 Return result
             End If
             _ncd.Purge()
-            NCDLib.WriteBytes(_ncd, 2, {&H0, &H2, _blockId})
+            NCDLib.WriteBytes(_ncd, 2, New Byte() {&H0, &H2, _blockId})
             _ncd.SetTcpWritePace(2)
             _ncd.Flush()
             If _ncd.UsingComPort = True Then

@@ -1,4 +1,4 @@
-Partial Public Class ALDAVOLib
+Partial Public Class NCDLib
 
     Partial Class Enterprise
 

@@ -207,22 +207,22 @@ Partial Public Class NCDLib
                 ' range is 1 to 16.
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' The bank is a Byte and cannot be negative, so only the upper bound needs a
                 ' check; 0 to 8 pass.
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' Relays are numbered 1 to 16 within a bank.
                 If Relay < 1 Or Relay > 16 Then
                     MsgBox("Relay Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If GroupSize > 15 Then
                     MsgBox("Relay Group Cannot Exceed 15")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' WriteArray(6) holds seven bytes, all sent: 189, the port, 253, the command (1
                 ' turns on), bank, relay and group size. Group size is limited to 15 only for on,
@@ -247,19 +247,19 @@ Partial Public Class NCDLib
             Public Shared Function TurnOffRelay(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte, ByVal Relay As Byte, ByVal GroupSize As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If Relay < 1 Or Relay > 16 Then
                     MsgBox("Relay Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If GroupSize > 15 Then
                     MsgBox("Relay Group Cannot Exceed 15")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' Same seven-byte frame as TurnOnRelay; only the command byte differs, 0 here.
                 Dim WriteArray(6) As Byte
@@ -280,19 +280,19 @@ Partial Public Class NCDLib
             Public Shared Function ToggleRelay(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte, ByVal Relay As Byte, ByVal GroupSize As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If Relay < 1 Or Relay > 16 Then
                     MsgBox("Relay Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If GroupSize > 15 Then
                     MsgBox("Relay Group Cannot Exceed 15")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' Same frame as TurnOnRelay with command byte 2.
                 Dim WriteArray(6) As Byte
@@ -313,15 +313,15 @@ Partial Public Class NCDLib
             Public Shared Function PulseRelay(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte, ByVal Relay As Byte, ByVal GroupSize As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If Relay < 1 Or Relay > 16 Then
                     MsgBox("Relay Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' There is no group size check here, so any Byte value goes out as the last byte;
                 ' the command byte is 3.
@@ -343,11 +343,11 @@ Partial Public Class NCDLib
             Public Shared Function AllOff(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' Command 11 with both trailing bytes 0; AllOn sends the same command with 255 in
                 ' both.
@@ -369,11 +369,11 @@ Partial Public Class NCDLib
             Public Shared Function AllOn(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' Differs from AllOff only in the two trailing bytes, 255 and 255 instead of 0 and
                 ' 0.
@@ -395,11 +395,11 @@ Partial Public Class NCDLib
             Public Shared Function Randomize(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 ' WriteArray(4) is a five-byte frame with no relay or group bytes, so command 12
                 ' acts on the whole bank.
@@ -423,7 +423,7 @@ Partial Public Class NCDLib
             Public Shared Function ReadStatus(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 Dim WriteArray(4) As Byte
                 WriteArray(0) = 189
@@ -495,11 +495,11 @@ Partial Public Class NCDLib
             Public Shared Function Invert(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 Dim WriteArray(4) As Byte
                 WriteArray(0) = 189
@@ -517,11 +517,11 @@ Partial Public Class NCDLib
             Public Shared Function Reverse(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 Dim WriteArray(4) As Byte
                 WriteArray(0) = 189
@@ -539,11 +539,11 @@ Partial Public Class NCDLib
             Public Shared Function RotateLeft(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 Dim WriteArray(4) As Byte
                 WriteArray(0) = 189
@@ -561,11 +561,11 @@ Partial Public Class NCDLib
             Public Shared Function RotateRight(ByRef ncdObj As NCDEnterprise.NCDController, ByVal I2CPort As Byte, ByVal RelayBank As Byte)
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 If RelayBank > 8 Then
                     MsgBox("Relay Bank Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 End If
                 Dim WriteArray(4) As Byte
                 WriteArray(0) = 189

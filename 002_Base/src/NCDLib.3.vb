@@ -22,13 +22,13 @@ Partial Public Class NCDLib
                 ' catch. Or evaluates both sides, which does no harm here.
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     ' RelayBank is a Byte, so 0 through 8 pass and only values above 8 stop the
                     ' application.
                     If RelayBank > 8 Then
                         MsgBox("Relay Bank Value is Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         ' The frame is &HBD, port, &HFD, a command byte and the bank. Only the
                         ' command byte at index 3 differs between Reverse_8, RotateLeft_8 and
@@ -65,11 +65,11 @@ Partial Public Class NCDLib
                 ' ends the application otherwise.
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     If RelayBank > 8 Then
                         MsgBox("Relay Bank Value is Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         Dim bufferTx(4) As Byte
                         bufferTx(0) = &HBD
@@ -98,11 +98,11 @@ Partial Public Class NCDLib
 
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     If RelayBank > 8 Then
                         MsgBox("Relay Bank Value is Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         Dim bufferTx(4) As Byte
                         bufferTx(0) = &HBD
@@ -135,7 +135,7 @@ Partial Public Class NCDLib
                 ' this port table.
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     ' Each port has a 16 byte slot starting at base 0, so port 1 maps to 0 and
                     ' port 16 to 240. The record table at 256 and the address table at 512 start
@@ -178,7 +178,7 @@ Partial Public Class NCDLib
                 ' length is looked at.
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     Dim Location As Integer
                     Dim datareturned() As Byte
@@ -186,7 +186,7 @@ Partial Public Class NCDLib
                     ' any other length would leave bytes unset or ignore extras.
                     If Not RelayStatusData.Length = 16 Then
                         MsgBox("RelayStatus Data Array is Not 16 Bytes Long: " & RelayStatusData.Length.ToString())
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         ' Uses the same base 0 slot as GetRelayStatus, so a value written here is
                         ' what GetRelayStatus reads for the same port.
@@ -245,7 +245,7 @@ Partial Public Class NCDLib
 
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayRecord Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     ' Relay records start at 256. For example, port 3 gives 256 + 48 - 16 = 288,
                     ' and port 16 gives 496.
@@ -287,7 +287,7 @@ Partial Public Class NCDLib
 
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayRecord Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     Dim Location As Integer
                     Dim datareturned() As Byte
@@ -295,7 +295,7 @@ Partial Public Class NCDLib
                     ' bytes 4 to 19 of the frame.
                     If Not RelayRecordData.Length = 16 Then
                         MsgBox("RelayRecord Data Array is Not 16 Bytes Long: " & RelayRecordData.Length.ToString())
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         ' Uses the same base 256 slot that GetRelayRecord reads, so both must
                         ' change together.
@@ -345,7 +345,7 @@ Partial Public Class NCDLib
 
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayRecord Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     ' Relay addresses start at 512. For example, port 1 gives 512 and port 16
                     ' gives 752, the highest Location used anywhere in this class.
@@ -384,7 +384,7 @@ Partial Public Class NCDLib
 
                 If I2CPort < 1 Or I2CPort > 16 Then
                     MsgBox("RelayStatus Value is Out of Range")
-                    End
+                    CompilerServices.ProjectData.EndApp()
                 Else
                     Dim Location As Integer
                     Dim datareturned() As Byte
@@ -392,7 +392,7 @@ Partial Public Class NCDLib
                     ' bad port stops the application before this check is reached.
                     If Not RelayStatusData.Length = 16 Then
                         MsgBox("RelayStatus Data Array is Not 16 Bytes Long: " & RelayStatusData.Length.ToString())
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         ' Uses the same base 512 slot that GetRelayAddress reads.
                         Location = 512 + (I2CPort * 16 - 16)
@@ -515,7 +515,7 @@ Partial Public Class NCDLib
                     ' values.
                     If Timer < 1 Or Timer > 32 Then
                         MsgBox("Timer Value Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                     End If
 
@@ -547,7 +547,7 @@ Partial Public Class NCDLib
                     ' on a bad value.
                     If Timer < 1 Or Timer > 32 Then
                         MsgBox("Timer Value Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                     End If
 
@@ -577,7 +577,7 @@ Partial Public Class NCDLib
 
                     If Timer < 1 Or Timer > 32 Then
                         MsgBox("Timer Value Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                     End If
 
@@ -607,7 +607,7 @@ Partial Public Class NCDLib
 
                     If Timer < 1 Or Timer > 32 Then
                         MsgBox("Timer Value Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                     End If
 

@@ -19,11 +19,11 @@ Partial Public Class NCDLib
                     ' themselves.
                     If Counter < 1 Then
                         MsgBox("Counter Cannot be Zero")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     If Counter > 16 Then
                         MsgBox("Counter Cannot be Greater than 16")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     Dim Retvalue As Object
                     Dim b(3) As Byte
@@ -40,11 +40,11 @@ Partial Public Class NCDLib
                 Public Shared Function IncreaseCounter(ByRef ncdObj As NCDController, Counter As Integer)
                     If Counter < 1 Then
                         MsgBox("Counter Cannot be Zero")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     If Counter > 16 Then
                         MsgBox("Counter Cannot be Greater than 16")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     Dim Retvalue As Object
                     Dim b(3) As Byte
@@ -59,11 +59,11 @@ Partial Public Class NCDLib
                 Public Shared Function DecreaseCounter(ByRef ncdObj As NCDController, Counter As Integer)
                     If Counter < 1 Then
                         MsgBox("Counter Cannot be Zero")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     If Counter > 16 Then
                         MsgBox("Counter Cannot be Greater than 16")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     Dim Retvalue As Object
                     Dim b(3) As Byte
@@ -78,11 +78,11 @@ Partial Public Class NCDLib
                 Public Shared Function GetCounter(ByRef ncdObj As NCDController, Counter As Integer)
                     If Counter < 1 Then
                         MsgBox("Counter Cannot be Zero")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     If Counter > 16 Then
                         MsgBox("Counter Cannot be Greater than 16")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
                     Dim Retvalue As Object
                     Dim b(3) As Byte
@@ -122,7 +122,7 @@ Partial Public Class NCDLib
                     ' the message, then End stops the whole application.
                     If Macro < 1 Or Macro > 32 Then
                         MsgBox("Macro Number is Out of Range")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     Else
                         Dim b(2) As Byte
                         b(0) = &HFD

@@ -365,7 +365,7 @@ Partial Public Class NCDLib
                         ' After the message box, End stops the whole application at once, so the
                         ' caller never receives a return value.
                         MsgBox("Power Level Out of Range.  Valid Ranges are 1 through 4")
-                        End
+                        CompilerServices.ProjectData.EndApp()
                     End If
 
 

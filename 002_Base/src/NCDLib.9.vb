@@ -183,7 +183,7 @@ Partial Public Class NCDLib
             End If
 
             _ncd.Purge()
-            WriteBytes(_ncd, 2, {0, 2, _blockId})
+            WriteBytes(_ncd, 2, New Byte() {0, 2, _blockId})
             _ncd.SetTcpWritePace(2)
             _ncd.Flush()
             Dim recv As Integer

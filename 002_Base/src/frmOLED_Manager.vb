@@ -21,7 +21,7 @@ Public Class frmOLED_Manager
         ' Eight passes of eight pixel rows cover the 64 rows of the picture.
         For Y = 0 To 7
             ' Sent before each pass's data, with Y selecting the pass.
-            WriteBytesAPI(NCDComponent1, True, {20, 0, Y})
+            WriteBytesAPI(NCDComponent1, True, New Byte() {20, 0, Y})
             Debug.Print(ReadByteAPI(NCDComponent1, True).ToString)
 
             For X = 0 To 127
@@ -144,7 +144,7 @@ Public Class frmOLED_Manager
         ImageBytes(2) = 64
 
         For Y = 0 To 7
-            WriteBytesAPI(NCDComponent1, True, {20, 0, Y})
+            WriteBytesAPI(NCDComponent1, True, New Byte() {20, 0, Y})
             Debug.Print(ReadByteAPI(NCDComponent1, True).ToString)
 
             For X = 0 To 127
