@@ -1,4 +1,4 @@
-Imports NCDLib.Enterprise.Hardware.I2C
+Imports Base.NCDLib.Enterprise.Hardware.I2C
 
 Public Class frmADS7828
     ''' <summary>

@@ -69,7 +69,7 @@ Public Class frmCommunicationsRecovery
 
     Private Sub RecoverSensorCom_Click(sender As Object, e As EventArgs) Handles RecoverSensorCom.Click
         Dim OldBaud As Integer = NCDComponent1.BaudRate
-        RecoverModemSettings.Enabled = False
+        RecoverSensorCom.Enabled = False
 
         Const ATTimeout As Integer = 1000
         Const UnlockOK As Boolean = True
@@ -122,6 +122,6 @@ Public Class frmCommunicationsRecovery
         NCDComponent1.ClosePort()
         NCDComponent1.BaudRate = OldBaud
         NCDComponent1.OpenPort()
-        RecoverModemSettings.Enabled = True
+        RecoverSensorCom.Enabled = True
     End Sub
 End Class

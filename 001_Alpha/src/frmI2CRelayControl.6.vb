@@ -1,6 +1,6 @@
 Imports System.Security
 Imports NCDLib.I2CAdvanced
-Imports NCDLib
+Imports Alpha.NCDLib
 
 Partial Public Class frmI2CRelayControl
     Inherits Form

@@ -127,7 +127,7 @@ Public Class frmMAX1069
         ' it last held.
         If Channels.Value > 1 Then
             Debug.Print("CHANNEL: " + ChannelCounter.ToString)
-            NCDLib.I2CBasic.Chip.PCA9547.ChannelSelect(NCDComponent1, 0, ChannelCounter)
+            NCDLib.I2CBasic.Chip.PCA9547.ChannelSelect(NCDComponent1, &H70, ChannelCounter)
         End If
 
         'Disable this timer if the faceplate is closed.

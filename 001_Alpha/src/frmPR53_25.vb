@@ -1,6 +1,6 @@
 Imports NCDLib
 Imports NCDLib.Enterprise
-Imports NCDLib.Enterprise.Device
+Imports Alpha.NCDLib.Enterprise.Device
 Imports NCDEnterprise
 
 Public Class frmPR53_25

@@ -1,6 +1,6 @@
 Imports NCDEnterprise
 Imports NCDLib
-Imports NCDLib.Safe
+Imports Alpha.NCDLib.Safe
 Imports NCDLib.Enterprise
 Public Class frmPR53_33
 

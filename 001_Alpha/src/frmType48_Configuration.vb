@@ -1,8 +1,8 @@
 Option Strict Off
 Imports System.Threading
-Imports NCDLib.Math
-Imports NCDLib.Wireless
-Imports NCDLib.Wireless.S3B_API
+Imports Alpha.NCDLib.Math
+Imports Alpha.NCDLib.Wireless
+Imports Alpha.NCDLib.Wireless.S3B_API
 
 
 Public Class frmType48_Configuration
@@ -270,7 +270,7 @@ Public Class frmType48_Configuration
 
                     If Roll.Visible = False Then
                         Help.Text = "Reading Roll"
-                        ReadResults = SensorConfiguration.Type48.GetRoll(NCDComponent1, SensorAddressArray, 3)
+                        ReadResults = SensorConfiguration.Type47.GetRoll(NCDComponent1, SensorAddressArray, 3)
                         If SensorConfiguration.ResponseData.Valid = True Then
                             Roll.Visible = True
                             RollValue.Value = SensorConfiguration.ResponseData.Roll
@@ -297,7 +297,7 @@ Public Class frmType48_Configuration
 
                     If Pitch.Visible = False Then
                         Help.Text = "Reading Pitch"
-                        ReadResults = SensorConfiguration.Type48.GetPitch(NCDComponent1, SensorAddressArray, 3)
+                        ReadResults = SensorConfiguration.Type47.GetPitch(NCDComponent1, SensorAddressArray, 3)
                         If SensorConfiguration.ResponseData.Valid = True Then
                             Pitch.Visible = True
                             PitchValue.Value = SensorConfiguration.ResponseData.Pitch
@@ -591,7 +591,7 @@ Public Class frmType48_Configuration
         ' Roll group.
         If RollValue.Visible = True Then
             Help.Text = "Writing Roll Angle"
-            ReadResults = SensorConfiguration.Type48.SetRoll(NCDComponent1, SensorAddressArray, 3, RollValue.Value)
+            ReadResults = SensorConfiguration.Type47.SetRoll(NCDComponent1, SensorAddressArray, 3, RollValue.Value)
             If SensorConfiguration.ResponseData.Valid = True Then
                 Roll.Visible = False
                 Refresh()
@@ -600,7 +600,7 @@ Public Class frmType48_Configuration
 
         If PitchValue.Visible = True Then
             Help.Text = "Writing Pitch Angle"
-            ReadResults = SensorConfiguration.Type48.SetPitch(NCDComponent1, SensorAddressArray, 3, PitchValue.Value)
+            ReadResults = SensorConfiguration.Type47.SetPitch(NCDComponent1, SensorAddressArray, 3, PitchValue.Value)
             If SensorConfiguration.ResponseData.Valid = True Then
                 Pitch.Visible = False
                 Refresh()
