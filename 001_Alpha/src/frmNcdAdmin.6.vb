@@ -643,9 +643,9 @@ Partial Public Class frmNcdAdmin
         End If
 
         If TestApplication.SelectedItem = "4 Or 8-Channel Pro Series" Then
-            Dim f As frmR8xR4x_Quality_V2
+            Dim f As frmR8xR4x_Quality
 
-            f = New frmR8xR4x_Quality_V2()
+            f = New frmR8xR4x_Quality()
             f.NCDComponent1 = NcdController1
 
             If Channels.SelectedIndex = 0 Then

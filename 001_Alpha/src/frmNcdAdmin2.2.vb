@@ -1,7 +1,7 @@
 Partial Public Class frmNcdAdmin2
     Inherits System.Windows.Forms.Form
 
-    Public adminInfo As New AdminInformation
+    Public adminInfo As New frmNcdAdmin.AdminInformation
     Public FormLoading As Boolean = True
     Public FirmwarePath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\NCDAdmin\NCDAdmin\Firmware\"
     ''' <summary>

@@ -125,7 +125,7 @@ Partial Public Class frmNcdAdmin2
         ' their check state. A port that is still present after the rescan gets its check back,
         ' and a port that has gone is dropped.
         For Each z In ExcludedUSBPorts.CheckedItems
-            Dim t As New AdminInformation.PortInfo
+            Dim t As New frmNcdAdmin.AdminInformation.PortInfo
             t.PortName = z.ToString()
             t.Selected = True
             tempExclArr.Add(t)
@@ -134,7 +134,7 @@ Partial Public Class frmNcdAdmin2
         ExcludedUSBPorts.Items.Clear()
         If mSerialPortInfos IsNot Nothing Then
             For Each Port As SerialDeviceInfo In mSerialPortInfos
-                Dim pi As New AdminInformation.PortInfo
+                Dim pi As New frmNcdAdmin.AdminInformation.PortInfo
                 pi.PortName = Port.PortName
                 tempArr.Add(pi)
             Next
@@ -186,12 +186,12 @@ Partial Public Class frmNcdAdmin2
         ' Checked items here are the excluded ports, and GetUnselectedPorts filters on them. An
         ' empty list saves an empty array.
         For i As Integer = 1 To ExcludedUSBPorts.Items.Count
-            Dim t As New AdminInformation.PortInfo
+            Dim t As New frmNcdAdmin.AdminInformation.PortInfo
             t.PortName = ExcludedUSBPorts.Items(i - 1).ToString
             t.Selected = ExcludedUSBPorts.GetItemChecked(i - 1)
             temp.Add(t)
         Next
-        adminInfo.ComPorts = CType(temp.ToArray(GetType(AdminInformation.PortInfo)), AdminInformation.PortInfo())
+        adminInfo.ComPorts = CType(temp.ToArray(GetType(frmNcdAdmin.AdminInformation.PortInfo)), frmNcdAdmin.AdminInformation.PortInfo())
 
         'atmels
         temp = New ArrayList
@@ -527,7 +527,7 @@ Partial Public Class frmNcdAdmin2
 
         'Pro Series
         If TestApplication.SelectedItem = "4 Or 8-Channel Pro Series" Then
-            Dim f As New frmR8xR4x_Quality_V2()
+            Dim f As New frmR8xR4x_Quality()
             f.NCDComponent1 = NcdController1
             If Channels.SelectedIndex = 0 Then f.RelaysSelected = 4
             If Channels.SelectedIndex = 1 Then f.RelaysSelected = 1

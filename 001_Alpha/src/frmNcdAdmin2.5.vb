@@ -63,7 +63,7 @@ Partial Public Class frmNcdAdmin2
         ' Either list may be Nothing when no saved data exists; the related UI list then stays
         ' empty.
         If (Not adminInfo.ComPorts Is Nothing) Then
-            For Each Portinfo As AdminInformation.PortInfo In adminInfo.ComPorts
+            For Each Portinfo As frmNcdAdmin.AdminInformation.PortInfo In adminInfo.ComPorts
                 ' The saved Selected flag becomes the item's check state, so the exclusions
                 ' reappear already ticked.
                 Me.ExcludedUSBPorts.Items.Add(Portinfo.PortName, Portinfo.Selected)

@@ -3,8 +3,8 @@ Public Class frmR8xR4x_Quality
     Private Relay As Integer
     Private Bank As Integer
 
-    Private Test85 As Boolean = False
-    Private Test86 As Boolean = False
+    Protected Test85 As Boolean = False
+    Protected Test86 As Boolean = False
 
 
     ''' <summary>
