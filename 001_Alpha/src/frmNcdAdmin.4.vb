@@ -21,8 +21,8 @@ Partial Public Class frmNcdAdmin
         For Each foundFile As String In dir
             Debug.Print("FILE: " + foundFile)
             Dim item As String
-            item = foundFile
-            ' Each entry is the full file path, not just the file name.
+            item = IO.Path.GetFileNameWithoutExtension(foundFile)
+            ' Each entry is the bare file name, as Form1_Load lists it: the CPU lookup and ProgramATMEL use it.
             FirmwareList.Items.Add(item)
         Next
 

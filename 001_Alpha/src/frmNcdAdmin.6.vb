@@ -50,12 +50,14 @@ Partial Public Class frmNcdAdmin
                 xResult = xmls.Deserialize(sr)
 
                 ' XmlSerializer builds a new object and cannot replace Me, so each field is copied
-                ' across. Any field added to the class must also be copied here or it will not
-                ' load.
+                ' across; the loop below copies the rest (frmNcdAdmin.8.vb).
                 FirmwarePath = xResult.FirmwarePath
                 ProgrammerPath = xResult.ProgrammerPath
                 ComPorts = xResult.ComPorts
                 AtmelICE = xResult.AtmelICE
+                For Each Field In GetType(AdminInformation).GetFields()
+                    Field.SetValue(Me, Field.GetValue(xResult))
+                Next
                 sr.Close()
 
             End If
@@ -204,8 +206,9 @@ Partial Public Class frmNcdAdmin
 
         adminInfo.Save()
 
-        ' Only the firmware path is copied back into the form field after saving.
         FirmwarePath = adminInfo.FirmwarePath
+        ProgrammerPath = adminInfo.ProgrammerPath
+        AtmelICE = adminInfo.AtmelICE
 
 
     End Sub
@@ -244,7 +247,7 @@ Partial Public Class frmNcdAdmin
         result = FolderBrowserDialog1.ShowDialog
 
         If result = DialogResult.OK Then
-            txtFirmware.Text = FolderBrowserDialog1.SelectedPath
+            txtFirmware.Text = FolderBrowserDialog1.SelectedPath & "\"
         End If
 
     End Sub
@@ -402,7 +405,7 @@ Partial Public Class frmNcdAdmin
             LaunchTestApplication = f.TestResult
         End If
 
-        If TestApplication.SelectedItem = "1 Or 2-Channel Low Cost Serial" Then
+        If TestApplication.SelectedItem = "1 or 2-Channel Low Cost Serial" Then
             Dim f As frmR1xR2x_Quality
 
             f = New frmR1xR2x_Quality()
@@ -431,7 +434,7 @@ Partial Public Class frmNcdAdmin
             LaunchTestApplication = f.TestResult
         End If
 
-        If TestApplication.SelectedItem = "1 Or 2-Channel Low Cost ZigBee" Then
+        If TestApplication.SelectedItem = "1 or 2-Channel Low Cost ZigBee" Then
             Dim f As frmZR1xZR2x_Quality
 
             f = New frmZR1xZR2x_Quality()
@@ -642,7 +645,7 @@ Partial Public Class frmNcdAdmin
             LaunchTestApplication = f.TestResult
         End If
 
-        If TestApplication.SelectedItem = "4 Or 8-Channel Pro Series" Then
+        If TestApplication.SelectedItem = "4 or 8-Channel Pro Series" Then
             Dim f As frmR8xR4x_Quality
 
             f = New frmR8xR4x_Quality()
@@ -680,6 +683,8 @@ Partial Public Class frmNcdAdmin
 
         txtFirmware.Text = adminInfo.FirmwarePath
         txtProgrammer.Text = adminInfo.ProgrammerPath
+        FirmwarePath = adminInfo.FirmwarePath
+        ProgrammerPath = adminInfo.ProgrammerPath
 
         If adminInfo.ComPorts IsNot Nothing Then
             For Each Item In adminInfo.ComPorts
@@ -689,6 +694,7 @@ Partial Public Class frmNcdAdmin
 
 
         If adminInfo.AtmelICE IsNot Nothing Then
+            AtmelICE = adminInfo.AtmelICE
             For Each Item In adminInfo.AtmelICE
                 AtmelICESerialNumbers.Items.Add(Item)
             Next

@@ -3,7 +3,7 @@ Partial Public Class frmNcdAdmin2
 
     Public adminInfo As New frmNcdAdmin.AdminInformation
     Public FormLoading As Boolean = True
-    Public FirmwarePath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\NCDAdmin\NCDAdmin\Firmware\"
+    Public FirmwarePath As String = Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments) & "\NCDAdmin\Firmware\"
     ''' <summary>
     ''' Ends in "log" with no trailing separator, so anything appended becomes a file name starting
     ''' with "log" inside the Logs folder.

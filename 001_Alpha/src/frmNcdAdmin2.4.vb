@@ -305,7 +305,7 @@ Partial Public Class frmNcdAdmin2
         FolderBrowserDialog1.SelectedPath = txtFirmware.Text
         Dim dr As DialogResult = FolderBrowserDialog1.ShowDialog
         If dr = DialogResult.OK Then
-            txtFirmware.Text = FolderBrowserDialog1.SelectedPath
+            txtFirmware.Text = FolderBrowserDialog1.SelectedPath & "\"
         End If
     End Sub
 
@@ -412,7 +412,7 @@ Partial Public Class frmNcdAdmin2
             LaunchTestApplication = f.TestResult
         End If
         'Old R2c
-        If TestApplication.SelectedItem = "1 Or 2-Channel Low Cost Serial" Then
+        If TestApplication.SelectedItem = "1 or 2-Channel Low Cost Serial" Then
             Dim f As New frmR1xR2x_Quality()
             f.NCDComponent1 = NcdController1
 
@@ -427,7 +427,7 @@ Partial Public Class frmNcdAdmin2
             LaunchTestApplication = f.TestResult
         End If
         'Old ZigBee Board
-        If TestApplication.SelectedItem = "1 Or 2-Channel Low Cost ZigBee" Then
+        If TestApplication.SelectedItem = "1 or 2-Channel Low Cost ZigBee" Then
             Dim f As New frmZR1xZR2x_Quality()
             f.NCDComponent1 = NcdController1
 
@@ -526,7 +526,7 @@ Partial Public Class frmNcdAdmin2
         End If
 
         'Pro Series
-        If TestApplication.SelectedItem = "4 Or 8-Channel Pro Series" Then
+        If TestApplication.SelectedItem = "4 or 8-Channel Pro Series" Then
             Dim f As New frmR8xR4x_Quality()
             f.NCDComponent1 = NcdController1
             If Channels.SelectedIndex = 0 Then f.RelaysSelected = 4

@@ -2,6 +2,9 @@ Partial Public Class frmNcdAdmin2
     Inherits System.Windows.Forms.Form
 
     Private Sub FillAdminInfo()
+        adminInfo.Load()
+        FirmwarePath = adminInfo.FirmwarePath
+        ProgrammerPath = adminInfo.ProgrammerPath
 
         '----------- Populate the Firmware Picker for the Atmel targets ----------------------
         Dim nameLength As Integer = (FirmwarePath & "Enterprise\").Length + 1
@@ -50,7 +53,6 @@ Partial Public Class frmNcdAdmin2
 
 
         '------------------------------------------------------------------------------------
-        adminInfo.Load()
         ' NumericUpDown.Value throws ArgumentOutOfRangeException when the saved number lies
         ' outside the control's Minimum and Maximum. The same applies to every XBCOM box and to
         ' COMSw.
