@@ -2,6 +2,9 @@ Partial Public Class frmNcdAdmin2
     Inherits System.Windows.Forms.Form
 
     Private Sub FillAdminInfo()
+        adminInfo.Load()
+        FirmwarePath = adminInfo.FirmwarePath
+        ProgrammerPath = adminInfo.ProgrammerPath
 
         '----------- Populate the Firmware Picker for the Atmel targets ----------------------
         Dim nameLength As Integer = (FirmwarePath & "Enterprise\").Length + 1
@@ -50,7 +53,6 @@ Partial Public Class frmNcdAdmin2
 
 
         '------------------------------------------------------------------------------------
-        adminInfo.Load()
         ' NumericUpDown.Value throws ArgumentOutOfRangeException when the saved number lies
         ' outside the control's Minimum and Maximum. The same applies to every XBCOM box and to
         ' COMSw.
@@ -63,7 +65,7 @@ Partial Public Class frmNcdAdmin2
         ' Either list may be Nothing when no saved data exists; the related UI list then stays
         ' empty.
         If (Not adminInfo.ComPorts Is Nothing) Then
-            For Each Portinfo As AdminInformation.PortInfo In adminInfo.ComPorts
+            For Each Portinfo As frmNcdAdmin.AdminInformation.PortInfo In adminInfo.ComPorts
                 ' The saved Selected flag becomes the item's check state, so the exclusions
                 ' reappear already ticked.
                 Me.ExcludedUSBPorts.Items.Add(Portinfo.PortName, Portinfo.Selected)
