@@ -12,10 +12,14 @@
 '   FD 14 op n (counter n 1-16: op 0 reset, 1 up, 2 down, 3 read) → 2, value MSB first
 '   BD 00 → 6 [source COM, COM0 port, COM1 port, COM2 port, SetI2CPort, speed]   BD p → 1 (selects I2C port p)
 '   BD port C0 00 00 → the port's device addresses (00 when none)
+'   BD 00 D0 → 14 (the six of BD 00, then SSP1CON1 SSP2CON1 SSP1CON2 SSP2CON2 SSP1CON3 SSP2CON3 SSP1STAT SSP2STAT
+'     as a healthy bus has them)   BD 00 D1 (clear the I2C ports) / BD 00 D2 (start them again) → 1
 '   BE addr reg data.. 00 → 1 (stores from reg in the device's register file on the selected port)
 '   BF addr n 00 → n (from the last register written)      BC FF 00 → 1 (port)   BC p 00 → 1
 '   BC port+50 cnt addr*2 data.. 00 → 1     BC port+50 1 addr*2+1 n → n+1 (status, data)
-'   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7)
+'   Devices at 48-4B are 16-bit converters (ADS1115, ADS7828): one word per register or command byte.
+'   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7; also 09 PR53-9, 19 PR53-25)
+'   35 0E/19/21 s e H L → 1 (sets outputs s..e of a PR53-14, PR53-25, PR53-33), in the same form as 35 08 below
 '   35 08 00 → 8 (the four PR53-8 outputs, MSB first)   35 08 01 ch H L → 1 (sets output ch). The 35 08 form
 '     is this stand-in's own: the program's PR53-8 screen sends nothing yet and is written with the same
 '     "35 product ..." form as the other PR53 boards.
@@ -47,7 +51,7 @@ Namespace ControllerStandIn
         Private ReadOnly Random As New Random()
 
         Public Sub New(DataFile As String)
-            For Each Key In {"pr53-6", "pr53-7", "pr53-8", "pr53-11", "ad"}
+            For Each Key In {"pr53-6", "pr53-7", "pr53-8", "pr53-9", "pr53-11", "pr53-25", "ad"}
                 Values(Key) = New Integer(7) {}
             Next
             Values("pr53-11-id") = {1, 20, 4, 1, 0, 0, 0}
@@ -238,29 +242,37 @@ Namespace ControllerStandIn
                 Return Ack
             End If
             If P(2) = &HC0 Then Return If(Devices.ContainsKey(P(1)), Devices(P(1)), {CByte(0)})
+            If P(1) = 0 AndAlso P(2) = &HD0 Then Return I2CPort({&HBD, 0}).Concat(New Byte() {&H28, &H28, &H20, &H20, 0, 0, 8, 8}).ToArray
+            If P(1) = 0 AndAlso (P(2) = &HD1 OrElse P(2) = &HD2) Then Return Ack
             Return Nothing
         End Function
 
-        ''' <summary>Register file of one I2C device: 256 registers, then the register pointer at index 256.</summary>
+        ''' <summary>Register file of one I2C device: 256 registers (bytes, or words at 48-4B), then the register pointer.</summary>
         Private Function RegisterFile(Port As Integer, Address As Integer) As Byte()
             Dim Key As Integer = Port * 256 + (Address And &HFF)
-            If Not Registers.ContainsKey(Key) Then Registers(Key) = New Byte(256) {}
+            If Not Registers.ContainsKey(Key) Then Registers(Key) = New Byte(256 * Width(Address)) {}
             Return Registers(Key)
+        End Function
+
+        Private Shared Function Width(Address As Integer) As Integer
+            Return If(Address >= &H48 AndAlso Address <= &H4B, 2, 1)
         End Function
 
         Private Function I2CRead(Port As Integer, Address As Integer, Count As Integer) As Byte()
             Dim F As Byte() = RegisterFile(Port, Address)
-            Dim R As Byte() = Enumerable.Range(0, Count).Select(Function(I) F((F(256) + I) And &HFF)).ToArray
-            F(256) = CByte((F(256) + Count) And &HFF)
+            Dim P As Integer = F.Length - 1
+            Dim R As Byte() = Enumerable.Range(0, Count).Select(Function(I) F((F(P) * Width(Address) + I) Mod P)).ToArray
+            If P = 256 Then F(P) = CByte((F(P) + Count) And &HFF)
             Return R
         End Function
 
         Private Function I2CWrite(Port As Integer, Address As Integer, Data As Byte()) As Byte()
             Dim F As Byte() = RegisterFile(Port, Address)
             If Data.Length = 0 Then Return Ack
-            F(256) = Data(0)
+            Dim P As Integer = F.Length - 1
+            F(P) = Data(0)
             For I = 1 To Data.Length - 1
-                F((Data(0) + I - 1) And &HFF) = Data(I)
+                F((Data(0) * Width(Address) + I - 1) Mod P) = Data(I)
             Next
             Return Ack
         End Function
@@ -283,7 +295,9 @@ Namespace ControllerStandIn
 
         Private Function PR53(P As Byte()) As Byte()
             Select Case P(1)
-                Case 6, 7, 11
+                Case 14, 33 : If P.Length = 6 Then Return Ack
+                Case 6, 7, 9, 11, 25
+                    If P(1) = 25 AndAlso P.Length = 6 Then Return Ack
                     If P(1) = 11 AndAlso P(2) = 0 Then Return Values("pr53-11-id").Select(Function(X) CByte(X)).ToArray
                     Dim V As Integer() = Values("pr53-" & P(1).ToString)
                     Dim Width As Integer = If(P(1) = 11, 3, 2)
