@@ -6,6 +6,8 @@
 '   FE 34 H L n [00] → n from external FRAM (64 KiB)  FE 35 H L data → 1;  FE 35 00 H L + 16 + 00 (OLED store) → 1
 '   FE 34 a n / FE 35 a n → n+1 and FE 36 a data → 1: the 1-byte-address memory (256 bytes)
 '   FE 96+ch → 1, FE 9E+ch → 2, FE A6 → 8, FE A7 → 16 (A/D, also raw)
+'   FE C0+n [ch] (AD1216 boards 0-2, 16 12-bit inputs each): n 0-2 → 16 (8-bit), 3/11/16 ch → 1, 4-6 → 32 and
+'     7/15/17 ch → 2 (12-bit, low byte first), 8-10 → 18 and 12-14 → 34 (FE, the 8- or 12-bit data, low byte of the sum)
 '   BD port FD cmd bank [relay group | hi lo] → 2 status bytes [relays 9-16, relays 1-8], kept in FRAM at
 '     (port-1)*16 + (bank-1)*2; bank 0 = all eight banks
 '   FD 0D ... (timers), FD 11 s, FD 12 o, FD 13 → 1      FD 0E ... (macros) → 4
@@ -22,7 +24,7 @@
 '   35 0B 00 → 7 (PR53-11 identity)   35 0B s e → 3 per channel (mA, 24 bits MSB first)
 '   14 00 y (OLED page) → 1      00 03 lo hi → 17 (FRAM block + checksum)      00 04 lo hi + 16 + cks → none
 '   anything else → 1 (0x55), logged as not known to the stand-in
-' Raw: FE 21 → 1, FE F6 → 4, FE 96..A7 as above, FE 06 x → none, 00 01 blk / 00 03 lo hi → 17 (EEPROM / FRAM
+' Raw: FE 21 → 1, FE F6 → 4, FE 96..A7 as above, FE 06 x and FE 07 ch lvl (PWM) → none, 00 01 blk / 00 03 lo hi → 17 (EEPROM / FRAM
 '   block + checksum), 00 02 blk + 16 + cks / 00 04 lo hi + 16 + cks → 1 (0x55).
 ' Radio (7E frames, checksum FF - sum): AT 08 id c1 c2 → 88 id c1 c2 00 value; AT 09 id c1 c2 value → stored,
 '   88 id c1 c2 00; AT 09 without value (AC, WR) → none; TX 10 to a listed sensor → 90 from it with 15 bytes
@@ -40,7 +42,7 @@ Namespace ControllerStandIn
         Private SelectedPort As Integer = 1
         Private ReadOnly Devices As New Dictionary(Of Integer, Byte())
         Private ReadOnly Registers As New Dictionary(Of Integer, Byte())
-        Private ReadOnly Values As New Dictionary(Of String, Integer())
+        Friend ReadOnly Values As New Dictionary(Of String, Integer())
         Private ReadOnly AT As New Dictionary(Of String, Byte())
         Private ReadOnly Sensors As New List(Of Sensor)
         Private NextSensor As Integer
@@ -51,6 +53,7 @@ Namespace ControllerStandIn
                 Values(Key) = New Integer(7) {}
             Next
             Values("pr53-11-id") = {1, 20, 4, 1, 0, 0, 0}
+            Values("ad1216") = New Integer(47) {}
             If Not File.Exists(DataFile) Then
                 Server.Log("No " & DataFile & ": memories start empty")
                 Exit Sub
@@ -159,6 +162,7 @@ Namespace ControllerStandIn
                 Case &H36 : Write(Small, P(2), P.Skip(3)) : Return Ack
                 Case &HFC : Return {&H55, P(2)}
                 Case &H96 To &HA7 : Return AD(P(1))
+                Case &HC0 To &HD1 : Return AD1216(P(1) - &HC0, P)
             End Select
             Return Nothing
         End Function
@@ -169,6 +173,22 @@ Namespace ControllerStandIn
             If C <= &HA5 Then Return {CByte(V(C - &H9E) >> 8 And &HFF), CByte(V(C - &H9E) And &HFF)}
             If C = &HA6 Then Return V.Take(8).Select(Function(X) CByte(X >> 2 And &HFF)).ToArray
             Return V.Take(8).SelectMany(Function(X) {CByte(X >> 8 And &HFF), CByte(X And &HFF)}).ToArray
+        End Function
+
+        ''' <summary>AD1216 reply to FE C0+N: the board and the reply form of each N are in the two strings.</summary>
+        Private Function AD1216(N As Integer, P As Byte()) As Byte()
+            Dim Kind As Char = "BBBbWWWwCCCbDDDwbw"(N)
+            Dim V As Integer() = Values("ad1216").Skip(16 * Val("012001200121012122"(N))).Take(16).ToArray
+            If Kind = "b"c OrElse Kind = "w"c Then V = {V(P(2))}
+            Dim R As New List(Of Byte)
+            For Each X In V
+                If "BbC".Contains(Kind) Then R.Add(CByte(X >> 4 And &HFF)) Else R.AddRange({CByte(X And &HFF), CByte(X >> 8 And &HFF)})
+            Next
+            If Kind = "C"c OrElse Kind = "D"c Then
+                R.Insert(0, &HFE)
+                R.Add(CByte(R.Sum(Function(X) CInt(X)) And &HFF))
+            End If
+            Return R.ToArray
         End Function
 
         Private Function Relay(P As Byte()) As Byte()
@@ -309,7 +329,7 @@ Namespace ControllerStandIn
                 If C(0) = &HFE Then
                     If C(1) = &H21 Then Return {Mode()}
                     If C(1) = &HF6 Then Return {65, 4, 1, 0}
-                    If C(1) = 6 Then Return Nothing
+                    If C(1) = 6 OrElse C(1) = 7 Then Return Nothing
                     Return AD(C(1))
                 End If
                 Select Case C(1)

@@ -4,7 +4,7 @@
 ' Listens on 127.0.0.1 (port 2101 or the one given). Every request and reply is logged in hex on stdout.
 ' Framing (agreed with stubs/NCDEnterprise NCDController.WriteBytesAPI/ReadBytesApi):
 '   AA LEN payload CKS, CKS = low byte of (AA + LEN + sum of payload); replies use the same framing.
-' Any other first byte is a raw command, answered raw: FE 21, FE F6, FE 96..A7 (A/D), FE 06 x, the block
+' Any other first byte is a raw command, answered raw: FE 21, FE F6, FE 96..A7 (A/D), FE 06 x, FE 07 ch lvl, the block
 ' protocol 00 01..04, 7E radio frames, "+++" and "AT...<CR>" text. Unknown raw bytes are logged, not answered.
 ' The commands, reply lengths and memory map are listed in Device.vb. With --modem the stand-in also plays the
 ' S3B modem: while the program is silent it sends one sensor frame (type 0x90) every 3 seconds.
@@ -27,6 +27,13 @@ Namespace ControllerStandIn
         Public ReadOnly Property Port As Integer
             Get
                 Return CType(Listener.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        ''' <summary>The eight 10-bit A/D inputs the stand-in reports (FE 96..A7); tests set them.</summary>
+        Public ReadOnly Property AD As Integer()
+            Get
+                Return Dev.Values("ad")
             End Get
         End Property
 
@@ -202,6 +209,7 @@ Namespace ControllerStandIn
         Private Shared Function RawLength(B0 As Integer, B1 As Integer) As Integer
             If B0 = &HFE Then
                 If B1 = 6 Then Return 3
+                If B1 = 7 Then Return 4
                 If B1 = &H21 OrElse B1 = &HF6 OrElse (B1 >= &H96 AndAlso B1 <= &HA7) Then Return 2
                 Return 0
             End If

@@ -1,0 +1,65 @@
+Imports System.Windows.Forms
+Imports System.Reflection
+
+''' <summary>
+''' The production test forms' pass/fail rules, driven as frmNcdAdmin's LaunchTestApplication drives them: the form gets
+''' the connected controller (and relay count), its poll timer ticks, the result is read back.
+''' </summary>
+Public Class QualityTests
+
+    ''' <summary>One tick of the form's Timer1, running every Tick handler as the message loop would.</summary>
+    Private Shared Sub Tick(F As Form)
+        Dim T As Object = F.GetType().GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(T, {EventArgs.Empty})
+    End Sub
+
+    Private Shared Function Label(F As Form, Name As String) As String
+        Return F.Controls.Find(Name, True)(0).Text
+    End Function
+
+    ''' <summary>The stand-in's eight inputs read with the channels in Low grounded and the others pulled up, then one tick.</summary>
+    Private Shared Sub Inputs(D As Device, F As Form, ParamArray Low As Integer())
+        For I = 0 To 7
+            D.Server.AD(I) = If(Low.Contains(I), 0, 1023)
+        Next
+        Tick(F)
+    End Sub
+
+    ''' <summary>Scan series (frmAD8_Quality's rule): all up, all down, then each input grounded alone before it closes itself.</summary>
+    <Fact>
+    Public Sub ScanSeriesClosesItselfOnlyOnceEachInputWasGroundedAlone()
+        Using D As New Device(), F As New Alpha.frmSCAN_Quality With {.NCDComponent1 = D.Controller}
+            F.Show()
+            Inputs(D, F)
+            Inputs(D, F, 0, 1, 2, 3, 4, 5, 6, 7)
+            For I = 0 To 5
+                Inputs(D, F, I)
+            Next
+            Inputs(D, F, 6, 7)
+            Assert.Equal(DialogResult.None, F.DialogResult)
+            Assert.Equal("FAIL", Label(F, "Label20"))
+            Inputs(D, F, 6)
+            Inputs(D, F, 7)
+            Assert.Equal("PASS", Label(F, "Label20"))
+            Assert.Equal(DialogResult.Cancel, F.DialogResult)
+            Assert.Equal("Skip", F.TestResult)
+        End Using
+    End Sub
+
+    ''' <summary>ProXR, Fusion, Taralist and Reactor series share one rule: the 2-way test answered in run and in program mode.</summary>
+    <Fact>
+    Public Sub RelaySeriesJumperTestPassesOnceAnsweredInRunAndProgramMode()
+        Using D As New Device(), F As New Alpha.frmProXR_Quality_V2 With {.NCDComponent1 = D.Controller, .RelaysSelected = 8}
+            F.Show()
+            Tick(F)
+            Tick(F)
+            Assert.Equal("FAIL", Label(F, "Label3"))
+            ' The operator moves the jumper: the controller now answers in configuration (program) mode.
+            D.Controller.WriteBytesAPI({&HFE, &H21, &H8C, &H56, 255})
+            D.Controller.ReadBytesApi()
+            Tick(F)
+            Assert.Equal("PASS", Label(F, "Label3"))
+        End Using
+    End Sub
+
+End Class
