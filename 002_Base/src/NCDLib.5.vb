@@ -455,11 +455,11 @@ Partial Public Class NCDLib
                                     Temperature = ToSigned16(DataFrame(6), DataFrame(7))
                                     Sensors.SensorReadings = Sensors.SensorReadings + " Temperature C: " + Temperature.ToString()
 
-                                    SensorData.TypeData.Type24.Acceleration_Xg = CDec(Data1)
-                                    SensorData.TypeData.Type24.Acceleration_Yg = CDec(Data2)
-                                    SensorData.TypeData.Type24.Acceleration_Zg = CDec(Data3)
-                                    SensorData.TypeData.Type24.Celsius = TemperatureDegrees(Temperature.ToString())
-                                    SensorData.TypeData.Type24.Fahrenheit = TemperatureFahrenheit(Temperature)
+                                    SensorData.TypeData.Type25.Acceleration_Xg = CDec(Data1)
+                                    SensorData.TypeData.Type25.Acceleration_Yg = CDec(Data2)
+                                    SensorData.TypeData.Type25.Acceleration_Zg = CDec(Data3)
+                                    SensorData.TypeData.Type25.Celsius = TemperatureDegrees(Temperature.ToString())
+                                    SensorData.TypeData.Type25.Fahrenheit = TemperatureFahrenheit(Temperature)
 
                                 Case 35
                                     Sensors.Description = "32-Bit 1-Channel Counter"
@@ -512,8 +512,8 @@ Partial Public Class NCDLib
                                     SensorData.TypeData.Type37.IN7 = Data7
                                     SensorData.TypeData.Type37.ADC1 = MSBLSB(DataFrame(1), DataFrame(2))
                                     SensorData.TypeData.Type37.ADC2 = MSBLSB(DataFrame(3), DataFrame(4))
-                                    SensorData.TypeData.Type3.Voltage1 = CDec((MSBLSB(DataFrame(1), DataFrame(2)) * 0.00322265625))
-                                    SensorData.TypeData.Type3.Voltage2 = CDec((MSBLSB(DataFrame(3), DataFrame(4)) * 0.00322265625))
+                                    SensorData.TypeData.Type37.Voltage1 = CDec((MSBLSB(DataFrame(1), DataFrame(2)) * 0.00322265625))
+                                    SensorData.TypeData.Type37.Voltage2 = CDec((MSBLSB(DataFrame(3), DataFrame(4)) * 0.00322265625))
 
                                 Case 40
                                     Sensors.Description = "Vibration Sensor V2"

@@ -173,7 +173,7 @@ Partial Public Class NCDLib
         ''' msb comes first in the arguments but goes second to BitConverter, which reads
         ''' little-endian here.
         ''' </summary>
-        Public Shared Function ToSigned16(ByVal msb As Byte, ByVal lsb As Byte) As UInt16
+        Public Shared Function ToSigned16(ByVal msb As Byte, ByVal lsb As Byte) As Short
             Return (BitConverter.ToInt16(New Byte() {lsb, msb}, 0))
         End Function
 
@@ -185,14 +185,14 @@ Partial Public Class NCDLib
         End Function
 
         ''' <summary>
-        ''' b1 is the top byte of a 24-bit value. When the value is above 8388608 it is
+        ''' b1 is the top byte of a 24-bit value. When the value is 8388608 or more it is
         ''' sign-extended by filling the fourth byte with 255; for example, 255, 255, 255 is
         ''' 16777215 and becomes -1.
         ''' </summary>
         Public Shared Function ToSigned24(ByVal b1 As Byte, ByVal b2 As Byte, ByVal b3 As Byte) As Integer
             Dim rv As Integer = (BitConverter.ToInt32(New Byte() {b3, b2, b1, 0}, 0))
 
-            If rv > 8388608 Then
+            If rv >= 8388608 Then
                 rv = BitConverter.ToInt32(New Byte() {b3, b2, b1, 255}, 0)
             Else
                 rv = rv
@@ -215,7 +215,7 @@ Partial Public Class NCDLib
         End Function
 
         Public Shared Function MSBLSB32(ByVal MSB1 As Integer, ByVal MSB As Integer, ByVal LSB1 As Integer, ByVal LSB As Integer) As Long
-            Return (MSB1 * 4294967296) + (MSB * 65536) + (LSB1 * 256) + LSB
+            Return (MSB1 * 16777216) + (MSB * 65536) + (LSB1 * 256) + LSB
         End Function
 
         ''' <summary>

@@ -46,6 +46,10 @@ Partial Public Class NCDLib
     End Function
     Public Shared Function WriteBytesAPI(ByRef ncdObj As NCDEnterprise.NCDController, UsingAPI As Boolean, ParamArray data As Byte()) As Boolean
         ncdObj.WriteBytesAPI(data)
+        LastSendString = ""
+        For Each b As Byte In data
+            LastSendString += GetShowString(b)
+        Next
         Return True
     End Function
     Public Shared Function ReadBytesAPI(ByRef ncdObj As NCDEnterprise.NCDController, UsingAPI As Boolean, bytesCount As Integer) As Byte()

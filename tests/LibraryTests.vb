@@ -1,0 +1,52 @@
+Imports BaseLib = Base.NCDLib
+Imports Menu = Base.NCDLib.Enterprise.ProXR.Menu
+
+''' <summary>The library rules mended for issue 4, and the memory map's labels.</summary>
+Public Class LibraryTests
+
+    <Fact>
+    Public Sub ToSigned16GivesNegativeValues()
+        Assert.Equal(CShort(-2), BaseLib.Math.ToSigned16(&HFF, &HFE))
+    End Sub
+
+    <Fact>
+    Public Sub ToSigned24TreatsTheSignBitAsNegative()
+        Assert.Equal(-8388608, BaseLib.Math.ToSigned24(&H80, 0, 0))
+    End Sub
+
+    <Fact>
+    Public Sub MSBLSB32PutsTheTopByteAtBit24()
+        Assert.Equal(&H1020304L, BaseLib.Math.MSBLSB32(1, 2, 3, 4))
+    End Sub
+
+    <Fact>
+    Public Sub WriteBytesAPIKeepsTheTransmitString()
+        ' A controller that is not open drops the bytes; the library still records what it sent.
+        BaseLib.Enterprise.Setup.Test2Way(New NCDController())
+        Assert.Equal("254 33 ", BaseLib.GetLastTransmitString())
+    End Sub
+
+    <Fact>
+    Public Sub PR53_7ReadInputsSendsItsOwnId()
+        BaseLib.Enterprise.Device.PR53_7.ReadInputs(New NCDController(), 1, 4, 0)
+        Assert.Equal("53 7 1 4 0 ", BaseLib.GetLastTransmitString())
+    End Sub
+
+    <Fact>
+    Public Sub GetDescriptionLabelsEachRange()
+        Assert.Equal("Relay Request: Port 1 Bank 1 Relays 9-16", Menu.GetDescription(0))
+        Assert.Equal("Relay Address: Port 2 Bank 2 I2C Address", Menu.GetDescription(530))
+        Assert.Equal("Relay Record: Port 16 Bank 8 Number of Relays", Menu.GetDescription(511))
+        Assert.Equal("Error Flags 4", Menu.GetDescription(1027))
+        Assert.Equal("Timer 2: Command Byte 8", Menu.GetDescription(1071))
+        Assert.Equal("Macro 2: Line 2 Byte 2", Menu.GetDescription(1625))
+        Assert.Equal("Relay Power-Up Status: Port 1 Bank 1 Relays 9-16", Menu.GetDescription(2576))
+        ' The screens pass the address as a Double.
+        Assert.Equal("Limiter 2: Lower Event Macro", Menu.GetDescription(3117.0))
+        Assert.Equal("Macro 17: Line 1 Byte 1", Menu.GetDescription(3600))
+        Assert.Equal("Bit Trigger 2: I2C Data Input Port", Menu.GetDescription(4682))
+        Assert.Equal("Bit Trigger 8: Macro 16", Menu.GetDescription(5007))
+        Assert.Equal("", Menu.GetDescription(6000))
+    End Sub
+
+End Class
