@@ -59,7 +59,25 @@ Partial Public Class NCDLib
                 End Function
             End Class
             Public Class PR53_8
-
+                ''' <summary>
+                ''' Sets one output, 1 to 4, to 0 to 8191: 53, 8, 1, channel, high byte, low byte.
+                ''' The board answers one byte, &amp;H55.
+                ''' </summary>
+                Public Shared Function SetOutput(ByRef ncdObj As NCDController, Channel As Integer, Value As Integer)
+                    WriteBytesAPI(ncdObj, True, 53, 8, 1, Channel, Value \ 256, Value Mod 256)
+                    SetOutput = ReadBytesAPI(ncdObj, True, 1)
+                End Function
+                ''' <summary>
+                ''' 53, 8, 0 reads the four outputs: two bytes each, high byte first, channel 1 first.
+                ''' </summary>
+                Public Shared Function ReadOutputs(ByRef ncdObj As NCDController)
+                    WriteBytesAPI(ncdObj, True, 53, 8, 0)
+                    ReadOutputs = ReadBytesAPI(ncdObj, True, 8)
+                End Function
+                Public Shared Function RealValue(Value As Integer) As String
+                    ' 8191 is 20 mA, as the form's labels start.
+                    RealValue = Format(Value * 20 / 8191, "0.00") + "mA"
+                End Function
             End Class
         End Class
     End Class
