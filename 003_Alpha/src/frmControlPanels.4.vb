@@ -242,7 +242,7 @@ Partial Public Class frmControlPanels
 
         ' Controls are filled only from a 64-byte configuration. Otherwise they keep their
         ' current values and UIRules still runs.
-        If Configuration.Length = 64 Then
+        If Configuration IsNot Nothing AndAlso Configuration.Length = 64 Then
             'Editing Components
             Debug.Print("Configuration Data Below:")
             For i = 0 To Configuration.Length - 1
@@ -265,17 +265,11 @@ Partial Public Class frmControlPanels
             SN_8.Value = Configuration(39)
             PingInterval.Value = Configuration(42)
             Preamble.Value = Configuration(46)
-            If Configuration(49) = 2 Then
-                Com2.Checked = True
-            End If
+            Com2.Checked = (Configuration(49) = 2)
             RelayOutputSetup.SelectedIndex = Configuration(54)
             WirelessTarget.SelectedIndex = Configuration(55)
-            If Configuration(56) > 0 Then
-                Modbus.Checked = True
-            End If
-            If Configuration(57) > 0 Then
-                Encryption.Checked = True
-            End If
+            Modbus.Checked = (Configuration(56) > 0)
+            Encryption.Checked = (Configuration(57) > 0)
             NodeID.Value = Configuration(58)
             E3C.Value = Configuration(59)
             Port2Interface.SelectedIndex = Configuration(60)
@@ -533,13 +527,11 @@ Partial Public Class frmControlPanels
                 NetID.ForeColor = Color.Blue
             End If
 
-            EncryptionChanged = False
-
         End If
 
     End Sub
 
-    Private Sub NetID_ValueChanged(sender As Object, e As EventArgs) Handles NetID.ValueChanged
+    Private Sub NetID_ValueChanged(sender As Object, e As EventArgs) Handles NetID.ValueChanged, PingInterval.ValueChanged
         UIRules()
     End Sub
 
@@ -557,5 +549,70 @@ Partial Public Class frmControlPanels
 
     Private Sub MuxB_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MuxB.SelectedIndexChanged
         RefreshMux()
+    End Sub
+
+    ''' <summary>
+    ''' Shows the I2C ports the multiplexers make available (MuxA 0, 1, 2 give A1, A1-A4, A1-A8;
+    ''' MuxB 0, 1, 2, 3 give none, B1, B1-B4, B1-B8), numbers them and loads their speeds from
+    ''' slot 2 up in the order Store_Click packs them. Display ("Port Configuration") shows them
+    ''' again from the configuration as read.
+    ''' </summary>
+    Public Sub RefreshMux() Handles Display.Click
+        Dim Speeds() As NumericUpDown = {I2C_Speed_A1, I2C_Speed_A2, I2C_Speed_A3, I2C_Speed_A4, I2C_Speed_A5, I2C_Speed_A6, I2C_Speed_A7, I2C_Speed_A8,
+                                         I2C_Speed_B1, I2C_Speed_B2, I2C_Speed_B3, I2C_Speed_B4, I2C_Speed_B5, I2C_Speed_B6, I2C_Speed_B7, I2C_Speed_B8}
+        Dim PortLabels() As Label = {LPortA1, LPortA2, LPortA3, LPortA4, LPortA5, LPortA6, LPortA7, LPortA8,
+                                     LPortB1, LPortB2, LPortB3, LPortB4, LPortB5, LPortB6, LPortB7, LPortB8}
+        Dim PortsA As Integer = {1, 1, 4, 8}(MuxA.SelectedIndex + 1)
+        Dim PortsB As Integer = {0, 0, 1, 4, 8}(MuxB.SelectedIndex + 1)
+        Dim Port As Integer = 0
+        For i = 0 To 15
+            Dim Shown As Boolean = (i < PortsA) Or (i >= 8 And i < 8 + PortsB)
+            Speeds(i).Visible = Shown
+            PortLabels(i).Visible = Shown
+            I2C.Controls(Speeds(i).Name.Replace("I2C_Speed_", "I2C") & "_Label").Visible = Shown
+            If Shown Then
+                Port += 1
+                PortLabels(i).Text = "Port " & Port
+                If Configuration IsNot Nothing AndAlso Configuration.Length = 64 Then Speeds(i).Value = Configuration(1 + Port)
+                I2C_Speed_ValueChanged(Speeds(i), Nothing)
+            End If
+        Next
+    End Sub
+
+    Private Sub I2C_Speed_ValueChanged(sender As Object, e As EventArgs) Handles I2C_Speed_A1.ValueChanged, I2C_Speed_A2.ValueChanged, I2C_Speed_A3.ValueChanged, I2C_Speed_A4.ValueChanged,
+            I2C_Speed_A5.ValueChanged, I2C_Speed_A6.ValueChanged, I2C_Speed_A7.ValueChanged, I2C_Speed_A8.ValueChanged, I2C_Speed_B1.ValueChanged, I2C_Speed_B2.ValueChanged,
+            I2C_Speed_B3.ValueChanged, I2C_Speed_B4.ValueChanged, I2C_Speed_B5.ValueChanged, I2C_Speed_B6.ValueChanged, I2C_Speed_B7.ValueChanged, I2C_Speed_B8.ValueChanged
+        I2C.Controls(sender.Name.Replace("I2C_Speed_", "I2C") & "_Label").Text = Setup.LookupI2CSpeed(sender.Value)
+    End Sub
+
+    Private Sub EncryptionLabel_Click(sender As Object, e As EventArgs) Handles EncryptionLabel.Click
+        EncryptionKey.Focus()
+    End Sub
+
+    Private Sub btnChangeMode_Click(sender As Object, e As EventArgs) Handles btnChangeMode.Click
+        Dim DeviceMode As New frmDeviceMode
+        DeviceMode.NCDComponent1 = NCDComponent1
+        DeviceMode.ShowDialog()
+        ' The dialog may have switched the controller's mode, so the button is refreshed once it
+        ' closes.
+        CheckMode()
+    End Sub
+
+    ''' <summary>
+    ''' Paints btnChangeMode with the Test2Way reply: 85 run mode, 86 configuration mode, -1 no reply.
+    ''' </summary>
+    Sub CheckMode()
+        Dim Result As Integer = Setup.Test2Way(NCDComponent1)
+        If Result = -1 Then
+            MsgBox("Unable to Communicate with Controller.")
+        End If
+        If Result = 85 Then
+            btnChangeMode.BackColor = Color.Lime
+            btnChangeMode.Text = "Run Mode:                                     Configuration Settings are Locked"
+        End If
+        If Result = 86 Then
+            btnChangeMode.BackColor = Color.LightPink
+            btnChangeMode.Text = "Configuration Mode:               Settings May be Changed"
+        End If
     End Sub
 End Class
