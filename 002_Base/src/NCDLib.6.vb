@@ -480,9 +480,7 @@ Partial Public Class NCDLib
                         Dim Bytes(5) As Byte
 
                         Bytes(0) = &HF7
-                        ' Uses command code 6, the same value SetRetries sends, but with the
-                        ' shorter 6-byte read payload.
-                        Bytes(1) = CByte(6)    'Find node retries
+                        Bytes(1) = CByte(&H17)    'Find node retries
                         Bytes(2) = CByte(0)    'Not used
                         Bytes(3) = CByte(0)    'Not used
                         Bytes(4) = CByte(&HD)   'Reply Length
@@ -595,10 +593,10 @@ Partial Public Class NCDLib
                             ResponseData.Valid = True
                             ResponseData.Data = RD.Data
                             ResponseData.PowerLevel = CInt(ResponseData.Data(7))
-                            ' Readings below 1 become 1 and readings above 10 become 4; 5 through
-                            ' 10 are returned unchanged.
+                            ' Readings below 1 become 1 and readings above 4 become 4, the range
+                            ' SetPowerLevel accepts.
                             If ResponseData.PowerLevel < 1 Then ResponseData.PowerLevel = 1
-                            If ResponseData.PowerLevel > 10 Then ResponseData.PowerLevel = 4
+                            If ResponseData.PowerLevel > 4 Then ResponseData.PowerLevel = 4
                             Return ResponseData
                         End If
                     Next

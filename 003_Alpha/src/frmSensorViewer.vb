@@ -359,9 +359,10 @@ Public Class frmSensorViewer
             Me.Refresh()
         Loop Until (SetPanID.Value <> 0) Or (RetryCnt > 10)
 
-        If RetryCnt > 10 Then
+        If SetPanID.Value = 0 Then
             MsgBox("Unable to Communicate with Modem.")
             Me.Close()
+            Exit Sub
         End If
         SetPreamble.Value = NCDLib.Wireless.S3B_API.ModemConfiguration.GetPreamble(NCDComponent1)
 
