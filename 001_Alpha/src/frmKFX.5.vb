@@ -517,7 +517,7 @@ NextAddr:
         Changes_Not_Stored_Timer.Enabled = True
     End Sub
 
-    Private Sub Label39_Click(sender As Object, e As EventArgs)
+    Private Sub Label39_Click(sender As Object, e As EventArgs) Handles Label32.Click
 
     End Sub
 
@@ -663,5 +663,98 @@ NextAddr:
         Else
             AllowMultipleCommands.Enabled = True
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Every grid cell is stored as one byte (WriteMemory takes Int of its text), so each must hold
+    ''' a whole number from 0 to 255. A cell that does not is marked red; False if any is marked.
+    ''' </summary>
+    Function ValidateMemoryCheck() As Boolean
+        ValidateMemoryCheck = True
+        Dim Value As Integer
+        For Each Row As ArrayList In OutputChannelGrid
+            For Each Cell As TextBox In Row
+                If Integer.TryParse(Cell.Text.Trim, Value) AndAlso Value >= 0 AndAlso Value <= 255 Then Continue For
+                Cell.BackColor = Color.Red
+                ValidateMemoryCheck = False
+            Next
+        Next
+    End Function
+
+    Sub ValidateMemoryCheckClear()
+        For Each Row As ArrayList In OutputChannelGrid
+            For Each Cell As TextBox In Row
+                Cell.BackColor = SystemColors.Window
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Polls the eight inputs with the 8-bit bulk read (one byte per input) into the AD bars. The
+    ''' timer stops for the exchange so a slow reply cannot start a second tick.
+    ''' </summary>
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, 254, 166)
+        Dim Dat() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 8)
+        If Dat IsNot Nothing AndAlso Dat.Length = 8 Then
+            AD1.Value = Dat(0)
+            AD2.Value = Dat(1)
+            AD3.Value = Dat(2)
+            AD4.Value = Dat(3)
+            AD5.Value = Dat(4)
+            AD6.Value = Dat(5)
+            AD7.Value = Dat(6)
+            AD8.Value = Dat(7)
+        End If
+        Timer1.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Flashes "Changes Not Stored" once a second until a store turns the timer off.
+    ''' </summary>
+    Private Sub Changes_Not_Stored_Timer_Tick(sender As Object, e As EventArgs) Handles Changes_Not_Stored_Timer.Tick
+        Label34.Visible = Not Label34.Visible
+    End Sub
+
+    Private Sub ADValues_ValueChanged(sender As Object, e As EventArgs) Handles ADValues.ValueChanged, Ref1.CheckedChanged, Ref2.CheckedChanged, Ref3.CheckedChanged, Ref4.CheckedChanged, Ref5.CheckedChanged, Ref6.CheckedChanged, Ref7.CheckedChanged, Ref8.CheckedChanged
+        Changes_Not_Stored_Timer.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' "Set to 3" / "Set to 9": every press and release command gets that many bytes.
+    ''' </summary>
+    Private Sub Set3_Click(sender As Object, e As EventArgs) Handles Set3.Click, Set9.Click
+        For Each TX As NumericUpDown In BytesToTransmit
+            TX.Value = If(sender Is Set3, 3, 9)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' SETUP builds one command line (odd buttons press, even release, in BytesToTransmit order) in
+    ''' the command builder, as the timer and macro screens do. The builder holds up to 8 bytes.
+    ''' </summary>
+    Private Sub Setup_Click(sender As Object, e As EventArgs) Handles Setup1.Click, Setup2.Click, Setup3.Click, Setup4.Click, Setup5.Click, Setup6.Click, Setup7.Click, Setup8.Click, Setup9.Click, Setup10.Click, Setup11.Click, Setup12.Click, Setup13.Click, Setup14.Click, Setup15.Click, Setup16.Click
+        Dim j As Integer = CInt(sender.Name.Substring(5)) - 1
+        If ValidateMemoryCheck() = False Then MsgBox("Incorrect Data Entry") : Exit Sub
+        Dim CF As New frmCommandBuilder
+        CF.CommandArray(0) = System.Math.Min(BytesToTransmit(j).Value, 8)
+        For I = 1 To 8
+            CF.CommandArray(I) = Int(OutputChannelGrid(j)(I - 1).text)
+        Next
+        If CF.ShowDialog = DialogResult.OK Then
+            BytesToTransmit(j).value = CF.CommandArray(0)
+            For I = 1 To 8
+                OutputChannelGrid(j)(I - 1).text = CF.CommandArray(I).ToString
+            Next
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The code holds no endNode command bytes: this selects the NCD API protocol for an endNode
+    ''' target and leaves the command lines to the SETUP buttons.
+    ''' </summary>
+    Private Sub endNode_Click(sender As Object, e As EventArgs) Handles endNode.Click
+        API.Checked = True
     End Sub
 End Class
