@@ -206,8 +206,11 @@ Partial Public Class frmI2CBasicConfiguration
         Dim E() As Byte = NCDLib.ReadBytesAPI(NCDComponent1, UsingAPI, 8)
 
         If E IsNot Nothing Then
-            ' A set bit checks its box. A clear bit leaves the box unchanged and never unchecks
-            ' it.
+            ' A set bit checks its box; every box is cleared first, so a clear bit leaves it
+            ' unchecked on a reload too.
+            For Each Box As CheckBox In StartupOptionsGroup.Controls.OfType(Of CheckBox)()
+                Box.Checked = False
+            Next
             If ((E(0) And 1) = 1) Then CheckBox1.Checked = True ' I2C Bus A IO 1
             If ((E(0) And 2) = 2) Then CheckBox2.Checked = True ' I2C Bus A IO 2
             If ((E(0) And 4) = 4) Then CheckBox3.Checked = True ' I2C Bus A IO 3

@@ -1,11 +1,7 @@
 Partial Public Class frmI2CBasicConfiguration
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' This method has no Handles clause, so it runs only where it is attached to the Load event
-    ''' with AddHandler.
-    ''' </summary>
-    Private Sub StartupConfiguration_Load(sender As Object, e As EventArgs)
+    Private Sub StartupConfiguration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadDeviceSettings()
     End Sub
 
