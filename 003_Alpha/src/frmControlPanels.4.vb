@@ -558,8 +558,6 @@ Partial Public Class frmControlPanels
     ''' again from the configuration as read.
     ''' </summary>
     Public Sub RefreshMux() Handles Display.Click
-        Dim Speeds() As NumericUpDown = {I2C_Speed_A1, I2C_Speed_A2, I2C_Speed_A3, I2C_Speed_A4, I2C_Speed_A5, I2C_Speed_A6, I2C_Speed_A7, I2C_Speed_A8,
-                                         I2C_Speed_B1, I2C_Speed_B2, I2C_Speed_B3, I2C_Speed_B4, I2C_Speed_B5, I2C_Speed_B6, I2C_Speed_B7, I2C_Speed_B8}
         Dim PortLabels() As Label = {LPortA1, LPortA2, LPortA3, LPortA4, LPortA5, LPortA6, LPortA7, LPortA8,
                                      LPortB1, LPortB2, LPortB3, LPortB4, LPortB5, LPortB6, LPortB7, LPortB8}
         Dim PortsA As Integer = {1, 1, 4, 8}(MuxA.SelectedIndex + 1)
@@ -568,21 +566,31 @@ Partial Public Class frmControlPanels
         For i = 0 To 15
             Dim Shown As Boolean = (i < PortsA) Or (i >= 8 And i < 8 + PortsB)
             Speeds(i).Visible = Shown
+            SpeedLabels(i).Visible = Shown
             PortLabels(i).Visible = Shown
-            I2C.Controls(Speeds(i).Name.Replace("I2C_Speed_", "I2C") & "_Label").Visible = Shown
             If Shown Then
                 Port += 1
                 PortLabels(i).Text = "Port " & Port
                 If Configuration IsNot Nothing AndAlso Configuration.Length = 64 Then Speeds(i).Value = Configuration(1 + Port)
-                I2C_Speed_ValueChanged(Speeds(i), Nothing)
+                SpeedLabels(i).Text = Setup.LookupI2CSpeed(Speeds(i).Value)
             End If
         Next
     End Sub
 
+    Function Speeds() As NumericUpDown()
+        Return {I2C_Speed_A1, I2C_Speed_A2, I2C_Speed_A3, I2C_Speed_A4, I2C_Speed_A5, I2C_Speed_A6, I2C_Speed_A7, I2C_Speed_A8,
+                I2C_Speed_B1, I2C_Speed_B2, I2C_Speed_B3, I2C_Speed_B4, I2C_Speed_B5, I2C_Speed_B6, I2C_Speed_B7, I2C_Speed_B8}
+    End Function
+
+    Function SpeedLabels() As Label()
+        Return {I2CA1_Label, I2CA2_Label, I2CA3_Label, I2CA4_Label, I2CA5_Label, I2CA6_Label, I2CA7_Label, I2CA8_Label,
+                I2CB1_Label, I2CB2_Label, I2CB3_Label, I2CB4_Label, I2CB5_Label, I2CB6_Label, I2CB7_Label, I2CB8_Label}
+    End Function
+
     Private Sub I2C_Speed_ValueChanged(sender As Object, e As EventArgs) Handles I2C_Speed_A1.ValueChanged, I2C_Speed_A2.ValueChanged, I2C_Speed_A3.ValueChanged, I2C_Speed_A4.ValueChanged,
             I2C_Speed_A5.ValueChanged, I2C_Speed_A6.ValueChanged, I2C_Speed_A7.ValueChanged, I2C_Speed_A8.ValueChanged, I2C_Speed_B1.ValueChanged, I2C_Speed_B2.ValueChanged,
             I2C_Speed_B3.ValueChanged, I2C_Speed_B4.ValueChanged, I2C_Speed_B5.ValueChanged, I2C_Speed_B6.ValueChanged, I2C_Speed_B7.ValueChanged, I2C_Speed_B8.ValueChanged
-        I2C.Controls(sender.Name.Replace("I2C_Speed_", "I2C") & "_Label").Text = Setup.LookupI2CSpeed(sender.Value)
+        SpeedLabels(Array.IndexOf(Speeds, sender)).Text = Setup.LookupI2CSpeed(sender.Value)
     End Sub
 
     Private Sub EncryptionLabel_Click(sender As Object, e As EventArgs) Handles EncryptionLabel.Click

@@ -1,0 +1,83 @@
+Imports Setup = Base.NCDLib.Enterprise.Setup
+
+''' <summary>Device Configuration (frmControlPanels), against the stand-in.</summary>
+Public Class ControlPanelsTests
+    Implements IDisposable
+
+    Private ReadOnly Stand As New Device()
+    Private ReadOnly Ncd As NCDController = Stand.Controller
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Stand.Dispose()
+    End Sub
+
+    Private Shared Function Find(F As Form, Name As String) As Control
+        Return F.Controls.Find(Name, True)(0)
+    End Function
+
+    Private Function Opened() As Alpha.frmControlPanels
+        Dim F As New Alpha.frmControlPanels With {.NCDComponent1 = Ncd}
+        F.Show()
+        Return F
+    End Function
+
+    <Fact>
+    Public Sub ConfigurationIsReadIntoThePortsTheMultiplexersCallFor()
+        Dim Cfg As Byte() = Setup.GetConfiguration(Ncd)
+        Cfg(0) = 1 ' 4 ports on A
+        Cfg(1) = 2 ' 4 ports on B
+        For i = 0 To 7
+            Cfg(2 + i) = 10 + i
+        Next
+        Cfg(49) = 2 ' Com2
+        Setup.PutConfiguration(Ncd, Cfg)
+        Using F = Opened()
+            Assert.True(Find(F, "LPortA4").Visible)
+            Assert.False(Find(F, "LPortA5").Visible)
+            Assert.Equal("Port 5", Find(F, "LPortB1").Text)
+            Assert.Equal(14D, CType(Find(F, "I2C_Speed_B1"), NumericUpDown).Value)
+            Assert.Equal(Setup.LookupI2CSpeed(14), Find(F, "I2CB1_Label").Text)
+            Assert.False(Find(F, "LPortB5").Visible)
+            Assert.True(CType(Find(F, "Com2"), CheckBox).Checked)
+            ' A re-read clears what the controller no longer holds.
+            Cfg(49) = 0
+            Setup.PutConfiguration(Ncd, Cfg)
+            CType(Find(F, "Read"), Button).PerformClick()
+            Assert.False(CType(Find(F, "Com2"), CheckBox).Checked)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ChangedSpeedIsStoredAndReadBack()
+        Using F = Opened()
+            CType(Find(F, "I2C_Speed_A1"), NumericUpDown).Value = 7
+            Assert.Equal("708KHz", Find(F, "I2CA1_Label").Text)
+            CType(Find(F, "Store"), Button).PerformClick()
+        End Using
+        Using F = Opened()
+            Assert.Equal(7D, CType(Find(F, "I2C_Speed_A1"), NumericUpDown).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TypedKeyStaysMarkedForStoreAfterOtherChanges()
+        Using F = Opened()
+            CType(Find(F, "Port2Interface"), ComboBox).SelectedIndex = 5
+            Find(F, "EncryptionKey").Text = New String("A"c, 32)
+            CType(Find(F, "NetID"), NumericUpDown).Value = 5
+            Assert.True(F.EncryptionChanged)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CheckModeShowsTheControllersMode()
+        Using F = Opened()
+            Assert.StartsWith("Run Mode", Find(F, "btnChangeMode").Text)
+            Setup.ConfigurationMode(Ncd, 120)
+            F.CheckMode()
+            Assert.StartsWith("Configuration Mode", Find(F, "btnChangeMode").Text)
+            Assert.Equal(Color.LightPink, Find(F, "btnChangeMode").BackColor)
+        End Using
+    End Sub
+
+End Class
