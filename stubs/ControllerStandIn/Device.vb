@@ -23,8 +23,8 @@
 '   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7; also 09 PR53-9, 19 PR53-25)
 '   35 0E/19/21 s e H L → 1 (sets outputs s..e of a PR53-14, PR53-25, PR53-33), in the same form as 35 08 below
 '   35 08 00 → 8 (the four PR53-8 outputs, MSB first)   35 08 01 ch H L → 1 (sets output ch). The 35 08 form
-'     is this stand-in's own: the program's PR53-8 screen sends nothing yet and is written with the same
-'     "35 product ..." form as the other PR53 boards.
+'     is this stand-in's own, in the same "35 product ..." form as the other PR53 boards; the program's
+'     PR53-8 screen (NCDLib.Enterprise.Device.PR53_8) sends it.
 '   35 0B 00 → 7 (PR53-11 identity)   35 0B s e → 3 per channel (mA, 24 bits MSB first)
 '   14 00 y (OLED page) → 1      00 03 lo hi → 17 (FRAM block + checksum)      00 04 lo hi + 16 + cks → none
 '   anything else → 1 (0x55), logged as not known to the stand-in
