@@ -369,7 +369,7 @@ Namespace ControllerStandIn
                     If F(0) = 9 Then Return Nothing
                     Return Sensor.Frame(Head.Concat(If(AT.ContainsKey(Name), AT(Name), New Byte(3) {})).ToArray)
                 End If
-                If F.Length >= 15 AndAlso F(0) = &H10 Then
+                If F.Length >= 16 AndAlso F(0) = &H10 Then
                     Dim Target As Byte() = F.Skip(2).Take(8).ToArray
                     Dim S As Sensor = Sensors.FirstOrDefault(Function(X) X.Address.SequenceEqual(Target))
                     If S IsNot Nothing Then Return S.Configure(F.Skip(14).ToArray)
@@ -395,9 +395,9 @@ Namespace ControllerStandIn
     ''' <summary>One wireless sensor heard through the modem: its readings and its remote settings.</summary>
     Friend Class Sensor
         Public Address As Byte(), Type As Integer, Node As Byte, Data As Byte(), Counter As Byte
-        ' Keyed by the read command: 19 PAN ID, 06 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
+        ' Keyed by the read command: 19 PAN ID, 17 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
         Public ReadOnly Settings As New Dictionary(Of Integer, Byte()) From {
-            {&H19, {&H7F, &HFF}}, {6, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
+            {&H19, {&H7F, &HFF}}, {&H17, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
             {&H16, {4}}, {&H1A, {0, 0, 0, 0, 0}}, {2, {0, 0, 0, 0, 0}}}
 
         ''' <summary>A 7E frame around Body, checksum FF minus the low byte of the body's sum.</summary>
@@ -432,7 +432,7 @@ Namespace ControllerStandIn
                     Case 3 : Array.Copy(D, 5, Settings(&H18), 4, 4)
                     Case 4 : Settings(&H16) = {D(5)}
                     Case 5 : Settings(&H19) = {D(5), D(6)}
-                    Case 6 : Settings(6) = {D(6)}
+                    Case 6 : Settings(&H17) = {D(6)}
                 End Select
             End If
             ' Seven header bytes, then the value padded to eight bytes (the program reads from index 7).
