@@ -1,7 +1,8 @@
 ''' <summary>
 ''' The view of one wireless sensor, opened by frmSensorViewer's "View" column. Every three seconds
 ''' it reads one frame for SensorAddress and, only when the frame is valid, shows the node fields
-''' and the shared fields of its type's TypeData class, one label pair per field.
+''' and the shared fields of its type's TypeData class, one label pair per field. Frames are decoded by
+''' Base's library (002 NCDLib.5.vb), whose TypeData classes these are.
 ''' </summary>
 Public MustInherit Class frmSensorView
     Inherits Form
@@ -39,7 +40,7 @@ Public MustInherit Class frmSensorView
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        Dim Frame As NCDLib.Wireless.S3B_API.SensorData = NCDLib.Wireless.S3B_API.SensorDataCapture(NCDComponent1, SensorAddress)
+        Dim Frame As Global.Base.NCDLib.Wireless.S3B_API.SensorData = Global.Base.NCDLib.Wireless.S3B_API.SensorDataCapture(NCDComponent1, SensorAddress)
         ' Frames of other sensors also overwrite TypeData, so it is read only right after a valid one.
         If Not Frame.Valid Then Exit Sub
         Text = Frame.Description & "  " & SensorAddress
@@ -54,118 +55,118 @@ End Class
 Public Class frmType1_TemperatureHumidity
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type1))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type1))
     End Sub
 End Class
 
 Public Class frmType2_2ChannelPushNotification
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type2))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type2))
     End Sub
 End Class
 
 Public Class frmType3_2ChannelADC
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type3))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type3))
     End Sub
 End Class
 
 Public Class frmType4_Thermocouple
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type4))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type4))
     End Sub
 End Class
 
 Public Class frmType5_GyroMagnetoAcellero
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type5))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type5))
     End Sub
 End Class
 
 Public Class frmType6_TemperaturePressure
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type6))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type6))
     End Sub
 End Class
 
 Public Class frmType7_ImpactDetection
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type7))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type7))
     End Sub
 End Class
 
 Public Class frmType8_Vibration
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type8))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type8))
     End Sub
 End Class
 
 Public Class frmType9_Proximity
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type9))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type9))
     End Sub
 End Class
 
 Public Class frmType10_LightSensing
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type10))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type10))
     End Sub
 End Class
 
 Public Class frmType13_CurrentMonitoring
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type13))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type13))
     End Sub
 End Class
 
 Public Class frmType24_ActivityDetection
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type24))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type24))
     End Sub
 End Class
 
 Public Class frmType25_AssetMonitoring
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type25))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type25))
     End Sub
 End Class
 
 Public Class frmType35_32BitCounter
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type35))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type35))
     End Sub
 End Class
 
 Public Class frmType36_Dual16BitCounter
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type36))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type36))
     End Sub
 End Class
 
 Public Class frmType37_7ChPushNotificationADC
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type37))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type37))
     End Sub
 End Class
 
 Public Class frmType40_VibrationV2
     Inherits frmSensorView
     Public Sub New()
-        MyBase.New(GetType(NCDLib.Wireless.S3B_API.SensorData.TypeData.Type40))
+        MyBase.New(GetType(Global.Base.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type40))
     End Sub
 End Class

@@ -7,9 +7,10 @@ Public Class frmSensorViewer
     Public NCDComponent1 As NCDEnterprise.NCDController
     Public SelectedRow As Integer = 0
     ''' <summary>
-    ''' Shared, so all instances of the form see the last frame captured.
+    ''' Shared, so all instances of the form see the last frame captured. Decoded by Base's library,
+    ''' as in 002's copy of this form and in the sensor views (001's decoder has no type 13).
     ''' </summary>
-    Public Shared DataFrame As New NCDLib.Wireless.S3B_API.SensorData
+    Public Shared DataFrame As New Global.Base.NCDLib.Wireless.S3B_API.SensorData
     ''' <summary>
     ''' Starts True so the SetPanID value set in InitializeComponent does not clear the table. Load
     ''' sets it False before ReadModemData, so the PAN ID read from the modem does call ClearUI.
@@ -45,7 +46,7 @@ Public Class frmSensorViewer
         Dim SensorPayloadSave As String = ""
 
         Debug.Print("Timer Start ------------ ")
-        DataFrame = NCDLib.Wireless.S3B_API.SensorDataCapture(NCDComponent1, "None")
+        DataFrame = Global.Base.NCDLib.Wireless.S3B_API.SensorDataCapture(NCDComponent1, "None")
         If DataFrame.Valid Then
             Debug.Print("Address:")
             ' The address text is the row key. It is compared exactly with column 0, so any change

@@ -344,13 +344,15 @@ Namespace ControllerStandIn
             End SyncLock
         End Function
 
-        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard.</summary>
+        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard. On PAN 7BCD
+        ''' (where the program looks for sensors in configuration mode) every sensor sends its "PGM" frame.</summary>
         Public Function NextSensorFrame() As Byte()
             SyncLock Me
                 Dim Pan As Byte() = If(AT.ContainsKey("ID"), AT("ID"), {})
                 For Tries = 1 To Sensors.Count
                     Dim S As Sensor = Sensors(NextSensor Mod Sensors.Count)
                     NextSensor += 1
+                    If Pan.SequenceEqual({CByte(&H7B), CByte(&HCD)}) Then Return S.Announce()
                     If S.Settings(&H19).SequenceEqual(Pan) Then Return S.Reading()
                 Next
                 Return Nothing
@@ -361,9 +363,9 @@ Namespace ControllerStandIn
     ''' <summary>One wireless sensor heard through the modem: its readings and its remote settings.</summary>
     Friend Class Sensor
         Public Address As Byte(), Type As Integer, Node As Byte, Data As Byte(), Counter As Byte
-        ' Keyed by the read command: 19 PAN ID, 06 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
+        ' Keyed by the read command: 19 PAN ID, 17 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
         Public ReadOnly Settings As New Dictionary(Of Integer, Byte()) From {
-            {&H19, {&H7F, &HFF}}, {6, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
+            {&H19, {&H7F, &HFF}}, {&H17, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
             {&H16, {4}}, {&H1A, {0, 0, 0, 0, 0}}, {2, {0, 0, 0, 0, 0}}}
 
         ''' <summary>A 7E frame around Body, checksum FF minus the low byte of the body's sum.</summary>
@@ -385,6 +387,11 @@ Namespace ControllerStandIn
             Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, CByte(Type >> 8), CByte(Type And &HFF), 0}.Concat(Data))
         End Function
 
+        ''' <summary>The frame of a sensor in configuration mode: "PGM" at payload index 7.</summary>
+        Public Function Announce() As Byte()
+            Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, 0}.Concat(Text.Encoding.ASCII.GetBytes("PGM")))
+        End Function
+
         ''' <summary>Answers a remote configuration packet: reads are 6 bytes (F7 cmd 00 00 0D 00), sets 9 (F7 cmd 00 00 00 a b c d).</summary>
         Public Function Configure(D As Byte()) As Byte()
             Dim Value As Byte() = {}
@@ -398,7 +405,7 @@ Namespace ControllerStandIn
                     Case 3 : Array.Copy(D, 5, Settings(&H18), 4, 4)
                     Case 4 : Settings(&H16) = {D(5)}
                     Case 5 : Settings(&H19) = {D(5), D(6)}
-                    Case 6 : Settings(6) = {D(6)}
+                    Case 6 : Settings(&H17) = {D(6)}
                 End Select
             End If
             ' Seven header bytes, then the value padded to eight bytes (the program reads from index 7).

@@ -16,6 +16,8 @@ Namespace ControllerStandIn
         Friend ReadOnly Modem As Boolean
         Friend ReadOnly Dev As Device
         Friend Running As Boolean
+        ''' <summary>Seconds between the sensor frames of modem mode (tests shorten it).</summary>
+        Public PushSeconds As Double = 3
 
         ''' <summary>Port 0 picks a free port; read it back from Port after Start.</summary>
         Public Sub New(port As Integer, modem As Boolean)
@@ -123,7 +125,7 @@ Namespace ControllerStandIn
 
         Private Sub Idle()
             If Not Owner.Modem Then Exit Sub
-            If (DateTime.Now - LastIn).TotalSeconds < 2 OrElse (DateTime.Now - LastPush).TotalSeconds < 3 Then Exit Sub
+            If (DateTime.Now - LastIn).TotalSeconds < 2 OrElse (DateTime.Now - LastPush).TotalSeconds < Owner.PushSeconds Then Exit Sub
             LastPush = DateTime.Now
             Dim Frame As Byte() = Owner.Dev.NextSensorFrame()
             If Frame IsNot Nothing Then Send(Frame, "sensor frame")
