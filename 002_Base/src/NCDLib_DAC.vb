@@ -9,7 +9,7 @@ Partial Public Class NCDLib
         Partial Public Class Device
             Public Class PR53_7
                 ''' <summary>
-                ''' Same request as PR53_6.ReadInputs: header bytes 53, 6 and channels clamped to
+                ''' Like PR53_6.ReadInputs, with header bytes 53, 7 and channels clamped to
                 ''' 1..4. There are two reply bytes per channel, so 1 to 4 reads 8 bytes, and a
                 ''' start above the stop requests none.
                 ''' </summary>
@@ -25,7 +25,7 @@ Partial Public Class NCDLib
                     Dim ReadBuffer() As Byte
                     Dim Data(4) As Byte
                     Data(0) = 53
-                    Data(1) = 6
+                    Data(1) = 7
                     Data(2) = StartChannel
                     Data(3) = StopChannel
                     Data(4) = Scale
@@ -59,7 +59,25 @@ Partial Public Class NCDLib
                 End Function
             End Class
             Public Class PR53_8
-
+                ''' <summary>
+                ''' Sets one output, 1 to 4, to 0 to 8191: 53, 8, 1, channel, high byte, low byte.
+                ''' The board answers one byte, &amp;H55.
+                ''' </summary>
+                Public Shared Function SetOutput(ByRef ncdObj As NCDController, Channel As Integer, Value As Integer)
+                    WriteBytesAPI(ncdObj, True, 53, 8, 1, Channel, Value \ 256, Value Mod 256)
+                    SetOutput = ReadBytesAPI(ncdObj, True, 1)
+                End Function
+                ''' <summary>
+                ''' 53, 8, 0 reads the four outputs: two bytes each, high byte first, channel 1 first.
+                ''' </summary>
+                Public Shared Function ReadOutputs(ByRef ncdObj As NCDController)
+                    WriteBytesAPI(ncdObj, True, 53, 8, 0)
+                    ReadOutputs = ReadBytesAPI(ncdObj, True, 8)
+                End Function
+                Public Shared Function RealValue(Value As Integer) As String
+                    ' 8191 is 20 mA, as the form's labels start.
+                    RealValue = Format(Value * 20 / 8191, "0.00") + "mA"
+                End Function
             End Class
         End Class
     End Class

@@ -6,23 +6,29 @@
 '   FE 34 H L n [00] → n from external FRAM (64 KiB)  FE 35 H L data → 1;  FE 35 00 H L + 16 + 00 (OLED store) → 1
 '   FE 34 a n / FE 35 a n → n+1 and FE 36 a data → 1: the 1-byte-address memory (256 bytes)
 '   FE 96+ch → 1, FE 9E+ch → 2, FE A6 → 8, FE A7 → 16 (A/D, also raw)
+'   FE C0+n [ch] (AD1216 boards 0-2, 16 12-bit inputs each): n 0-2 → 16 (8-bit), 3/11/16 ch → 1, 4-6 → 32 and
+'     7/15/17 ch → 2 (12-bit, low byte first), 8-10 → 18 and 12-14 → 34 (FE, the 8- or 12-bit data, low byte of the sum)
 '   BD port FD cmd bank [relay group | hi lo] → 2 status bytes [relays 9-16, relays 1-8], kept in FRAM at
 '     (port-1)*16 + (bank-1)*2; bank 0 = all eight banks
 '   FD 0D ... (timers), FD 11 s, FD 12 o, FD 13 → 1      FD 0E ... (macros) → 4
 '   FD 14 op n (counter n 1-16: op 0 reset, 1 up, 2 down, 3 read) → 2, value MSB first
 '   BD 00 → 6 [source COM, COM0 port, COM1 port, COM2 port, SetI2CPort, speed]   BD p → 1 (selects I2C port p)
 '   BD port C0 00 00 → the port's device addresses (00 when none)
+'   BD 00 D0 → 14 (the six of BD 00, then SSP1CON1 SSP2CON1 SSP1CON2 SSP2CON2 SSP1CON3 SSP2CON3 SSP1STAT SSP2STAT
+'     as a healthy bus has them)   BD 00 D1 (clear the I2C ports) / BD 00 D2 (start them again) → 1
 '   BE addr reg data.. 00 → 1 (stores from reg in the device's register file on the selected port)
 '   BF addr n 00 → n (from the last register written)      BC FF 00 → 1 (port)   BC p 00 → 1
 '   BC port+50 cnt addr*2 data.. 00 → 1     BC port+50 1 addr*2+1 n → n+1 (status, data)
-'   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7)
+'   Devices at 48-4B are 16-bit converters (ADS1115, ADS7828): one word per register or command byte.
+'   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7; also 09 PR53-9, 19 PR53-25)
+'   35 0E/19/21 s e H L → 1 (sets outputs s..e of a PR53-14, PR53-25, PR53-33), in the same form as 35 08 below
 '   35 08 00 → 8 (the four PR53-8 outputs, MSB first)   35 08 01 ch H L → 1 (sets output ch). The 35 08 form
-'     is this stand-in's own: the program's PR53-8 screen sends nothing yet and is written with the same
-'     "35 product ..." form as the other PR53 boards.
+'     is this stand-in's own, in the same "35 product ..." form as the other PR53 boards; the program's
+'     PR53-8 screen (NCDLib.Enterprise.Device.PR53_8) sends it.
 '   35 0B 00 → 7 (PR53-11 identity)   35 0B s e → 3 per channel (mA, 24 bits MSB first)
 '   14 00 y (OLED page) → 1      00 03 lo hi → 17 (FRAM block + checksum)      00 04 lo hi + 16 + cks → none
 '   anything else → 1 (0x55), logged as not known to the stand-in
-' Raw: FE 21 → 1, FE F6 → 4, FE 96..A7 as above, FE 06 x → none, 00 01 blk / 00 03 lo hi → 17 (EEPROM / FRAM
+' Raw: FE 21 → 1, FE F6 → 4, FE 96..A7 as above, FE 06 x and FE 07 ch lvl (PWM) → none, 00 01 blk / 00 03 lo hi → 17 (EEPROM / FRAM
 '   block + checksum), 00 02 blk + 16 + cks / 00 04 lo hi + 16 + cks → 1 (0x55).
 ' Radio (7E frames, checksum FF - sum): AT 08 id c1 c2 → 88 id c1 c2 00 value; AT 09 id c1 c2 value → stored,
 '   88 id c1 c2 00; AT 09 without value (AC, WR) → none; TX 10 to a listed sensor → 90 from it with 15 bytes
@@ -40,17 +46,18 @@ Namespace ControllerStandIn
         Private SelectedPort As Integer = 1
         Private ReadOnly Devices As New Dictionary(Of Integer, Byte())
         Private ReadOnly Registers As New Dictionary(Of Integer, Byte())
-        Private ReadOnly Values As New Dictionary(Of String, Integer())
+        Friend ReadOnly Values As New Dictionary(Of String, Integer())
         Private ReadOnly AT As New Dictionary(Of String, Byte())
         Private ReadOnly Sensors As New List(Of Sensor)
         Private NextSensor As Integer
         Private ReadOnly Random As New Random()
 
         Public Sub New(DataFile As String)
-            For Each Key In {"pr53-6", "pr53-7", "pr53-8", "pr53-11", "ad"}
+            For Each Key In {"pr53-6", "pr53-7", "pr53-8", "pr53-9", "pr53-11", "pr53-25", "ad"}
                 Values(Key) = New Integer(7) {}
             Next
             Values("pr53-11-id") = {1, 20, 4, 1, 0, 0, 0}
+            Values("ad1216") = New Integer(47) {}
             If Not File.Exists(DataFile) Then
                 Server.Log("No " & DataFile & ": memories start empty")
                 Exit Sub
@@ -159,6 +166,7 @@ Namespace ControllerStandIn
                 Case &H36 : Write(Small, P(2), P.Skip(3)) : Return Ack
                 Case &HFC : Return {&H55, P(2)}
                 Case &H96 To &HA7 : Return AD(P(1))
+                Case &HC0 To &HD1 : Return AD1216(P(1) - &HC0, P)
             End Select
             Return Nothing
         End Function
@@ -169,6 +177,22 @@ Namespace ControllerStandIn
             If C <= &HA5 Then Return {CByte(V(C - &H9E) >> 8 And &HFF), CByte(V(C - &H9E) And &HFF)}
             If C = &HA6 Then Return V.Take(8).Select(Function(X) CByte(X >> 2 And &HFF)).ToArray
             Return V.Take(8).SelectMany(Function(X) {CByte(X >> 8 And &HFF), CByte(X And &HFF)}).ToArray
+        End Function
+
+        ''' <summary>AD1216 reply to FE C0+N: the board and the reply form of each N are in the two strings.</summary>
+        Private Function AD1216(N As Integer, P As Byte()) As Byte()
+            Dim Kind As Char = "BBBbWWWwCCCbDDDwbw"(N)
+            Dim V As Integer() = Values("ad1216").Skip(16 * Val("012001200121012122"(N))).Take(16).ToArray
+            If Kind = "b"c OrElse Kind = "w"c Then V = {V(P(2))}
+            Dim R As New List(Of Byte)
+            For Each X In V
+                If "BbC".Contains(Kind) Then R.Add(CByte(X >> 4 And &HFF)) Else R.AddRange({CByte(X And &HFF), CByte(X >> 8 And &HFF)})
+            Next
+            If Kind = "C"c OrElse Kind = "D"c Then
+                R.Insert(0, &HFE)
+                R.Add(CByte(R.Sum(Function(X) CInt(X)) And &HFF))
+            End If
+            Return R.ToArray
         End Function
 
         Private Function Relay(P As Byte()) As Byte()
@@ -238,29 +262,37 @@ Namespace ControllerStandIn
                 Return Ack
             End If
             If P(2) = &HC0 Then Return If(Devices.ContainsKey(P(1)), Devices(P(1)), {CByte(0)})
+            If P(1) = 0 AndAlso P(2) = &HD0 Then Return I2CPort({&HBD, 0}).Concat(New Byte() {&H28, &H28, &H20, &H20, 0, 0, 8, 8}).ToArray
+            If P(1) = 0 AndAlso (P(2) = &HD1 OrElse P(2) = &HD2) Then Return Ack
             Return Nothing
         End Function
 
-        ''' <summary>Register file of one I2C device: 256 registers, then the register pointer at index 256.</summary>
+        ''' <summary>Register file of one I2C device: 256 registers (bytes, or words at 48-4B), then the register pointer.</summary>
         Private Function RegisterFile(Port As Integer, Address As Integer) As Byte()
             Dim Key As Integer = Port * 256 + (Address And &HFF)
-            If Not Registers.ContainsKey(Key) Then Registers(Key) = New Byte(256) {}
+            If Not Registers.ContainsKey(Key) Then Registers(Key) = New Byte(256 * Width(Address)) {}
             Return Registers(Key)
+        End Function
+
+        Private Shared Function Width(Address As Integer) As Integer
+            Return If(Address >= &H48 AndAlso Address <= &H4B, 2, 1)
         End Function
 
         Private Function I2CRead(Port As Integer, Address As Integer, Count As Integer) As Byte()
             Dim F As Byte() = RegisterFile(Port, Address)
-            Dim R As Byte() = Enumerable.Range(0, Count).Select(Function(I) F((F(256) + I) And &HFF)).ToArray
-            F(256) = CByte((F(256) + Count) And &HFF)
+            Dim P As Integer = F.Length - 1
+            Dim R As Byte() = Enumerable.Range(0, Count).Select(Function(I) F((F(P) * Width(Address) + I) Mod P)).ToArray
+            If P = 256 Then F(P) = CByte((F(P) + Count) And &HFF)
             Return R
         End Function
 
         Private Function I2CWrite(Port As Integer, Address As Integer, Data As Byte()) As Byte()
             Dim F As Byte() = RegisterFile(Port, Address)
             If Data.Length = 0 Then Return Ack
-            F(256) = Data(0)
+            Dim P As Integer = F.Length - 1
+            F(P) = Data(0)
             For I = 1 To Data.Length - 1
-                F((Data(0) + I - 1) And &HFF) = Data(I)
+                F((Data(0) * Width(Address) + I - 1) Mod P) = Data(I)
             Next
             Return Ack
         End Function
@@ -283,7 +315,9 @@ Namespace ControllerStandIn
 
         Private Function PR53(P As Byte()) As Byte()
             Select Case P(1)
-                Case 6, 7, 11
+                Case 14, 33 : If P.Length = 6 Then Return Ack
+                Case 6, 7, 9, 11, 25
+                    If P(1) = 25 AndAlso P.Length = 6 Then Return Ack
                     If P(1) = 11 AndAlso P(2) = 0 Then Return Values("pr53-11-id").Select(Function(X) CByte(X)).ToArray
                     Dim V As Integer() = Values("pr53-" & P(1).ToString)
                     Dim Width As Integer = If(P(1) = 11, 3, 2)
@@ -309,7 +343,7 @@ Namespace ControllerStandIn
                 If C(0) = &HFE Then
                     If C(1) = &H21 Then Return {Mode()}
                     If C(1) = &HF6 Then Return {65, 4, 1, 0}
-                    If C(1) = 6 Then Return Nothing
+                    If C(1) = 6 OrElse C(1) = 7 Then Return Nothing
                     Return AD(C(1))
                 End If
                 Select Case C(1)
