@@ -378,13 +378,15 @@ Namespace ControllerStandIn
             End SyncLock
         End Function
 
-        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard.</summary>
+        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard. On PAN 7BCD
+        ''' (where the program looks for sensors in configuration mode) every sensor sends its "PGM" frame.</summary>
         Public Function NextSensorFrame() As Byte()
             SyncLock Me
                 Dim Pan As Byte() = If(AT.ContainsKey("ID"), AT("ID"), {})
                 For Tries = 1 To Sensors.Count
                     Dim S As Sensor = Sensors(NextSensor Mod Sensors.Count)
                     NextSensor += 1
+                    If Pan.SequenceEqual({CByte(&H7B), CByte(&HCD)}) Then Return S.Announce()
                     If S.Settings(&H19).SequenceEqual(Pan) Then Return S.Reading()
                 Next
                 Return Nothing
@@ -417,6 +419,11 @@ Namespace ControllerStandIn
         Public Function Reading() As Byte()
             Counter = CByte((Counter + 1) And &HFF)
             Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, CByte(Type >> 8), CByte(Type And &HFF), 0}.Concat(Data))
+        End Function
+
+        ''' <summary>The frame of a sensor in configuration mode: "PGM" at payload index 7.</summary>
+        Public Function Announce() As Byte()
+            Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, 0}.Concat(Text.Encoding.ASCII.GetBytes("PGM")))
         End Function
 
         ''' <summary>Answers a remote configuration packet: reads are 6 bytes (F7 cmd 00 00 0D 00), sets 9 (F7 cmd 00 00 00 a b c d).</summary>
