@@ -4,6 +4,9 @@ Imports Admin = Alpha.frmNcdAdmin
 ''' <summary>The production programmer's rules: its saved settings, the programmer command line, the test each list entry opens.</summary>
 Public Class AdminTests
 
+    ''' <summary>Raises a control's Click through its Handles clauses, whatever tab page it is on.</summary>
+    Private Shared ReadOnly Click As Reflection.MethodInfo = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+
     <Fact>
     Public Sub SettingsAreSavedAndLoaded()
         Dim Saved As New Admin.AdminInformation
@@ -65,6 +68,64 @@ Public Class AdminTests
             {"ProXR Series", "frmProXR_Quality_V2"}, {"Reactor Series", "frmReactor_Quality"}, {"Scan Series", "frmSCAN_Quality"},
             {"Taralist Series", "frmTaralist_Quality"}, {"AD8 Test", "frmAD8_Quality"}, {"AD1216 Test", "frmAD1216_Quality"},
             {"AD8 Port 2 Test", "frmAD8_Port2_Quality"}, {"Reactor AD8 Test", "frmReactorAD8_Quality"}}
+        Using F As New Admin()
+            Dim List As ComboBox = CType(F.Controls.Find("TestApplication", True)(0), ComboBox)
+            Assert.Equal(Expected.Count, List.Items.Count)
+            For Each Entry As String In List.Items
+                List.SelectedItem = Entry
+                Assert.Equal(Expected(Entry), Launched(F).GetType().Name)
+            Next
+        End Using
+    End Sub
+
+    ''' <summary>frmNcdAdmin2 loads its saved settings, builds meProg's and atprogram's arguments from them and uses a path it saves.</summary>
+    <Fact>
+    Public Sub Admin2BuildsTheProgrammerCommandLinesFromItsSettings()
+        Dim Saved As New Admin.AdminInformation
+        Dim File As String = Saved.GetConfigureInfoPath() & "\NCDConfig.cfg"
+        Dim Before As String = If(IO.File.Exists(File), IO.File.ReadAllText(File), Nothing)
+        Dim Firmware As String = IO.Path.Combine(IO.Path.GetTempPath(), "fw-" & Guid.NewGuid().ToString("N")) & IO.Path.DirectorySeparatorChar
+        For Each Folder As String In {"Enterprise\", "endNode\", "PIC18F14K22\"}
+            IO.Directory.CreateDirectory(Firmware & Folder)
+        Next
+        IO.File.WriteAllText(Firmware & "Enterprise\PR55-20.elf", "")
+        Try
+            Saved.FirmwarePath = Firmware
+            Saved.AutoClose = True
+            Saved.ATMEL3 = True
+            Saved.Save()
+            Using F As New Alpha.frmNcdAdmin2()
+                F.Show()
+                CType(F.Controls.Find("FirmwareList", True)(0), ListBox).SelectedItem = "PR55-20"
+                Assert.Equal(Firmware & "R4x_PRO.HEX -DPIC16F628A -A66 -X", F.ProgramMEArguments(F.FirmwarePath & "R4x_PRO.HEX -DPIC16F628A", 3))
+                Dim ICE As CheckedListBox = CType(F.Controls.Find("ATMELDevices", True)(0), CheckedListBox)
+                Assert.Equal(" -t  atmelice -s J42700004384 -i ISP -d atmega328p chiperase  program -fl -f " & Firmware & "Enterprise\PR55-20.elf --verify -fs --verify -lb --verify",
+                             F.ProgramATMELArguments("PR55-20", F.AtmelCPU, ICE.CheckedItems(0)))
+                F.Controls.Find("txtFirmware", True)(0).Text = "D:\Images\"
+                Click.Invoke(F.Controls.Find("btnSave", True)(0), {EventArgs.Empty})
+                Assert.Equal("D:\Images\", F.FirmwarePath)
+            End Using
+        Finally
+            If Before Is Nothing Then IO.File.Delete(File) Else IO.File.WriteAllText(File, Before)
+            IO.Directory.Delete(Firmware, True)
+        End Try
+    End Sub
+
+    ''' <summary>frmNcdAdmin2's Lite and Reactor buttons select the test (and relay count) it then launches; no station is checked.</summary>
+    <Fact>
+    Public Sub Admin2ButtonsSelectTheTestItLaunches()
+        Using F As New Alpha.frmNcdAdmin2()
+            Click.Invoke(F.Controls.Find("R2xPL_WebI", True)(0), {EventArgs.Empty})
+            Dim Opened As Object = Launched(F)
+            Assert.Equal("frmProXR_Quality_V2", Opened.GetType().Name)
+            Assert.Equal(2, Opened.RelaysSelected)
+            Click.Invoke(F.Controls.Find("LRR4x0", True)(0), {EventArgs.Empty})
+            Assert.Equal("frmReactor_Quality", Launched(F).GetType().Name)
+        End Using
+    End Sub
+
+    ''' <summary>Runs the form's LaunchTestApplication (result "Skip") and returns the test form it showed, closed at once.</summary>
+    Private Function Launched(F As Object) As Form
         Dim Opened As Form = Nothing
         Dim Closer As EventHandler = Sub()
                                          For Each Open As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -76,19 +137,11 @@ Public Class AdminTests
                                      End Sub
         AddHandler Application.Idle, Closer
         Try
-            Using F As New Admin()
-                Dim List As ComboBox = CType(F.Controls.Find("TestApplication", True)(0), ComboBox)
-                Assert.Equal(Expected.Count, List.Items.Count)
-                For Each Entry As String In List.Items
-                    List.SelectedItem = Entry
-                    Opened = Nothing
-                    Assert.Equal("Skip", F.LaunchTestApplication("COM250"))
-                    Assert.Equal(Expected(Entry), Opened.GetType().Name)
-                Next
-            End Using
+            Assert.Equal("Skip", F.LaunchTestApplication("COM250"))
         Finally
             RemoveHandler Application.Idle, Closer
         End Try
-    End Sub
+        Return Opened
+    End Function
 
 End Class

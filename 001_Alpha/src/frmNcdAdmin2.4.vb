@@ -288,6 +288,8 @@ Partial Public Class frmNcdAdmin2
         adminInfo.ATMEL7 = ATMELDevices.GetItemChecked(7)
         ' Nothing is written until Save, so every field above is set before it runs.
         adminInfo.Save()
+        FirmwarePath = adminInfo.FirmwarePath
+        ProgrammerPath = adminInfo.ProgrammerPath
     End Sub
 
     ''' <summary>
