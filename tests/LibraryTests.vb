@@ -32,6 +32,36 @@ Public Class LibraryTests
         Assert.Equal("53 7 1 4 0 ", BaseLib.GetLastTransmitString())
     End Sub
 
+    ''' <summary>
+    ''' Moves one listed sensor and the modem to a PAN ID of their own, so the stand-in's modem
+    ''' sends only that sensor's readings, and returns the first one SensorDataCapture decodes.
+    ''' </summary>
+    Private Function OnlySensor(D As Device, Last As Byte) As BaseLib.Wireless.S3B_API.SensorData
+        Dim Address As Byte() = {0, &H13, &HA2, 0, &H41, 0, 0, Last}
+        BaseLib.Wireless.S3B_API.SensorConfiguration.SetPanID(D.Controller, Address, 3, &H1234)
+        BaseLib.Wireless.S3B_API.ModemConfiguration.SetPanID(D.Controller, &H1234)
+        Dim Until As Date = Now.AddSeconds(10)
+        Do
+            Dim Reading = BaseLib.Wireless.S3B_API.SensorDataCapture(D.Controller, "0013A200-410000" & Hex(Last).PadLeft(2, "0"c))
+            If Reading.Valid Then Return Reading
+        Loop Until Now > Until
+        Return Nothing
+    End Function
+
+    <Fact>
+    Public Sub Type25AndType37ReadingsGoToTheirOwnFields()
+        Using D As New Device(True)
+            ' The stand-in's type-25 sensor reports X 16, Y 32, Z 1000 and 24 C.
+            Assert.NotNull(OnlySensor(D, &H19))
+            Assert.Equal(16D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type25.Acceleration_Xg)
+            Assert.Equal(1000D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type25.Acceleration_Zg)
+            ' Its type-37 sensor reports ADC values 512 and 256, at 3.3 V / 1024 per count.
+            Assert.NotNull(OnlySensor(D, &H25))
+            Assert.Equal(1.65D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type37.Voltage1)
+            Assert.Equal(0.825D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type37.Voltage2)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub GetDescriptionLabelsEachRange()
         Assert.Equal("Relay Request: Port 1 Bank 1 Relays 9-16", Menu.GetDescription(0))
