@@ -140,6 +140,7 @@ Namespace ControllerStandIn
         Private Function Silent(P As Byte()) As Boolean
             If P.Length < 2 OrElse P(0) <> &HFE Then Return False
             If P(1) = &HF8 OrElse P(1) = &HF9 Then Return True
+            If P.Length = 6 AndAlso P(1) = &H21 AndAlso P(2) = &H8C AndAlso P(3) = &H56 Then Return True ' frmKFX's lock
             Return P.Length = 4 AndAlso P(1) = &H21 AndAlso P(2) = &H8C AndAlso (P(3) = &H63 OrElse P(3) = &HC7)
         End Function
 
@@ -159,7 +160,7 @@ Namespace ControllerStandIn
                     If P.Length = 4 Then Return Read(Small, P(2), P(3) + 1)
                     Return Read(FRAM, Address, P(4))
                 Case &H35
-                    If P.Length = 4 Then Return Read(Small, P(2), P(3) + 1)
+                    If P.Length <= 4 Then Return Read(Small, P(2), If(P.Length = 4, P(3), 0) + 1) ' FE 35 a [n]: frmKFX
                     If P.Length = 22 AndAlso P(2) = 0 Then Return Ack ' OLED image store (3-byte address), not kept
                     Write(FRAM, Address, P.Skip(4))
                     Return Ack
