@@ -75,6 +75,7 @@ Partial Class frmI2CBasicConfiguration
     Private Function NewChoice(ParamArray Items() As Object) As ComboBox
         NewChoice = New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Location = New Point(10, 18), .Width = 200}
         NewChoice.Items.AddRange(Items)
+        NewChoice.SelectedIndex = 0
     End Function
 
     Private Function NewGroup(Text As String, X As Integer, Y As Integer, Width As Integer, Height As Integer, ParamArray Inside() As Control) As GroupBox
