@@ -23,8 +23,8 @@
 '   35 06 s e scale / 35 07 s e scale → 2 per channel s..e, MSB first (PR53-6, PR53-7; also 09 PR53-9, 19 PR53-25)
 '   35 0E/19/21 s e H L → 1 (sets outputs s..e of a PR53-14, PR53-25, PR53-33), in the same form as 35 08 below
 '   35 08 00 → 8 (the four PR53-8 outputs, MSB first)   35 08 01 ch H L → 1 (sets output ch). The 35 08 form
-'     is this stand-in's own: the program's PR53-8 screen sends nothing yet and is written with the same
-'     "35 product ..." form as the other PR53 boards.
+'     is this stand-in's own, in the same "35 product ..." form as the other PR53 boards; the program's
+'     PR53-8 screen (NCDLib.Enterprise.Device.PR53_8) sends it.
 '   35 0B 00 → 7 (PR53-11 identity)   35 0B s e → 3 per channel (mA, 24 bits MSB first)
 '   14 00 y (OLED page) → 1      00 03 lo hi → 17 (FRAM block + checksum)      00 04 lo hi + 16 + cks → none
 '   anything else → 1 (0x55), logged as not known to the stand-in
@@ -370,7 +370,7 @@ Namespace ControllerStandIn
                     If F(0) = 9 Then Return Nothing
                     Return Sensor.Frame(Head.Concat(If(AT.ContainsKey(Name), AT(Name), New Byte(3) {})).ToArray)
                 End If
-                If F.Length >= 15 AndAlso F(0) = &H10 Then
+                If F.Length >= 16 AndAlso F(0) = &H10 Then
                     Dim Target As Byte() = F.Skip(2).Take(8).ToArray
                     Dim S As Sensor = Sensors.FirstOrDefault(Function(X) X.Address.SequenceEqual(Target))
                     If S IsNot Nothing Then Return S.Configure(F.Skip(14).ToArray)
@@ -379,13 +379,15 @@ Namespace ControllerStandIn
             End SyncLock
         End Function
 
-        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard.</summary>
+        ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard. On PAN 7BCD
+        ''' (where the program looks for sensors in configuration mode) every sensor sends its "PGM" frame.</summary>
         Public Function NextSensorFrame() As Byte()
             SyncLock Me
                 Dim Pan As Byte() = If(AT.ContainsKey("ID"), AT("ID"), {})
                 For Tries = 1 To Sensors.Count
                     Dim S As Sensor = Sensors(NextSensor Mod Sensors.Count)
                     NextSensor += 1
+                    If Pan.SequenceEqual({CByte(&H7B), CByte(&HCD)}) Then Return S.Announce()
                     If S.Settings(&H19).SequenceEqual(Pan) Then Return S.Reading()
                 Next
                 Return Nothing
@@ -396,9 +398,9 @@ Namespace ControllerStandIn
     ''' <summary>One wireless sensor heard through the modem: its readings and its remote settings.</summary>
     Friend Class Sensor
         Public Address As Byte(), Type As Integer, Node As Byte, Data As Byte(), Counter As Byte
-        ' Keyed by the read command: 19 PAN ID, 06 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
+        ' Keyed by the read command: 19 PAN ID, 17 retries, 18 destination, 15 delay, 16 power, 1A change detection, 02 calibration.
         Public ReadOnly Settings As New Dictionary(Of Integer, Byte()) From {
-            {&H19, {&H7F, &HFF}}, {6, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
+            {&H19, {&H7F, &HFF}}, {&H17, {3}}, {&H18, {0, 0, 0, 0, 0, 0, &HFF, &HFF}}, {&H15, {0, 2, &H58}},
             {&H16, {4}}, {&H1A, {0, 0, 0, 0, 0}}, {2, {0, 0, 0, 0, 0}}}
 
         ''' <summary>A 7E frame around Body, checksum FF minus the low byte of the body's sum.</summary>
@@ -420,6 +422,11 @@ Namespace ControllerStandIn
             Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, CByte(Type >> 8), CByte(Type And &HFF), 0}.Concat(Data))
         End Function
 
+        ''' <summary>The frame of a sensor in configuration mode: "PGM" at payload index 7.</summary>
+        Public Function Announce() As Byte()
+            Return Received(New Byte() {&H7F, Node, 2, 3, &HE8, Counter, 0}.Concat(Text.Encoding.ASCII.GetBytes("PGM")))
+        End Function
+
         ''' <summary>Answers a remote configuration packet: reads are 6 bytes (F7 cmd 00 00 0D 00), sets 9 (F7 cmd 00 00 00 a b c d).</summary>
         Public Function Configure(D As Byte()) As Byte()
             Dim Value As Byte() = {}
@@ -433,7 +440,7 @@ Namespace ControllerStandIn
                     Case 3 : Array.Copy(D, 5, Settings(&H18), 4, 4)
                     Case 4 : Settings(&H16) = {D(5)}
                     Case 5 : Settings(&H19) = {D(5), D(6)}
-                    Case 6 : Settings(6) = {D(6)}
+                    Case 6 : Settings(&H17) = {D(6)}
                 End Select
             End If
             ' Seven header bytes, then the value padded to eight bytes (the program reads from index 7).
