@@ -309,7 +309,7 @@ Public Class I2CBusScanner
     ''' </summary>
     Private Sub DeepScan_Click(sender As Object, e As EventArgs) Handles DeepScan.Click
         Dim counter1 = 1
-        Dim counter12 = 0
+        Dim counter12 = DataTable.RowCount
 
 
         Dim ScanResult1 As Array

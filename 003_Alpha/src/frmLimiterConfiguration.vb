@@ -81,13 +81,13 @@ Public Class frmLimiterConfiguration
             Next
             ' The range 0-4 matches the five entries of the LimiterType list.
             LimiterType.SelectedIndex = NCDLib.Safe.Limit_Value(ArrayOfData(4), 0, 4)
-            LimiterResolution.SelectedIndex = NCDLib.Safe.Limit_Value(ArrayOfData(5), 0, 7)
+            LimiterResolution.SelectedIndex = NCDLib.Safe.Limit_Value(ArrayOfData(5), 0, 4)
             ' Limits are stored high byte first, e.g. bytes 3 and 232 give 3 * 256 + 232 = 1000.
             LowerLimit.Value = NCDLib.Safe.Limit_Value(CInt((ArrayOfData(9) * 256 + ArrayOfData(10))), 0, MaxSensor)
             UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt((ArrayOfData(11) * 256 + ArrayOfData(12))), 0, MaxSensor)
-            LowEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(13)), 0, 16)
-            MidEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(14)), 0, 16)
-            UpperEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(15)), 0, 16)
+            LowEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(13)), 0, 32)
+            MidEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(14)), 0, 32)
+            UpperEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(15)), 0, 32)
             UpperLimit.Maximum = MaxSensor
             LowerLimit.Maximum = MaxSensor
         End If
@@ -163,7 +163,7 @@ Public Class frmLimiterConfiguration
         'If this is a High low limiter, then do not allow you to put an upper limit less then low limit
         If LimiterType.SelectedIndex = 2 Or LimiterType.SelectedIndex = 4 Then
             If Not (LowerLimit.Value < UpperLimit.Value) Then
-                UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt(UpperLimit.Value - 1), 0, MaxSensor)
+                UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt(LowerLimit.Value + 1), 0, MaxSensor)
             End If
         End If
     End Sub
@@ -247,9 +247,9 @@ Public Class frmLimiterConfiguration
 
             LowerLimit.Value = NCDLib.Safe.Limit_Value(CInt((ArrayOfData(9) * 256 + ArrayOfData(10))), 0, MaxSensor)
             UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt((ArrayOfData(11) * 256 + ArrayOfData(12))), 0, MaxSensor)
-            LowEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(13)), 0, 16)
-            MidEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(14)), 0, 16)
-            UpperEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(15)), 0, 16)
+            LowEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(13)), 0, 32)
+            MidEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(14)), 0, 32)
+            UpperEvent.Value = NCDLib.Safe.Limit_Value(CInt(ArrayOfData(15)), 0, 32)
             SensorMaxLabel.Text = "Sensor Data (Maximum = " + CStr(MaxSensor) + ")"
         End If
     End Sub

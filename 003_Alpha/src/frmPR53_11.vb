@@ -173,10 +173,12 @@ L0:
             End If
         End If
 L0:
-        ' Hiding the form stops both timers.
+        ' Hiding the form stops both timers; otherwise the next reading is scheduled.
         If Me.Visible = False Then
             Timer1.Enabled = False
             kWhTimer.Enabled = False
+        Else
+            Timer1.Enabled = True
         End If
     End Sub
 

@@ -3,7 +3,7 @@ Imports NCDLib.Enterprise
 Partial Public Class frmProXREnterprise
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmProXREnterprise_Load(sender As Object, e As EventArgs)
+    Private Sub frmProXREnterprise_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         RefreshPortRecord(1, 1)
         ' Cleared only after the first read of port 1 bank 1. Until then Port and Bank change

@@ -22,9 +22,9 @@ Partial Public Class frmProXREnterprise
 
 #Region "Module Boolean Variables"
     ''' <summary>
-    ''' Like UsingAPI, this starts as False. It is True only after code sets it.
+    ''' True until Load has read port 1 bank 1, so the designer's Bank value starts no read.
     ''' </summary>
-    Public FormLoading As Boolean
+    Public FormLoading As Boolean = True
 #End Region
 
 End Class
