@@ -9,7 +9,7 @@ Partial Public Class NCDLib
         Partial Public Class Device
             Public Class PR53_7
                 ''' <summary>
-                ''' Same request as PR53_6.ReadInputs: header bytes 53, 6 and channels clamped to
+                ''' Same request as PR53_6.ReadInputs with header bytes 53, 7, and channels clamped to
                 ''' 1..4. There are two reply bytes per channel, so 1 to 4 reads 8 bytes, and a
                 ''' start above the stop requests none.
                 ''' </summary>
@@ -25,7 +25,7 @@ Partial Public Class NCDLib
                     Dim ReadBuffer() As Byte
                     Dim Data(4) As Byte
                     Data(0) = 53
-                    Data(1) = 6
+                    Data(1) = 7
                     Data(2) = StartChannel
                     Data(3) = StopChannel
                     Data(4) = Scale
