@@ -9,7 +9,7 @@ Partial Public Class NCDLib
         Partial Public Class Device
             Public Class PR53_7
                 ''' <summary>
-                ''' Same request as PR53_6.ReadInputs with header bytes 53, 7, and channels clamped to
+                ''' Like PR53_6.ReadInputs, with header bytes 53, 7 and channels clamped to
                 ''' 1..4. There are two reply bytes per channel, so 1 to 4 reads 8 bytes, and a
                 ''' start above the stop requests none.
                 ''' </summary>
