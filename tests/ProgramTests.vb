@@ -1,0 +1,279 @@
+Imports System.Reflection
+Imports Alpha
+Imports Base
+
+''' <summary>
+''' The program's jobs 1-4, 6-8, 10-15 and 17-20 (JOBS.md), run on its own screens against the controller stand-in:
+''' frmMain is started as the program starts it, the other screens are created as frmMain creates them and their
+''' event handlers are run as a click or change would run them.
+''' </summary>
+Public Class ProgramTests
+    Implements IClassFixture(Of ClassDevice)
+
+    Private ReadOnly Dev As ClassDevice
+    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+
+    Public Sub New(Dev As ClassDevice)
+        Me.Dev = Dev
+    End Sub
+
+    ''' <summary>A control or field of a screen, as its designer declares it (most are Friend).</summary>
+    Private Shared Function Part(Form As Object, Name As String) As Object
+        Dim P = Form.GetType.GetProperty(Name, Flags)
+        If P IsNot Nothing Then Return P.GetValue(Form)
+        Return Form.GetType.GetField(Name, Flags).GetValue(Form)
+    End Function
+
+    ''' <summary>Runs a screen's event handler as the click or change it handles would.</summary>
+    Private Shared Sub Handle(Form As Object, Name As String, Optional e As EventArgs = Nothing)
+        Form.GetType.GetMethod(Name, Flags).Invoke(Form, {Nothing, If(e, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Runs Trigger, which opens a modal window of type T; Inspect runs on that window, which then closes.</summary>
+    Private Shared Sub OpenFrom(Of T As Form)(Trigger As Action, Inspect As Action(Of T))
+        Dim Failure As Exception = Nothing
+        Using Watch As New Timer With {.Interval = 50}
+            AddHandler Watch.Tick, Sub()
+                                       Dim Open = Application.OpenForms.OfType(Of T).LastOrDefault(Function(X) X.Visible AndAlso Not TypeOf X Is frmMain)
+                                       If Open Is Nothing Then Exit Sub
+                                       Watch.Stop()
+                                       Try
+                                           Inspect(Open)
+                                       Catch ex As Exception
+                                           Failure = ex
+                                       Finally
+                                           Open.Close()
+                                       End Try
+                                   End Sub
+            Watch.Start()
+            Trigger()
+        End Using
+        If Failure IsNot Nothing Then Throw Failure
+    End Sub
+
+    ''' <summary>
+    ''' frmMain's default instance (other screens read it), started as the program starts it: the connection
+    ''' dialog opens with the last saved settings (here the stand-in's address) and is confirmed with OK.
+    ''' </summary>
+    Private Function Main() As frmMain
+        Dim Forms = GetType(frmMain).Assembly.GetType("Alpha.My.MyProject").GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        Dim F As frmMain = Forms.GetType.GetProperty("frmMain").GetValue(Forms)
+        If Not F.Visible Then
+            Dim Last As New NCDController With {.UsingComPort = False, .IPAddress = "127.0.0.1", .Port = Dev.Server.Port}
+            Last.SaveLastSetting()
+            OpenFrom(Of frmSelectConnection)(AddressOf F.Show, Sub(Dialog) Dialog.AcceptButton.PerformClick())
+        End If
+        Return F
+    End Function
+
+    Private Function Entries() As String()
+        Return CType(Part(Main(), "Controller"), ListBox).Items.Cast(Of Object).Select(Function(X) X.ToString).ToArray
+    End Function
+
+    <Fact>
+    Public Sub Job01_StartConnectsWithTheLastSettings()
+        Dim Ncd As NCDController = Part(Main(), "NcdComponent1")
+        Assert.True(Ncd.IsOpen)
+        Assert.Equal(Dev.Server.Port, Ncd.Port)
+        Assert.False(Ncd.UsingComPort)
+    End Sub
+
+    <Fact>
+    Public Sub Job02_ReadListsTheHardwareAndPanelsOfTheIdentity()
+        Dim F = Main()
+        Handle(F, "Read_Click")
+        Assert.Equal(4, F.TotalI2CPorts)
+        Assert.Equal({"PR53-6", "PR53-7", "PR53-8", "PR53-11"}, CType(Part(F, "PRList"), ListBox).Items.Cast(Of String).ToArray)
+        Assert.Contains("PR53-11   4-Channel AC Current Monitoring", Entries)
+        Assert.Contains("ProXR Enterprise", Entries)
+        Assert.DoesNotContain("PR54-11     8-Channel Multiplexer", Entries)
+    End Sub
+
+    <Fact>
+    Public Sub Job03_04_PR53_6And7ShowTheirOwnBoardsInputs()
+        Using Six As New frmPR53_6 With {.NCDComponent1 = Dev.Controller}, Seven As New frmPR53_7 With {.NCDComponent1 = Dev.Controller}
+            Six.RefreshUI()
+            Seven.RefreshUI()
+            Assert.Equal(16000, CType(Part(Six, "Channel4"), ProgressBar).Value)
+            Assert.Equal(3277, CType(Part(Seven, "Channel1"), ProgressBar).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job06_PR53_11KeepsReadingTheCurrents()
+        Using F As New frmPR53_11 With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "Timer1_Tick")
+            Assert.Equal("1.5 Amps", CType(Part(F, "ACC1"), Control).Text)
+            Assert.True(CType(Part(F, "Timer1"), Timer).Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job07_ProXREnterpriseSwitchesARelayAndShowsIt()
+        Using F As New frmProXREnterprise With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Assert.False(F.FormLoading)
+            Handle(F, "On1_Click")
+            Assert.Equal(Color.Cyan, CType(Part(F, "On1"), Button).BackColor)
+            Assert.Equal(1, Base.NCDLib.Enterprise.ProXR.GetRelayStatus(Dev.Controller, 1)(1) And 1)
+            Handle(F, "Off1_Click")
+            Assert.Equal(Color.Cyan, CType(Part(F, "Off1"), Button).BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job08_RelayStatusMapShowsTheRelaysOfThePort()
+        Using F As New frmProXREnterprise With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "On3_Click")
+            Dim Shown As String = Nothing
+            OpenFrom(Of frmRelayStatusMap)(Sub() Handle(F, "Status_Click"), Sub(Map) Shown = Map.GetCellData(2, 1))
+            Assert.Equal("4", Shown)
+            Handle(F, "Off3_Click")
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job10_LimiterKeepsMacroEventsAbove16()
+        Using F As New frmLimiterConfiguration With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "SetLimiter"), NumericUpDown).Value = 2
+            CType(Part(F, "UpperEvent"), NumericUpDown).Value = 25
+            Handle(F, "SaveLimiter_Click")
+            CType(Part(F, "UpperEvent"), NumericUpDown).Value = 0
+            F.FillTableA()
+            Assert.Equal(25D, CType(Part(F, "UpperEvent"), NumericUpDown).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LimiterRaisesTheUpperLimitAboveALowerLimitMovedPastIt()
+        Using F As New frmLimiterConfiguration With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "LimiterType"), ComboBox).SelectedIndex = 2
+            CType(Part(F, "LimiterResolution"), ComboBox).SelectedIndex = 4
+            CType(Part(F, "UpperLimit"), NumericUpDown).Value = 100
+            CType(Part(F, "LowerLimit"), NumericUpDown).Value = 60000
+            Assert.Equal(60001D, CType(Part(F, "UpperLimit"), NumericUpDown).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job11_BitTriggerMacroIsStoredAndReadBack()
+        Using F As New frmBitTriggerConfiguration With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            F.CellData(2, 5, "9")
+            Handle(F, "SaveBitTrigger_Click")
+            F.CellData(2, 5, "0")
+            F.FillTableA()
+            Assert.Equal("9", F.GetCellData(2, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job12_MacroLineIsStoredAndReadBack()
+        Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "Macro"), NumericUpDown).Value = 20
+            F.CellData(1, 7, "FE")
+            Handle(F, "SaveMacro_Click")
+            F.FillTable()
+            Assert.Equal(254, Base.NCDLib.Math.HexStringToDec(F.GetCellData(1, 7)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job13_CommandBuilderBuildsARelayCommand()
+        Using F As New frmCommandBuilder
+            F.Show()
+            CType(Part(F, "I2CPort"), ListBox).SelectedIndex = 2
+            CType(Part(F, "SelectCommand"), ListBox).SelectedIndex = 2
+            CType(Part(F, "SelectBank"), ListControl).SelectedIndex = 1
+            CType(Part(F, "SelectRelay"), ListControl).SelectedIndex = 4
+            Handle(F, "GenerateCommand_Click")
+            Handle(F, "btnOK_Click")
+            Assert.Equal(New Byte() {6, &HBD, 3, &HFD, 2, 2, 5}, F.CommandArray.Take(7).ToArray)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job14_RelayTimerIsStoredAndReadBack()
+        Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "SetTimer"), NumericUpDown).Value = 3
+            F.CellData(2, 2, "30")
+            Handle(F, "SaveExecute_Click")
+            Assert.Equal("30", F.GetCellData(2, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job15_OLEDManagerSendsAndStoresBothPictures()
+        Using F As New frmOLED_Manager With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "SendImage_Click")
+            Handle(F, "StoreImage2_Click")
+            Assert.True(CType(Part(F, "StoreImage2"), Button).Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job17_FRAMEditorEditsOneByteBitwise()
+        Using F As New frmFRAM_Editor With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "StartAddress"), NumericUpDown).Value = 4096
+            OpenFrom(Of frmBinaryEditor)(Sub() Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(4, 3)),
+                                         Sub(Bits)
+                                             Handle(Bits, "GPIO2_Click")
+                                             CType(Part(Bits, "btnOK"), Button).PerformClick()
+                                         End Sub)
+            Handle(F, "Save_Click")
+            Assert.Equal(4, Base.NCDLib.Enterprise.Setup.EEPROM_Read(Dev.Controller, True, 4099, 1)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job18_BusScanListsTheDevicesAndDeepScanAddsRows()
+        Main()
+        Using F As New I2CBusScanner With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "ScanBus_Click")
+            Dim Grid As DataGridView = Part(F, "DataTable")
+            Dim Scanned = Grid.RowCount
+            Assert.Equal("0x3C", F.GetCellData(2, 2))
+            Handle(F, "DeepScan_Click")
+            Assert.Equal("0x3C", F.GetCellData(2, 2))
+            Assert.Equal("0x20", F.GetCellData(2, Scanned))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job19_PortSelectorSelectsAndReadsThePort()
+        Using F As New frmI2CChannelSelector With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "Port"), NumericUpDown).Value = 3
+            Handle(F, "SelectPort_Click")
+            Handle(F, "ReadPort_Click")
+            Assert.EndsWith("= 3", CType(Part(F, "SetI2CPort"), Control).Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndEnablesOne()
+        Dim Number = Main().E3CDeviceNumber.ToString
+        Using F As New frmE3CControlPanel With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Assert.Equal(Number, CType(Part(F, "HWE3C"), Control).Text)
+            CType(Part(F, "SelectedDevice"), NumericUpDown).Value = 7
+            Handle(F, "EnableSelectedDevice_Click")
+            Handle(F, "DisableAllDevices_Click")
+        End Using
+    End Sub
+
+End Class
+
+''' <summary>One stand-in for all of ProgramTests, so frmMain's default instance keeps its connection between tests.</summary>
+Public Class ClassDevice
+    Inherits Device
+End Class
