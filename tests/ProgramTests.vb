@@ -90,6 +90,20 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub Job02_EveryEntryOpensItsScreen()
+        Dim List As ListBox = Part(Main(), "Controller")
+        Dim Opened As New List(Of String)
+        For I = 0 To List.Items.Count - 1
+            Dim Entry As String = List.Items(I).ToString
+            If Entry.Trim.Length = 0 OrElse Entry.StartsWith("---") Then Continue For
+            OpenFrom(Of Form)(Sub() List.SelectedIndex = I, Sub(Screen) Opened.Add(Entry))
+            List.SelectedIndex = -1
+        Next
+        Assert.Equal(Entries.Where(Function(X) X.Trim.Length > 0 AndAlso Not X.StartsWith("---") AndAlso
+                                               Not X.StartsWith("PR54") AndAlso X <> "I2C Boot Commands"), Opened)
+    End Sub
+
+    <Fact>
     Public Sub Job03_04_PR53_6And7ShowTheirOwnBoardsInputs()
         Using Six As New frmPR53_6 With {.NCDComponent1 = Dev.Controller}, Seven As New frmPR53_7 With {.NCDComponent1 = Dev.Controller}
             Six.RefreshUI()
