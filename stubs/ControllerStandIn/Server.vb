@@ -7,7 +7,8 @@
 ' Any other first byte is a raw command, answered raw: FE 21, FE F6, FE 96..A7 (A/D), FE 06 x, FE 07 ch lvl, the block
 ' protocol 00 01..04, 7E radio frames, "+++" and "AT...<CR>" text. Unknown raw bytes are logged, not answered.
 ' The commands, reply lengths and memory map are listed in Device.vb. With --modem the stand-in also plays the
-' S3B modem: while the program is silent it sends one sensor frame (type 0x90) every 3 seconds.
+' S3B modem: while the program is silent it sends one sensor frame (type 0x90) every 3 seconds, and it leaves
+' the controller's API frames unanswered, as a modem does.
 Namespace ControllerStandIn
 
     Public Class Server
@@ -156,6 +157,10 @@ Namespace ControllerStandIn
             Dim Cks As Integer = Rd(500)
             If Cks <> ((&HAA + Count + Payload.Sum(Function(X) CInt(X))) And &HFF) Then
                 Answer(Nothing, "bad checksum, dropped")
+                Exit Sub
+            End If
+            If Owner.Modem Then
+                Answer(Nothing, "API, not answered by a radio modem")
                 Exit Sub
             End If
             Dim Note As String = ""
