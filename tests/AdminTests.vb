@@ -1,4 +1,3 @@
-Imports System.Windows.Forms
 Imports Admin = Alpha.frmNcdAdmin
 
 ''' <summary>The production programmer's rules: its saved settings, the programmer command line, the test each list entry opens.</summary>

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>ProXR counters (frmCounters) and the PR53-8 transmitter (frmPR53_8), against the stand-in.</summary>
 Public Class CountersTests
     Implements IDisposable

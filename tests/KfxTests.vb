@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Alpha
-
 ''' <summary>frmKFX's memory check and store, and frmI2CBasicConfiguration's boot sequences.</summary>
 Public Class KfxTests
 
@@ -67,8 +64,8 @@ Public Class KfxTests
     <Fact>
     Public Sub RawOnlyBoardLocksTheProtocolOnOpen()
         Using D As New Device()
-            NCDLib.WriteBytesAPI(D.Controller, True, 254, 54, 9, 10)
-            Assert.Equal(&H55, NCDLib.ReadByteAPI(D.Controller, True))
+            Alpha.NCDLib.WriteBytesAPI(D.Controller, True, 254, 54, 9, 10)
+            Assert.Equal(&H55, Alpha.NCDLib.ReadByteAPI(D.Controller, True))
             Using Kfx As New frmKFX With {.NCDComponent1 = D.Controller}
                 Kfx.Show()
                 Assert.True(C(Kfx, "RAW").Checked)
@@ -84,8 +81,8 @@ Public Class KfxTests
     <Fact>
     Public Sub BootSequencesStoreAndReadBack()
         Using D As New Device()
-            NCDLib.WriteBytesAPI(D.Controller, True, 254, 54, &HF5, 6)
-            NCDLib.ReadByteAPI(D.Controller, True)
+            Alpha.NCDLib.WriteBytesAPI(D.Controller, True, 254, 54, &HF5, 6)
+            Alpha.NCDLib.ReadByteAPI(D.Controller, True)
             Using F As New frmI2CBasicConfiguration With {.NCDComponent1 = D.Controller}
                 C(F, "LengthA").Value = 3
                 C(F, "ByteA1").Value = 254

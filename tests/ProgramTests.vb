@@ -1,7 +1,3 @@
-Imports System.Reflection
-Imports Alpha
-Imports Base
-
 ''' <summary>
 ''' The program's jobs 1-4, 6-8, 10-15 and 17-20 (JOBS.md), run on its own screens against the controller stand-in:
 ''' frmMain is started as the program starts it, the other screens are created as frmMain creates them and their

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports System.Reflection
-
 ''' <summary>
 ''' The production test forms' pass/fail rules, driven as frmNcdAdmin's LaunchTestApplication drives them: the form gets
 ''' the connected controller (and relay count), its poll timer ticks, the result is read back.

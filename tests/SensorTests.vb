@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>The wireless sensors through the modem stand-in: the viewer's list, the sensor views and the sensor setup.</summary>
 Public Class SensorTests
 

@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 ''' <summary>
 ''' Flashes one image from a folder under the saved firmware path on the first programmer (" -A64") with the saved
 ''' programmer (meProg): frmBurnendNode and frmBurnSensors of frmNcdAdmin2's "In Development" group.

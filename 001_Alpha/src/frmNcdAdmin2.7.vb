@@ -1,5 +1,3 @@
-Imports System.Diagnostics
-
 Partial Public Class frmNcdAdmin2
     Inherits System.Windows.Forms.Form
 

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 ''' <summary>
 ''' frmNcdAdmin2 "Print More Labels": prints the typed text on as many 1.5 x 1 inch labels as asked, drawn as
 ''' frmNcdAdmin2's Quick Print draws it (900 x 600 pixels at 400 dpi, text at 60, 20).
