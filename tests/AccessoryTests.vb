@@ -3,14 +3,7 @@ Imports Chip = Base.NCDLib.Enterprise.Hardware.I2C.Chip
 
 ''' <summary>The rules of 001_Alpha's I2C accessory chips, PR53 boards and controller diagnostics, against the stand-in.</summary>
 Public Class AccessoryTests
-    Implements IDisposable
-
-    Private ReadOnly Stand As New Device()
-    Private ReadOnly Ncd As NCDController = Stand.Controller
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Stand.Dispose()
-    End Sub
+    Inherits DevicePerTest
 
     ' I2C chips -------------------------------------------------------------------------------
 
@@ -55,10 +48,10 @@ Public Class AccessoryTests
     Public Sub Pr53_9ScreenShowsVoltsAtItsScale()
         Using F As New Alpha.frmPR53_9 With {.NCDComponent1 = Ncd}
             F.RefreshUI()
-            Assert.Equal("10.000V", F.Controls.Find("Real1", True)(0).Text)
+            Assert.Equal("10.000V", Part(F, "Real1").Text)
             F.ScaleSetting = 1
             F.RefreshUI()
-            Assert.Equal("2.500V", F.Controls.Find("Real2", True)(0).Text)
+            Assert.Equal("2.500V", Part(F, "Real2").Text)
         End Using
     End Sub
 
@@ -69,9 +62,9 @@ Public Class AccessoryTests
         Assert.Equal(CByte(&H55), CByte(AlphaLib.Enterprise.Device.PR53_25.SetOutputs(Ncd, 1, 1, 4000)))
         Using F As New Alpha.frmPR53_25 With {.NCDComponent1 = Ncd}
             F.Show()
-            Assert.Equal(4000, CType(F.Controls.Find("DAC1", True)(0), ScrollBar).Value)
-            Assert.Equal(100, CType(F.Controls.Find("DAC2", True)(0), ScrollBar).Value)
-            Assert.Equal(2, CType(F.Controls.Find("Recovery", True)(0), ComboBox).SelectedIndex)
+            Assert.Equal(4000, CType(Part(F, "DAC1"), ScrollBar).Value)
+            Assert.Equal(100, CType(Part(F, "DAC2"), ScrollBar).Value)
+            Assert.Equal(2, CType(Part(F, "Recovery"), ComboBox).SelectedIndex)
         End Using
     End Sub
 
@@ -82,8 +75,8 @@ Public Class AccessoryTests
         AlphaLib.Enterprise.Hardware.I2C.PortSet(Ncd, 3)
         Using F As New Alpha.frmDiagnostics With {.NCDComponent1 = Ncd}
             F.Show()
-            CType(F.Controls.Find("ReadPort", True)(0), Button).PerformClick()
-            Assert.Equal("Debug Variable SetI2CPort = 3", F.Controls.Find("SetI2CPort", True)(0).Text)
+            CType(Part(F, "ReadPort"), Button).PerformClick()
+            Assert.Equal("Debug Variable SetI2CPort = 3", Part(F, "SetI2CPort").Text)
         End Using
     End Sub
 

@@ -3,9 +3,6 @@ Imports Admin = Alpha.frmNcdAdmin
 ''' <summary>The production programmer's rules: its saved settings, the programmer command line, the test each list entry opens.</summary>
 Public Class AdminTests
 
-    ''' <summary>Raises a control's Click through its Handles clauses, whatever tab page it is on.</summary>
-    Private Shared ReadOnly Click As Reflection.MethodInfo = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-
     <Fact>
     Public Sub SettingsAreSavedAndLoaded()
         Dim Saved As New Admin.AdminInformation
@@ -43,12 +40,12 @@ Public Class AdminTests
         Process.Start("chmod", "+x " & Script).WaitForExit()
         Using F As New Admin()
             F.GetType().GetField("ProgrammerPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(F, Script)
-            CType(F.Controls.Find("Programmer1", True)(0), CheckBox).Checked = True
-            CType(F.Controls.Find("Programmer3", True)(0), CheckBox).Checked = True
-            CType(F.Controls.Find("AutoClose", True)(0), CheckBox).Checked = True
-            CType(F.Controls.Find("AutoProgram", True)(0), CheckBox).Checked = False
-            F.GetType().GetMethod("ProgramME", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(F, {"/fw/R4x_PRO.HEX -DPIC16F628A"})
-            Assert.Equal("PIC16F628A", F.Controls.Find("CPU", True)(0).Text)
+            CType(Part(F, "Programmer1"), CheckBox).Checked = True
+            CType(Part(F, "Programmer3"), CheckBox).Checked = True
+            CType(Part(F, "AutoClose"), CheckBox).Checked = True
+            CType(Part(F, "AutoProgram"), CheckBox).Checked = False
+            RunMethod(F, "ProgramME", "/fw/R4x_PRO.HEX -DPIC16F628A")
+            Assert.Equal("PIC16F628A", Part(F, "CPU").Text)
         End Using
         Dim Args As String = IO.Path.Combine(Dir, "args")
         For Wait As Integer = 1 To 50
@@ -68,7 +65,7 @@ Public Class AdminTests
             {"Taralist Series", "frmTaralist_Quality"}, {"AD8 Test", "frmAD8_Quality"}, {"AD1216 Test", "frmAD1216_Quality"},
             {"AD8 Port 2 Test", "frmAD8_Port2_Quality"}, {"Reactor AD8 Test", "frmReactorAD8_Quality"}}
         Using F As New Admin()
-            Dim List As ComboBox = CType(F.Controls.Find("TestApplication", True)(0), ComboBox)
+            Dim List As ComboBox = CType(Part(F, "TestApplication"), ComboBox)
             Assert.Equal(Expected.Count, List.Items.Count)
             For Each Entry As String In List.Items
                 List.SelectedItem = Entry
@@ -95,13 +92,13 @@ Public Class AdminTests
             Saved.Save()
             Using F As New Alpha.frmNcdAdmin2()
                 F.Show()
-                CType(F.Controls.Find("FirmwareList", True)(0), ListBox).SelectedItem = "PR55-20"
+                CType(Part(F, "FirmwareList"), ListBox).SelectedItem = "PR55-20"
                 Assert.Equal(Firmware & "R4x_PRO.HEX -DPIC16F628A -A66 -X", F.ProgramMEArguments(F.FirmwarePath & "R4x_PRO.HEX -DPIC16F628A", 3))
-                Dim ICE As CheckedListBox = CType(F.Controls.Find("ATMELDevices", True)(0), CheckedListBox)
+                Dim ICE As CheckedListBox = CType(Part(F, "ATMELDevices"), CheckedListBox)
                 Assert.Equal(" -t  atmelice -s J42700004384 -i ISP -d atmega328p chiperase  program -fl -f " & Firmware & "Enterprise\PR55-20.elf --verify -fs --verify -lb --verify",
                              F.ProgramATMELArguments("PR55-20", F.AtmelCPU, ICE.CheckedItems(0)))
-                F.Controls.Find("txtFirmware", True)(0).Text = "D:\Images\"
-                Click.Invoke(F.Controls.Find("btnSave", True)(0), {EventArgs.Empty})
+                Part(F, "txtFirmware").Text = "D:\Images\"
+                RaiseClick(Part(F, "btnSave"))
                 Assert.Equal("D:\Images\", F.FirmwarePath)
             End Using
         Finally
@@ -114,11 +111,11 @@ Public Class AdminTests
     <Fact>
     Public Sub Admin2ButtonsSelectTheTestItLaunches()
         Using F As New Alpha.frmNcdAdmin2()
-            Click.Invoke(F.Controls.Find("R2xPL_WebI", True)(0), {EventArgs.Empty})
+            RaiseClick(Part(F, "R2xPL_WebI"))
             Dim Opened As Object = Launched(F)
             Assert.Equal("frmProXR_Quality_V2", Opened.GetType().Name)
             Assert.Equal(2, Opened.RelaysSelected)
-            Click.Invoke(F.Controls.Find("LRR4x0", True)(0), {EventArgs.Empty})
+            RaiseClick(Part(F, "LRR4x0"))
             Assert.Equal("frmReactor_Quality", Launched(F).GetType().Name)
         End Using
     End Sub

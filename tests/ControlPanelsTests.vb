@@ -2,18 +2,7 @@ Imports Setup = Base.NCDLib.Enterprise.Setup
 
 ''' <summary>Device Configuration (frmControlPanels), against the stand-in.</summary>
 Public Class ControlPanelsTests
-    Implements IDisposable
-
-    Private ReadOnly Stand As New Device()
-    Private ReadOnly Ncd As NCDController = Stand.Controller
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Stand.Dispose()
-    End Sub
-
-    Private Shared Function Find(F As Form, Name As String) As Control
-        Return F.Controls.Find(Name, True)(0)
-    End Function
+    Inherits DevicePerTest
 
     Private Function Opened() As Alpha.frmControlPanels
         Dim F As New Alpha.frmControlPanels With {.NCDComponent1 = Ncd}
@@ -32,39 +21,39 @@ Public Class ControlPanelsTests
         Cfg(49) = 2 ' Com2
         Setup.PutConfiguration(Ncd, Cfg)
         Using F = Opened()
-            Assert.True(Find(F, "LPortA4").Visible)
-            Assert.False(Find(F, "LPortA5").Visible)
-            Assert.Equal("Port 5", Find(F, "LPortB1").Text)
-            Assert.Equal(14D, CType(Find(F, "I2C_Speed_B1"), NumericUpDown).Value)
-            Assert.Equal(Setup.LookupI2CSpeed(14), Find(F, "I2CB1_Label").Text)
-            Assert.False(Find(F, "LPortB5").Visible)
-            Assert.True(CType(Find(F, "Com2"), CheckBox).Checked)
+            Assert.True(Part(F, "LPortA4").Visible)
+            Assert.False(Part(F, "LPortA5").Visible)
+            Assert.Equal("Port 5", Part(F, "LPortB1").Text)
+            Assert.Equal(14D, CType(Part(F, "I2C_Speed_B1"), NumericUpDown).Value)
+            Assert.Equal(Setup.LookupI2CSpeed(14), Part(F, "I2CB1_Label").Text)
+            Assert.False(Part(F, "LPortB5").Visible)
+            Assert.True(CType(Part(F, "Com2"), CheckBox).Checked)
             ' A re-read clears what the controller no longer holds.
             Cfg(49) = 0
             Setup.PutConfiguration(Ncd, Cfg)
-            CType(Find(F, "Read"), Button).PerformClick()
-            Assert.False(CType(Find(F, "Com2"), CheckBox).Checked)
+            CType(Part(F, "Read"), Button).PerformClick()
+            Assert.False(CType(Part(F, "Com2"), CheckBox).Checked)
         End Using
     End Sub
 
     <Fact>
     Public Sub ChangedSpeedIsStoredAndReadBack()
         Using F = Opened()
-            CType(Find(F, "I2C_Speed_A1"), NumericUpDown).Value = 7
-            Assert.Equal("708KHz", Find(F, "I2CA1_Label").Text)
-            CType(Find(F, "Store"), Button).PerformClick()
+            CType(Part(F, "I2C_Speed_A1"), NumericUpDown).Value = 7
+            Assert.Equal("708KHz", Part(F, "I2CA1_Label").Text)
+            CType(Part(F, "Store"), Button).PerformClick()
         End Using
         Using F = Opened()
-            Assert.Equal(7D, CType(Find(F, "I2C_Speed_A1"), NumericUpDown).Value)
+            Assert.Equal(7D, CType(Part(F, "I2C_Speed_A1"), NumericUpDown).Value)
         End Using
     End Sub
 
     <Fact>
     Public Sub TypedKeyStaysMarkedForStoreAfterOtherChanges()
         Using F = Opened()
-            CType(Find(F, "Port2Interface"), ComboBox).SelectedIndex = 5
-            Find(F, "EncryptionKey").Text = New String("A"c, 32)
-            CType(Find(F, "NetID"), NumericUpDown).Value = 5
+            CType(Part(F, "Port2Interface"), ComboBox).SelectedIndex = 5
+            Part(F, "EncryptionKey").Text = New String("A"c, 32)
+            CType(Part(F, "NetID"), NumericUpDown).Value = 5
             Assert.True(F.EncryptionChanged)
         End Using
     End Sub
@@ -72,11 +61,11 @@ Public Class ControlPanelsTests
     <Fact>
     Public Sub CheckModeShowsTheControllersMode()
         Using F = Opened()
-            Assert.StartsWith("Run Mode", Find(F, "btnChangeMode").Text)
+            Assert.StartsWith("Run Mode", Part(F, "btnChangeMode").Text)
             Setup.ConfigurationMode(Ncd, 120)
             F.CheckMode()
-            Assert.StartsWith("Configuration Mode", Find(F, "btnChangeMode").Text)
-            Assert.Equal(Color.LightPink, Find(F, "btnChangeMode").BackColor)
+            Assert.StartsWith("Configuration Mode", Part(F, "btnChangeMode").Text)
+            Assert.Equal(Color.LightPink, Part(F, "btnChangeMode").BackColor)
         End Using
     End Sub
 

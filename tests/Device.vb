@@ -21,3 +21,16 @@ Public Class Device
     End Sub
 
 End Class
+
+''' <summary>A test class whose every test gets a stand-in of its own (xunit makes one instance per test), closed after it.</summary>
+Public MustInherit Class DevicePerTest
+    Implements IDisposable
+
+    Private ReadOnly Stand As New Device()
+    Protected ReadOnly Ncd As NCDController = Stand.Controller
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Stand.Dispose()
+    End Sub
+
+End Class

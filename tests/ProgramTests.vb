@@ -7,22 +7,9 @@ Public Class ProgramTests
     Implements IClassFixture(Of ClassDevice)
 
     Private ReadOnly Dev As ClassDevice
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
 
     Public Sub New(Dev As ClassDevice)
         Me.Dev = Dev
-    End Sub
-
-    ''' <summary>A control or field of a screen, as its designer declares it (most are Friend).</summary>
-    Private Shared Function Part(Form As Object, Name As String) As Object
-        Dim P = Form.GetType.GetProperty(Name, Flags)
-        If P IsNot Nothing Then Return P.GetValue(Form)
-        Return Form.GetType.GetField(Name, Flags).GetValue(Form)
-    End Function
-
-    ''' <summary>Runs a screen's event handler as the click or change it handles would.</summary>
-    Private Shared Sub Handle(Form As Object, Name As String, Optional e As EventArgs = Nothing)
-        Form.GetType.GetMethod(Name, Flags).Invoke(Form, {Nothing, If(e, EventArgs.Empty)})
     End Sub
 
     ''' <summary>Runs Trigger, which opens a modal window of type T; Inspect runs on that window, which then closes.</summary>
@@ -113,7 +100,7 @@ Public Class ProgramTests
     Public Sub Job06_PR53_11KeepsReadingTheCurrents()
         Using F As New frmPR53_11 With {.NCDComponent1 = Dev.Controller}
             F.Show()
-            Handle(F, "Timer1_Tick")
+            Tick(F)
             Assert.Equal("1.5 Amps", CType(Part(F, "ACC1"), Control).Text)
             Assert.True(CType(Part(F, "Timer1"), Timer).Enabled)
         End Using

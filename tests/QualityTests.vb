@@ -4,16 +4,6 @@
 ''' </summary>
 Public Class QualityTests
 
-    ''' <summary>One tick of the form's Timer1, running every Tick handler as the message loop would.</summary>
-    Private Shared Sub Tick(F As Form)
-        Dim T As Object = F.GetType().GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(F)
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(T, {EventArgs.Empty})
-    End Sub
-
-    Private Shared Function Label(F As Form, Name As String) As String
-        Return F.Controls.Find(Name, True)(0).Text
-    End Function
-
     ''' <summary>The stand-in's eight inputs read with the channels in Low grounded and the others pulled up, then one tick.</summary>
     Private Shared Sub Inputs(D As Device, F As Form, ParamArray Low As Integer())
         For I = 0 To 7
@@ -34,10 +24,10 @@ Public Class QualityTests
             Next
             Inputs(D, F, 6, 7)
             Assert.Equal(DialogResult.None, F.DialogResult)
-            Assert.Equal("FAIL", Label(F, "Label20"))
+            Assert.Equal("FAIL", Part(F, "Label20").Text)
             Inputs(D, F, 6)
             Inputs(D, F, 7)
-            Assert.Equal("PASS", Label(F, "Label20"))
+            Assert.Equal("PASS", Part(F, "Label20").Text)
             Assert.Equal(DialogResult.Cancel, F.DialogResult)
             Assert.Equal("Skip", F.TestResult)
         End Using
@@ -50,12 +40,12 @@ Public Class QualityTests
             F.Show()
             Tick(F)
             Tick(F)
-            Assert.Equal("FAIL", Label(F, "Label3"))
+            Assert.Equal("FAIL", Part(F, "Label3").Text)
             ' The operator moves the jumper: the controller now answers in configuration (program) mode.
             D.Controller.WriteBytesAPI({&HFE, &H21, &H8C, &H56, 255})
             D.Controller.ReadBytesApi()
             Tick(F)
-            Assert.Equal("PASS", Label(F, "Label3"))
+            Assert.Equal("PASS", Part(F, "Label3").Text)
         End Using
     End Sub
 

@@ -1,17 +1,13 @@
 ''' <summary>The wireless sensors through the modem stand-in: the viewer's list, the sensor views and the sensor setup.</summary>
 Public Class SensorTests
 
-    ''' <summary>Runs the form's timer handler (Owner declares it) until Done, at most 200 times.</summary>
-    Private Shared Sub TickUntil(Form As Form, Owner As Type, Done As Func(Of Boolean))
+    ''' <summary>Ticks the form's timer until Done, at most 200 times.</summary>
+    Private Shared Sub TickUntil(Form As Form, Done As Func(Of Boolean))
         For i = 1 To 200
-            Owner.GetMethod("Timer1_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Form, {Nothing, EventArgs.Empty})
+            Tick(Form)
             If Done() Then Exit Sub
         Next
     End Sub
-
-    Private Shared Function Find(Of T As Control)(Form As Form, Name As String) As T
-        Return CType(Form.Controls.Find(Name, True)(0), T)
-    End Function
 
     ''' <summary>Each view, opened as the viewer opens it, shows its sensor's frame decoded into its type's fields.
     ''' Each entry: form name, then "field=value" pairs as the form shows them.</summary>
@@ -31,7 +27,7 @@ Public Class SensorTests
                 F.NCDComponent1 = D.Controller
                 F.SensorAddress = "0013A200-410000" & CInt(Words(0).Split("_"c)(0).Substring(7)).ToString("X2")
                 F.Show()
-                TickUntil(F, GetType(Alpha.frmSensorView), Function() F.Text <> F.SensorAddress)
+                TickUntil(F, Function() F.Text <> F.SensorAddress)
                 Dim Texts As List(Of String) = F.Controls.Cast(Of Control).Select(Function(c) c.Text).ToList()
                 For Each Pair In Words.Skip(1)
                     Dim NameValue As String() = Pair.Replace("_", " ").Split("="c)
@@ -48,9 +44,9 @@ Public Class SensorTests
             D.Server.PushSeconds = 0.05
             Dim V As New Alpha.frmSensorViewer With {.NCDComponent1 = D.Controller}
             V.Show()
-            Assert.Equal(&H7FFF, CInt(Find(Of NumericUpDown)(V, "SetPanID").Value))
-            Dim Table = Find(Of DataGridView)(V, "DataTable")
-            TickUntil(V, GetType(Alpha.frmSensorViewer), Function() Table.RowCount = 17)
+            Assert.Equal(&H7FFF, CInt(CType(Part(V, "SetPanID"), NumericUpDown).Value))
+            Dim Table As DataGridView = Part(V, "DataTable")
+            TickUntil(V, Function() Table.RowCount = 17)
             Dim Types = Enumerable.Range(0, Table.RowCount).Select(Function(r) CInt(V.GetCellData(6, r))).OrderBy(Function(t) t)
             Assert.Equal({1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 13, 24, 25, 35, 36, 37, 40}, Types)
             Dim Row As Integer = Enumerable.Range(0, Table.RowCount).First(Function(r) V.GetCellData(6, r) = "13")
@@ -69,21 +65,21 @@ Public Class SensorTests
             Base.NCDLib.Wireless.S3B_API.ModemConfiguration.SetPanID(D.Controller, 31693)
             Dim F As New Base.frmSensorConfiguration With {.NCDComponent1 = D.Controller, .SensorAddress = "0013A200-41000001", .SensorType = 1, .SensorNodeID = 1}
             F.Show()
-            TickUntil(F, GetType(Base.frmSensorConfiguration), Function() Find(Of Label)(F, "Waiting").Text.StartsWith("Connected"))
-            Assert.Equal(&H7FFF, CInt(Find(Of NumericUpDown)(F, "SetPanID").Value))
-            Assert.Equal(600, CInt(Find(Of NumericUpDown)(F, "SetDelay").Value))
-            Assert.Equal(3, CInt(Find(Of NumericUpDown)(F, "SetRetries").Value))
-            Assert.Equal(4, CInt(Find(Of NumericUpDown)(F, "SetPowerLevel").Value))
+            TickUntil(F, Function() CType(Part(F, "Waiting"), Label).Text.StartsWith("Connected"))
+            Assert.Equal(&H7FFF, CInt(CType(Part(F, "SetPanID"), NumericUpDown).Value))
+            Assert.Equal(600, CInt(CType(Part(F, "SetDelay"), NumericUpDown).Value))
+            Assert.Equal(3, CInt(CType(Part(F, "SetRetries"), NumericUpDown).Value))
+            Assert.Equal(4, CInt(CType(Part(F, "SetPowerLevel"), NumericUpDown).Value))
 
-            Find(Of NumericUpDown)(F, "SetRetries").Value = 7
-            Find(Of NumericUpDown)(F, "SetPowerLevel").Value = 2
-            Find(Of Button)(F, "WriteConfiguration").PerformClick()
-            Assert.True(Find(Of Label)(F, "ResetNotice").Visible)
-            Find(Of NumericUpDown)(F, "SetRetries").Value = 1
-            Find(Of NumericUpDown)(F, "SetPowerLevel").Value = 1
-            Find(Of Button)(F, "ReadSensorConfig").PerformClick()
-            Assert.Equal(7, CInt(Find(Of NumericUpDown)(F, "SetRetries").Value))
-            Assert.Equal(2, CInt(Find(Of NumericUpDown)(F, "SetPowerLevel").Value))
+            CType(Part(F, "SetRetries"), NumericUpDown).Value = 7
+            CType(Part(F, "SetPowerLevel"), NumericUpDown).Value = 2
+            CType(Part(F, "WriteConfiguration"), Button).PerformClick()
+            Assert.True(CType(Part(F, "ResetNotice"), Label).Visible)
+            CType(Part(F, "SetRetries"), NumericUpDown).Value = 1
+            CType(Part(F, "SetPowerLevel"), NumericUpDown).Value = 1
+            CType(Part(F, "ReadSensorConfig"), Button).PerformClick()
+            Assert.Equal(7, CInt(CType(Part(F, "SetRetries"), NumericUpDown).Value))
+            Assert.Equal(2, CInt(CType(Part(F, "SetPowerLevel"), NumericUpDown).Value))
             F.Close()
         End Using
     End Sub
