@@ -231,7 +231,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job18_BusScanListsTheDevicesAndDeepScanAddsRows()
+    Public Sub Job18_BusScanListsTheDevicesAndTheDriversWrittenAndDeepScanAddsRows()
         Main()
         Using F As New I2CBusScanner With {.NCDComponent1 = Dev.Controller}
             F.Show()
@@ -239,6 +239,17 @@ Public Class ProgramTests
             Dim Grid As DataGridView = Part(F, "DataTable")
             Dim Scanned = Grid.RowCount
             Assert.Equal("0x3C", F.GetCellData(2, 2))
+            Dim Drivers = {"MCP23008 8-Channel Driver", "MCP23017 12-Channel Driver + 4 GPIO"}
+            For Row = 0 To 1
+                OpenFrom(Of frmRelayMapSetting)(Sub() Handle(F, "DataTable_CellClick", New DataGridViewCellEventArgs(3, Row)),
+                                                Sub(Map)
+                                                    CType(Part(Map, "BankDriver"), ComboBox).SelectedItem = Drivers(Row)
+                                                    CType(Part(Map, "btnOK"), Button).PerformClick()
+                                                End Sub)
+            Next
+            Handle(F, "RebuildSummary_Click")
+            Handle(F, "ScanBus_Click")
+            Assert.Equal(Drivers, {F.GetCellData(4, 0), F.GetCellData(4, 1)})
             Handle(F, "DeepScan_Click")
             Assert.Equal("0x3C", F.GetCellData(2, 2))
             Assert.Equal("0x20", F.GetCellData(2, Scanned))

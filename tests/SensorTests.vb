@@ -57,7 +57,7 @@ Public Class SensorTests
     End Sub
 
     ''' <summary>Setup as the viewer opens it: the modem on the configuration PAN ID, the sensor's "PGM" frame awaited,
-    ''' its settings read; retries and power level written and read back.</summary>
+    ''' its settings read; retries and power level written and, after a pause of the user's, read back.</summary>
     <Fact>
     Public Sub SetupReadsAndStoresASensorsSettings()
         Using D As New Device(Modem:=True)
@@ -75,6 +75,7 @@ Public Class SensorTests
             CType(Part(F, "SetPowerLevel"), NumericUpDown).Value = 2
             CType(Part(F, "WriteConfiguration"), Button).PerformClick()
             Assert.True(CType(Part(F, "ResetNotice"), Label).Visible)
+            Threading.Thread.Sleep(TimeSpan.FromSeconds(2 + 2 * D.Server.PushSeconds)) ' the stand-in pushes after 2 s of silence
             CType(Part(F, "SetRetries"), NumericUpDown).Value = 1
             CType(Part(F, "SetPowerLevel"), NumericUpDown).Value = 1
             CType(Part(F, "ReadSensorConfig"), Button).PerformClick()

@@ -3,7 +3,9 @@
 '   FE 21 → 1 (85 run, 86 configuration)      FE 21 8C 56 d → 1 (d seconds of configuration mode; 0 ends, 255 keeps)
 '   FE 21 8C 63 / FE 21 8C C7 (reboot) → none  FE F8 / FE F9 (E3C all) → none      FE FC dev → 2
 '   FE 32 H L n → n+1 from internal EEPROM (1 KiB)   FE 33 H L data → 1 (0x55)
-'   FE 34 H L n [00] → n from external FRAM (64 KiB)  FE 35 H L data → 1;  FE 35 00 H L + 16 + 00 (OLED store) → 1
+'   FE 34 H L n [00] → n from external FRAM (64 KiB)  FE 35 H L data → 1, stores at most the 16 data bytes of one
+'     block (the FRAM editor sends 16; ProXR's relay record, address and status writes send 16 and a 00 that is not data)
+'   FE 35 00 H L + 16 + 00 (OLED store) → 1
 '   FE 34 a n / FE 35 a n → n+1 and FE 36 a data → 1: the 1-byte-address memory (256 bytes)
 '   FE 96+ch → 1, FE 9E+ch → 2, FE A6 → 8, FE A7 → 16 (A/D, also raw)
 '   FE C0+n [ch] (AD1216 boards 0-2, 16 12-bit inputs each): n 0-2 → 16 (8-bit), 3/11/16 ch → 1, 4-6 → 32 and
@@ -50,6 +52,7 @@ Namespace ControllerStandIn
         Private ReadOnly AT As New Dictionary(Of String, Byte())
         Private ReadOnly Sensors As New List(Of Sensor)
         Private NextSensor As Integer
+        Private Configuring As Boolean
         Private ReadOnly Random As New Random()
 
         Public Sub New(DataFile As String)
@@ -162,7 +165,7 @@ Namespace ControllerStandIn
                 Case &H35
                     If P.Length <= 4 Then Return Read(Small, P(2), If(P.Length = 4, P(3), 0) + 1) ' FE 35 a [n]: frmKFX
                     If P.Length = 22 AndAlso P(2) = 0 Then Return Ack ' OLED image store (3-byte address), not kept
-                    Write(FRAM, Address, P.Skip(4))
+                    Write(FRAM, Address, P.Skip(4).Take(16))
                     Return Ack
                 Case &H36 : Write(Small, P(2), P.Skip(3)) : Return Ack
                 Case &HFC : Return {&H55, P(2)}
@@ -365,6 +368,7 @@ Namespace ControllerStandIn
                     Dim Head As Byte() = {&H88, F(1), F(2), F(3), 0}
                     If F.Length > 4 Then
                         AT(Name) = F.Skip(4).ToArray
+                        If Name = "ID" Then Configuring = False
                         Return Sensor.Frame(Head)
                     End If
                     If F(0) = 9 Then Return Nothing
@@ -373,21 +377,26 @@ Namespace ControllerStandIn
                 If F.Length >= 16 AndAlso F(0) = &H10 Then
                     Dim Target As Byte() = F.Skip(2).Take(8).ToArray
                     Dim S As Sensor = Sensors.FirstOrDefault(Function(X) X.Address.SequenceEqual(Target))
-                    If S IsNot Nothing Then Return S.Configure(F.Skip(14).ToArray)
+                    If S IsNot Nothing Then
+                        Configuring = True
+                        Return S.Configure(F.Skip(14).ToArray)
+                    End If
                 End If
                 Return Nothing
             End SyncLock
         End Function
 
         ''' <summary>The next listed sensor's reading frame; only sensors on the modem's PAN ID are heard. On PAN 7BCD
-        ''' (where the program looks for sensors in configuration mode) every sensor sends its "PGM" frame.</summary>
+        ''' (where the program looks for sensors in configuration mode) every sensor sends its "PGM" frame until the program
+        ''' sends one of them a configuration packet; while that one is being configured none does, until the modem's PAN ID
+        ''' is set again (the viewer sets it when its Setup screen closes and when it opens).</summary>
         Public Function NextSensorFrame() As Byte()
             SyncLock Me
                 Dim Pan As Byte() = If(AT.ContainsKey("ID"), AT("ID"), {})
                 For Tries = 1 To Sensors.Count
                     Dim S As Sensor = Sensors(NextSensor Mod Sensors.Count)
                     NextSensor += 1
-                    If Pan.SequenceEqual({CByte(&H7B), CByte(&HCD)}) Then Return S.Announce()
+                    If Pan.SequenceEqual({CByte(&H7B), CByte(&HCD)}) Then Return If(Configuring, Nothing, S.Announce())
                     If S.Settings(&H19).SequenceEqual(Pan) Then Return S.Reading()
                 Next
                 Return Nothing
