@@ -49,6 +49,22 @@ Public Class ControlPanelsTests
     End Sub
 
     <Fact>
+    Public Sub StoredNetworkIDSurvivesAStoreOfAnotherSetting()
+        Dim Cfg As Byte() = Setup.GetConfiguration(Ncd)
+        Cfg(50) = 2 ' 32-channel PCA9685 controller
+        Cfg(51) = &H12
+        Cfg(52) = &H34
+        Setup.PutConfiguration(Ncd, Cfg)
+        Using F = Opened()
+            Assert.Equal(&H1234, CInt(CType(Part(F, "NetID"), NumericUpDown).Value))
+            CType(Part(F, "I2C_Speed_A1"), NumericUpDown).Value = 7
+            CType(Part(F, "Store"), Button).PerformClick()
+        End Using
+        Cfg = Setup.GetConfiguration(Ncd)
+        Assert.Equal(New Byte() {2, &H12, &H34}, Cfg.Skip(50).Take(3).ToArray)
+    End Sub
+
+    <Fact>
     Public Sub TypedKeyStaysMarkedForStoreAfterOtherChanges()
         Using F = Opened()
             CType(Part(F, "Port2Interface"), ComboBox).SelectedIndex = 5

@@ -266,6 +266,8 @@ Partial Public Class frmControlPanels
             PingInterval.Value = Configuration(42)
             Preamble.Value = Configuration(46)
             Com2.Checked = (Configuration(49) = 2)
+            PCA9685.SelectedIndex = Configuration(50)
+            NetID.Value = Configuration(51) * 256 + Configuration(52)
             RelayOutputSetup.SelectedIndex = Configuration(54)
             WirelessTarget.SelectedIndex = Configuration(55)
             Modbus.Checked = (Configuration(56) > 0)
