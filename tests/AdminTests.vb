@@ -32,7 +32,7 @@ Public Class AdminTests
 
     ''' <summary>ProgrammerPath points at a script that records its arguments in place of the programmer tool.</summary>
     <Fact>
-    Public Sub ProgramMEStartsTheProgrammerOfEachCheckedStationWithOrWithoutAutoProgram()
+    Public Sub ProgramMEStartsTheProgrammerOfEachCheckedStationOnlyWithAutoProgram()
         Dim Dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "meprog-" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(Dir)
         Dim Script As String = IO.Path.Combine(Dir, "meProg")
@@ -45,6 +45,8 @@ Public Class AdminTests
             CType(Part(F, "AutoClose"), CheckBox).Checked = True
             CType(Part(F, "AutoProgram"), CheckBox).Checked = False
             RunMethod(F, "ProgramME", "/fw/R4x_PRO.HEX -DPIC16F628A")
+            CType(Part(F, "AutoProgram"), CheckBox).Checked = True
+            RunMethod(F, "ProgramME", "/fw/R4x_PRO.HEX -DPIC16F628A")
             Assert.Equal("PIC16F628A", Part(F, "CPU").Text)
         End Using
         Dim Args As String = IO.Path.Combine(Dir, "args")
@@ -53,7 +55,7 @@ Public Class AdminTests
             Threading.Thread.Sleep(100)
         Next
         Threading.Thread.Sleep(300)
-        Assert.Equal({"/fw/R4x_PRO.HEX -DPIC16F628A -A64 -X", "/fw/R4x_PRO.HEX -DPIC16F628A -A66 -X"}, IO.File.ReadAllLines(Args).OrderBy(Function(L) L))
+        Assert.Equal({"/fw/R4x_PRO.HEX -DPIC16F628A -A64 -P -X", "/fw/R4x_PRO.HEX -DPIC16F628A -A66 -P -X"}, IO.File.ReadAllLines(Args).OrderBy(Function(L) L))
     End Sub
 
     <Fact>

@@ -282,8 +282,14 @@ Partial Public Class frmNcdAdmin
             If AutoClose.Checked = True Then AutoCloseflag = " -X"
             Dim AutoProgramflag As String = ""
             If AutoProgram.Checked = True Then AutoProgramflag = " -P"
+            ' When AutoProgram is unchecked, nothing is started for any programmer and no message
+            ' is shown. When it is checked, " -P" is always part of the arguments.
+            If AutoProgram.Checked = True Then
                 If ProgrammerType = True Then
+                    ' Redirecting standard output requires UseShellExecute to be False; otherwise
+                    ' Start throws.
                     StartInfo.UseShellExecute = False
+                    StartInfo.RedirectStandardOutput = True
                     ' With Programmer3 and AutoClose checked, the arguments for the R4x PRO image
                     ' become "<path>\R4x_PRO.HEX -DPIC16F628A -A66 -P -X". The path is not quoted,
                     ' so FirmwarePath must not contain spaces.
@@ -294,6 +300,7 @@ Partial Public Class frmNcdAdmin
                     PROC.StartInfo = StartInfo
                     PROC.Start()
                 End If
+            End If
         Next
     End Sub
     ''' <summary>
@@ -570,6 +577,7 @@ Partial Public Class frmNcdAdmin
             If ProgrammerType = True Then
                 Debug.Print("Flashing:" + ATMELStudio)
                 StartInfo.UseShellExecute = False
+                StartInfo.RedirectStandardOutput = True
                 StartInfo.Arguments = Config
                 StartInfo.FileName = ATMELStudio
                 StartInfo.WindowStyle = ProcessWindowStyle.Normal
