@@ -195,6 +195,18 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub Job13_GenerateIsOffOnAnEmptyMacroLine()
+        Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            OpenFrom(Of frmCommandBuilder)(Sub() Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(9, 0)),
+                                           Sub(Builder)
+                                               Assert.Equal(0, Builder.CommandArray(0))
+                                               Assert.False(CType(Part(Builder, "GenerateCommand"), Button).Enabled)
+                                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job14_RelayTimerIsStoredAndReadBack()
         Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
             F.Show()

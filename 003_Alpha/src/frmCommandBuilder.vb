@@ -119,9 +119,12 @@ Public Class frmCommandBuilder
     End Sub
     Private Sub frmCommandBuilder_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Setting the length first fires ValueChanged, so RefreshUI shows the right number of byte
-        ' fields. A stored length above 8 would throw, since CommandLength allows at most 8.
+        ' Setting the length fires ValueChanged only when it changes (not for a length of 0), so
+        ' RefreshUI is run here too: it shows the right number of byte fields and keeps Generate
+        ' off until every list has a selection. A stored length above 8 would throw, since
+        ' CommandLength allows at most 8.
         CommandLength.Value = CommandArray(0)
+        RefreshUI()
         Command1.Value = CommandArray(1)
         Command2.Value = CommandArray(2)
         Command3.Value = CommandArray(3)
