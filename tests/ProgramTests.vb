@@ -269,13 +269,15 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndEnablesOne()
+    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndTheReplyToAnEnable()
         Dim Number = Main().E3CDeviceNumber.ToString
         Using F As New frmE3CControlPanel With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Assert.Equal(Number, CType(Part(F, "HWE3C"), Control).Text)
             CType(Part(F, "SelectedDevice"), NumericUpDown).Value = 7
             Handle(F, "EnableSelectedDevice_Click")
+            Assert.Equal("254 252 7 ", Part(F, "txtTransmitString").Text)
+            Assert.Equal("85 7 ", Part(F, "txtRecString").Text)
             Handle(F, "DisableAllDevices_Click")
         End Using
     End Sub

@@ -53,7 +53,13 @@ Partial Public Class NCDLib
         Return True
     End Function
     Public Shared Function ReadBytesAPI(ByRef ncdObj As NCDEnterprise.NCDController, UsingAPI As Boolean, bytesCount As Integer) As Byte()
-        Return ncdObj.ReadBytesApi
+        Dim data As Byte() = ncdObj.ReadBytesApi
+        ' Recorded like LastSendString: the payload only, empty when no reply came.
+        LastRecString = ""
+        For Each b As Byte In If(data, New Byte() {})
+            LastRecString += GetShowString(b)
+        Next
+        Return data
     End Function
     Public Shared Function Read_Digi_900HP_APIFrame(ByRef ncdObj As NCDEnterprise.NCDController)
         ' LastRecString is rebuilt for every frame, from the start byte through the checksum.
