@@ -195,6 +195,18 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub Job13_GenerateIsOffOnAnEmptyMacroLine()
+        Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            OpenFrom(Of frmCommandBuilder)(Sub() Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(9, 0)),
+                                           Sub(Builder)
+                                               Assert.Equal(0, Builder.CommandArray(0))
+                                               Assert.False(CType(Part(Builder, "GenerateCommand"), Button).Enabled)
+                                           End Sub)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job14_RelayTimerIsStoredAndReadBack()
         Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
             F.Show()
@@ -268,13 +280,15 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndEnablesOne()
+    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndTheReplyToAnEnable()
         Dim Number = Main().E3CDeviceNumber.ToString
         Using F As New frmE3CControlPanel With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Assert.Equal(Number, CType(Part(F, "HWE3C"), Control).Text)
             CType(Part(F, "SelectedDevice"), NumericUpDown).Value = 7
             Handle(F, "EnableSelectedDevice_Click")
+            Assert.Equal("254 252 7 ", Part(F, "txtTransmitString").Text)
+            Assert.Equal("85 7 ", Part(F, "txtRecString").Text)
             Handle(F, "DisableAllDevices_Click")
         End Using
     End Sub
