@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's jobs 1-4, 6-8, 10-15 and 17-20 (JOBS.md), run on its own screens against the controller stand-in:
+''' The program's jobs 1-4, 6-8, 10-15 and 17-20, run on its own screens against the controller stand-in:
 ''' frmMain is started as the program starts it, the other screens are created as frmMain creates them and their
 ''' event handlers are run as a click or change would run them.
 ''' </summary>
