@@ -20,27 +20,27 @@ Public Class ACCurrentCalibration
         Dim LSB1 As Byte = NCDLib.Math.GetLSB(CAL1.Value)
         ' The added constant is twice the channel number (2 to 12), so each channel's checksum
         ' must use its own constant.
-        Dim Checksum1 As Byte = (MSB1 + LSB1 + 2) And 255
+        Dim Checksum1 As Byte = (CInt(MSB1) + LSB1 + 2) And 255
 
         Dim MSB2 As Byte = NCDLib.Math.GetMSB(CAL2.Value)
         Dim LSB2 As Byte = NCDLib.Math.GetLSB(CAL2.Value)
-        Dim Checksum2 As Byte = (MSB2 + LSB2 + 4) And 255
+        Dim Checksum2 As Byte = (CInt(MSB2) + LSB2 + 4) And 255
 
         Dim MSB3 As Byte = NCDLib.Math.GetMSB(CAL3.Value)
         Dim LSB3 As Byte = NCDLib.Math.GetLSB(CAL3.Value)
-        Dim Checksum3 As Byte = (MSB3 + LSB3 + 6) And 255
+        Dim Checksum3 As Byte = (CInt(MSB3) + LSB3 + 6) And 255
 
         Dim MSB4 As Byte = NCDLib.Math.GetMSB(CAL4.Value)
         Dim LSB4 As Byte = NCDLib.Math.GetLSB(CAL4.Value)
-        Dim Checksum4 As Byte = (MSB4 + LSB4 + 8) And 255
+        Dim Checksum4 As Byte = (CInt(MSB4) + LSB4 + 8) And 255
 
         Dim MSB5 As Byte = NCDLib.Math.GetMSB(CAL5.Value)
         Dim LSB5 As Byte = NCDLib.Math.GetLSB(CAL5.Value)
-        Dim Checksum5 As Byte = (MSB5 + LSB5 + 10) And 255
+        Dim Checksum5 As Byte = (CInt(MSB5) + LSB5 + 10) And 255
 
         Dim MSB6 As Byte = NCDLib.Math.GetMSB(CAL6.Value)
         Dim LSB6 As Byte = NCDLib.Math.GetLSB(CAL6.Value)
-        Dim Checksum6 As Byte = (MSB6 + LSB6 + 12) And 255
+        Dim Checksum6 As Byte = (CInt(MSB6) + LSB6 + 12) And 255
 
         ' Each write is followed at once by a one-byte read, so the reply is taken before the next
         ' write. All six channels are written whatever ACChannels is.
