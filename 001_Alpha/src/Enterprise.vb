@@ -295,11 +295,9 @@ Partial Public Class NCDLib
                 Next
                 ' The split mirrors GetConfiguration: elements 0 to 31 go to 768 and 32 to 63 go
                 ' to 800. Changing either address breaks the round trip.
-                EEPROM_Write(ncdobj, False, 768, EEPROM1)
-                Dim TEST1 As Integer = ReadByteAPI(ncdobj, True)
+                Dim TEST1 As Integer = EEPROM_Write(ncdobj, False, 768, EEPROM1)
                 Debug.Print(TEST1)
-                EEPROM_Write(ncdobj, False, 800, EEPROM2)
-                Dim TEST2 As Integer = ReadByteAPI(ncdobj, True)
+                Dim TEST2 As Integer = EEPROM_Write(ncdobj, False, 800, EEPROM2)
                 Debug.Print(TEST2)
                 ' Only the status of the second write is returned. The first status is printed and
                 ' then discarded.
@@ -317,8 +315,7 @@ Partial Public Class NCDLib
                     Config(i) = Key(i)
                     Debug.Print(Config(i).ToString)
                 Next
-                EEPROM_Write(ncdobj, False, 896, Config)
-                Dim RESULTBITS As Integer = ReadByteAPI(ncdobj, True)
+                Dim RESULTBITS As Integer = EEPROM_Write(ncdobj, False, 896, Config)
                 Return RESULTBITS
             End Function
 

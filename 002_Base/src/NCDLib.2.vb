@@ -70,19 +70,16 @@ Partial Public Class NCDLib
                     ' sees this change too.
                     If NewBaudRate(0) > 17 Then NewBaudRate(0) = 4
 
+                    ' One reply byte is read after the write and returned unchanged, so callers
+                    ' judge the outcome from it.
+                    Dim result As Integer
                     ' Port 1 stores its rate at 831, and every other port number, such as 0 or 3,
                     ' goes to 829.
                     If Port = 1 Then
-                        EEPROM_Write(ncdObj, False, 831, NewBaudRate)
+                        result = EEPROM_Write(ncdObj, False, 831, NewBaudRate)
                     Else
-                        EEPROM_Write(ncdObj, False, 829, NewBaudRate)
+                        result = EEPROM_Write(ncdObj, False, 829, NewBaudRate)
                     End If
-
-                    Dim result As Integer
-
-                    ' One reply byte is read after the write and returned unchanged, so callers
-                    ' judge the outcome from it.
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
 
 #If DEBUG Then
                     Debug.Print(result)
@@ -100,11 +97,7 @@ Partial Public Class NCDLib
                     ' is. The change also shows in the caller's array.
                     If NewTechnology(0) > 6 Then NewTechnology(0) = 6
 
-                    EEPROM_Write(ncdObj, False, 828, NewTechnology)
-
-                    Dim result As Integer
-
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
+                    Dim result As Integer = EEPROM_Write(ncdObj, False, 828, NewTechnology)
 
 #If DEBUG Then
                     Debug.Print(result)
@@ -121,10 +114,7 @@ Partial Public Class NCDLib
 #If DEBUG Then
                     Debug.Print("Changing E3C Device Number:" & Data.ToString)
 #End If
-                    EEPROM_Write(ncdObj, False, 827, Data)
-                    Dim result As Integer
-
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
+                    Dim result As Integer = EEPROM_Write(ncdObj, False, 827, Data)
 
 #If DEBUG Then
                     Debug.Print(result)
@@ -140,10 +130,7 @@ Partial Public Class NCDLib
 #If DEBUG Then
                     Debug.Print("Changing NodeID:" & Data.ToString)
 #End If
-                    EEPROM_Write(ncdObj, False, 826, Data)
-                    Dim result As Integer
-
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
+                    Dim result As Integer = EEPROM_Write(ncdObj, False, 826, Data)
 
 #If DEBUG Then
                     Debug.Print(result)
@@ -165,9 +152,7 @@ Partial Public Class NCDLib
                         Debug.Print("Changing Encryption to On:" & Data.ToString)
 #End If
                     End If
-                    EEPROM_Write(ncdObj, False, 825, Data)
-                    Dim result As Integer
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
+                    Dim result As Integer = EEPROM_Write(ncdObj, False, 825, Data)
 
 #If DEBUG Then
                     Debug.Print(result)
@@ -183,10 +168,7 @@ Partial Public Class NCDLib
 #If DEBUG Then
                     Debug.Print("Changing Encryption Key:" & Key.ToString)
 #End If
-                    EEPROM_Write(ncdObj, False, 896, Key)
-                    Dim result As Integer
-
-                    result = NCDLib.ReadByteAPI(ncdObj, True)
+                    Dim result As Integer = EEPROM_Write(ncdObj, False, 896, Key)
 
 #If DEBUG Then
                     Debug.Print(result)

@@ -398,9 +398,7 @@ Partial Public Class NCDLib
                     System.Diagnostics.Debug.Print(ConfigToWrite(I).ToString)
                 Next
                 System.Diagnostics.Debug.Print("End Debug Data")
-                EEPROM_Write(ncdobj, False, 768, ConfigToWrite)
-                ' EEPROM_Write has already read one reply byte, so this reads a second one.
-                Dim result = NCDLib.ReadByteAPI(ncdobj, True)
+                Dim result = EEPROM_Write(ncdobj, False, 768, ConfigToWrite)
                 System.Diagnostics.Debug.Print(result)
                 Return result
             End Function
@@ -414,9 +412,7 @@ Partial Public Class NCDLib
                     KeyArray(I) = Key(I)
                 Next
                 ' 896 is sent as address bytes 0x03, 0x80.
-                EEPROM_Write(ncdobj, False, 896, KeyArray)
-                ' As in PutConfiguration, this is the second reply byte after EEPROM_Write.
-                Dim Result = NCDLib.ReadByteAPI(ncdobj, True)
+                Dim Result = EEPROM_Write(ncdobj, False, 896, KeyArray)
                 Return Result
             End Function
             Public Shared Sub Reboot_Soft(ByRef ncdObj As NCDEnterprise.NCDController)
