@@ -111,9 +111,10 @@ Public Class I2CBusScanner
                 Debug.Print("Valid Driver Detected")
                 PortNumber = CInt(GetCellData(1, Row))
                 AddressByte = StringHexToDecimal(GetCellData(2, Row))
-                ' Rows with a recognised address must hold numeric text in the Driver Type, Bank
-                ' and GPIO columns here, or the CByte conversions throw.
+                ' Rows with a recognised address must hold numeric text in the Driver Type, Relays,
+                ' Bank and GPIO columns here, or the CByte conversions throw.
                 DriverByte = CByte(GetCellData(5, Row))
+                NumberRelays = CByte(GetCellData(6, Row))
                 RelayBank = CByte(GetCellData(9, Row))
                 GPIO = CByte(GetCellData(10, Row))
                 Debug.Print("        I2C Port: " & PortNumber.ToString)
@@ -126,10 +127,12 @@ Public Class I2CBusScanner
                 ' bank*2-1. For example, port 3, bank 2 fills MapArrayB(2,2) with the address and
                 ' (2,3) with GPIO, and MapArrayA(2,2) with the driver and (2,3) with the relay
                 ' count. Banks 1 to 8 fill all 16 slots.
-                MapArrayB(PortNumber - 1, ((RelayBank * 2) - 2)) = AddressByte
-                MapArrayB(PortNumber - 1, ((RelayBank * 2) - 1)) = GPIO
-                MapArrayA(PortNumber - 1, ((RelayBank * 2) - 2)) = DriverByte
-                MapArrayA(PortNumber - 1, ((RelayBank * 2) - 1)) = NumberRelays
+                If RelayBank <= 8 Then
+                    MapArrayB(PortNumber - 1, ((RelayBank * 2) - 2)) = AddressByte
+                    MapArrayB(PortNumber - 1, ((RelayBank * 2) - 1)) = GPIO
+                    MapArrayA(PortNumber - 1, ((RelayBank * 2) - 2)) = DriverByte
+                    MapArrayA(PortNumber - 1, ((RelayBank * 2) - 1)) = NumberRelays
+                End If
             End If
         Next
         Dim BankByte(15) As Byte
@@ -215,10 +218,10 @@ Public Class I2CBusScanner
                 ' failed scans anywhere in one pass end the whole program through End.
                 GoTo 89
             Else
-                ' A grid row is added for every reported ID except 119 (0x77) before any cells are
-                ' filled, so CellData can index rows directly.
+                ' A grid row is added for every reported ID except 0 and 119 (0x77) before any cells
+                ' are filled, so CellData can index rows directly.
                 For Each ID As Object In R1
-                    If ID <> 119 Then
+                    If ID <> 119 And ID <> 0 Then
                         DataTable.Rows.Add()
                     End If
                 Next
@@ -339,7 +342,7 @@ Public Class I2CBusScanner
     End Sub
 
     Private Sub DataTable_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellClick
-        If e.ColumnIndex = 3 Then
+        If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
             If GetCellData(3, e.RowIndex) = "Edit" Then
                 Debug.Print("Button clicked")
                 Dim RelayMapSetting As New frmRelayMapSetting

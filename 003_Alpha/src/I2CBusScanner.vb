@@ -155,6 +155,7 @@ Public Class I2CBusScanner
                     Debug.Print("      Relay Bank: " & Bank11.ToString)
                     Debug.Print("            GPIO: " & GPIO.ToString)
 
+                    If Bank11 <= 8 Then
                     '' Save information for GPIO device
                     BankAddresses(Port11 - 1, (Bank11 * 2) - 2) = status11
                     ' A later row with the same port and bank overwrites an earlier one.
@@ -163,6 +164,7 @@ Public Class I2CBusScanner
                     'Store Settings in the temp array....
                     BankRelays(Port11 - 1, (Bank11 * 2) - 2) = DeviceSelection
                     BankRelays(Port11 - 1, (Bank11 * 2) - 1) = Relays
+                    End If
 
                 End If
 
