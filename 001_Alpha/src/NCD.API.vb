@@ -210,6 +210,8 @@ Partial Public Class NCDLib
                             Next
 
                             System.Diagnostics.Debug.Print("End Comparing Address" + RtnData.Valid.ToString)
+                            RtnData.Addr = AddressArraybyte
+                            RtnData.Data = TempPacketData
 
                         Else
                             'We are not checking for the address
@@ -360,15 +362,15 @@ Partial Public Class NCDLib
                                     Dim _Temperature As Int16 = Math.ToSigned16(TempFullSensorPacket(27), TempFullSensorPacket(28))
                                     RtnData.SensorReadings = RtnData.SensorReadings + " Temperature C: " + _Temperature.ToString
                                     'Type5
-                                    SensorData.TypeData.Type5.Acceleration_Xg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(0), TempFullSensorPacket(1), TempFullSensorPacket(2)), 10000)
-                                    SensorData.TypeData.Type5.Acceleration_Yg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(3), TempFullSensorPacket(4), TempFullSensorPacket(5)), 10000)
-                                    SensorData.TypeData.Type5.Acceleration_Zg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(6), TempFullSensorPacket(7), TempFullSensorPacket(8)), 10000)
-                                    SensorData.TypeData.Type5.Magneto_Xdps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(9), TempFullSensorPacket(10), TempFullSensorPacket(11)), 10000)
-                                    SensorData.TypeData.Type5.Magneto_Ydps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(12), TempFullSensorPacket(13), TempFullSensorPacket(14)), 10000)
-                                    SensorData.TypeData.Type5.Magneto_Zdps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(15), TempFullSensorPacket(16), TempFullSensorPacket(17)), 10000)
-                                    SensorData.TypeData.Type5.Gyro_X = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(18), TempFullSensorPacket(19), TempFullSensorPacket(20)), 10000)
-                                    SensorData.TypeData.Type5.Gyro_Y = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(21), TempFullSensorPacket(22), TempFullSensorPacket(23)), 10000)
-                                    SensorData.TypeData.Type5.Gyro_Z = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(24), TempFullSensorPacket(25), TempFullSensorPacket(26)), 10000)
+                                    SensorData.TypeData.Type5.Acceleration_Xg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(0), TempFullSensorPacket(1), TempFullSensorPacket(2)), 100000)
+                                    SensorData.TypeData.Type5.Acceleration_Yg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(3), TempFullSensorPacket(4), TempFullSensorPacket(5)), 100000)
+                                    SensorData.TypeData.Type5.Acceleration_Zg = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(6), TempFullSensorPacket(7), TempFullSensorPacket(8)), 100000)
+                                    SensorData.TypeData.Type5.Magneto_Xdps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(9), TempFullSensorPacket(10), TempFullSensorPacket(11)), 100000)
+                                    SensorData.TypeData.Type5.Magneto_Ydps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(12), TempFullSensorPacket(13), TempFullSensorPacket(14)), 100000)
+                                    SensorData.TypeData.Type5.Magneto_Zdps = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(15), TempFullSensorPacket(16), TempFullSensorPacket(17)), 100000)
+                                    SensorData.TypeData.Type5.Gyro_X = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(18), TempFullSensorPacket(19), TempFullSensorPacket(20)), 100000)
+                                    SensorData.TypeData.Type5.Gyro_Y = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(21), TempFullSensorPacket(22), TempFullSensorPacket(23)), 100000)
+                                    SensorData.TypeData.Type5.Gyro_Z = Decimal.Divide(Math.ToSigned24(TempFullSensorPacket(24), TempFullSensorPacket(25), TempFullSensorPacket(26)), 100000)
                                     SensorData.TypeData.Type5.Celsius = Math.TemperatureDegrees(_Temperature.ToString)
                                     SensorData.TypeData.Type5.Fahrenheit = Math.TemperatureFahrenheit(_Temperature)
 
@@ -1065,7 +1067,7 @@ Partial Public Class NCDLib
                                     RtnData.SensorReadings = "Current Amps: " + (Math.MSBLSB24(TempFullSensorPacket(0), TempFullSensorPacket(1), TempFullSensorPacket(2)) / 1000).ToString
                                     RtnData.SensorReadings = RtnData.SensorReadings + " " + (Math.MSBLSB24(TempFullSensorPacket(4), TempFullSensorPacket(5), TempFullSensorPacket(6)) / 1000).ToString
                                     RtnData.SensorReadings = RtnData.SensorReadings + " " + (Math.MSBLSB24(TempFullSensorPacket(8), TempFullSensorPacket(9), TempFullSensorPacket(10)) / 1000).ToString
-                                    RtnData.SensorReadings = RtnData.SensorReadings + (Math.MSBLSB24(TempFullSensorPacket(12), TempFullSensorPacket(13), TempFullSensorPacket(14)) / 1000).ToString
+                                    RtnData.SensorReadings = RtnData.SensorReadings + " " + (Math.MSBLSB24(TempFullSensorPacket(12), TempFullSensorPacket(13), TempFullSensorPacket(14)) / 1000).ToString
                                     RtnData.SensorReadings = RtnData.SensorReadings + " " + (Math.MSBLSB24(TempFullSensorPacket(16), TempFullSensorPacket(17), TempFullSensorPacket(18)) / 1000).ToString
                                     RtnData.SensorReadings = RtnData.SensorReadings + " " + (Math.MSBLSB24(TempFullSensorPacket(20), TempFullSensorPacket(21), TempFullSensorPacket(22)) / 1000).ToString
 
@@ -1085,8 +1087,8 @@ Partial Public Class NCDLib
 
                                 Case 52 '"16-Bit 2-Channel 4-20mA"
                                     RtnData.Description = "16-Bit 2-Channel 4-20mA"
-                                    RtnData.SensorReadings = "ADC 1: " + Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)).ToString + "  Current 1: " + (Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)) * 0.02).ToString
-                                    RtnData.SensorReadings = RtnData.SensorReadings + " ADC 2: " + Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)).ToString + "  Current 2: " + (Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)) * 0.02).ToString
+                                    RtnData.SensorReadings = "ADC 1: " + Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)).ToString + "  Current 1: " + (Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)) * 0.0006863).ToString
+                                    RtnData.SensorReadings = RtnData.SensorReadings + " ADC 2: " + Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)).ToString + "  Current 2: " + (Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)) * 0.0006863).ToString
 
                                     'Type52
                                     SensorData.TypeData.Type52.ADC1 = CInt(Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)))
@@ -1107,6 +1109,16 @@ Partial Public Class NCDLib
                                     Dim _A8 As Decimal = Math.ToSigned32(TempFullSensorPacket(28), TempFullSensorPacket(29), TempFullSensorPacket(30), TempFullSensorPacket(31)) / 100
                                     Dim _A9 As Decimal = Math.ToSigned32(TempFullSensorPacket(32), TempFullSensorPacket(33), TempFullSensorPacket(34), TempFullSensorPacket(35)) / 100
                                     Dim _A10 As Decimal = Math.ToSigned32(TempFullSensorPacket(36), TempFullSensorPacket(37), TempFullSensorPacket(38), TempFullSensorPacket(39)) / 100
+                                    SensorData.TypeData.Type53.MassConcentration_PM1_0 = _A1
+                                    SensorData.TypeData.Type53.MassConcentration_PM2_5 = _A2
+                                    SensorData.TypeData.Type53.MassConcentration_PM4_0 = _A3
+                                    SensorData.TypeData.Type53.MassConcentration_PM10_0 = _A4
+                                    SensorData.TypeData.Type53.NumberConcentration_PM0_5 = _A5
+                                    SensorData.TypeData.Type53.NumberConcentration_PM1_0 = _A6
+                                    SensorData.TypeData.Type53.NumberConcentration_PM2_5 = _A7
+                                    SensorData.TypeData.Type53.NumberConcentration_PM4_0 = _A8
+                                    SensorData.TypeData.Type53.NumberConcentration_PM10_0 = _A9
+                                    SensorData.TypeData.Type53.TypicalParticleSize = _A10
                                     SensorData.TypeData.Type53.Humidity = (Math.MSBLSB(TempFullSensorPacket(40), TempFullSensorPacket(41)) / 100).ToString
                                     Dim _DegC As Decimal = Math.ToSigned16(TempFullSensorPacket(42), TempFullSensorPacket(43)) / 100
                                     SensorData.TypeData.Type53.CO2 = Math.MSBLSB32(TempFullSensorPacket(44), TempFullSensorPacket(45), TempFullSensorPacket(46), TempFullSensorPacket(47)) / 100
@@ -1364,8 +1376,8 @@ Partial Public Class NCDLib
                                     SensorData.TypeData.Type82.Fahrenheit = Math.TemperatureFahrenheit(_DegC)
                                     Dim _DegC2 As Decimal = Math.ToSigned32(TempFullSensorPacket(4), TempFullSensorPacket(5), TempFullSensorPacket(6), TempFullSensorPacket(7)) / 100
                                     RtnData.SensorReadings = "Thermocouple C: " + _DegC2.ToString
-                                    SensorData.TypeData.Type82.Celsius = Math.TemperatureDegrees(_DegC2.ToString)
-                                    SensorData.TypeData.Type82.Fahrenheit = Math.TemperatureFahrenheit(_DegC2)
+                                    SensorData.TypeData.Type82.Celsius2 = Math.TemperatureDegrees(_DegC2.ToString)
+                                    SensorData.TypeData.Type82.Fahrenheit2 = Math.TemperatureFahrenheit(_DegC2)
                                     RtnData.Description = "24-Bit Current Monitor"
                                     RtnData.SensorReadings = "Current Amps: " + (Math.MSBLSB32(TempFullSensorPacket(8), TempFullSensorPacket(9), TempFullSensorPacket(10), TempFullSensorPacket(11)) / 1000).ToString
                                     SensorData.TypeData.Type82.Amps = Math.MSBLSB32(TempFullSensorPacket(8), TempFullSensorPacket(9), TempFullSensorPacket(10), TempFullSensorPacket(11)) / 1000
