@@ -30,7 +30,7 @@ Partial Public Class NCDLib
 
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
                     If answer.Valid Then
-                        ID = answer.CompleteFrame(9)
+                        ID = answer.CompleteFrame(8)
                     End If
 
                     Return ID
@@ -125,9 +125,10 @@ Partial Public Class NCDLib
                 Public Shared Function GetDestinationHigh(ByRef _ncd As NCDEnterprise.NCDController) As Byte()
                     Dim value(0 To 3) As Byte
                     Dim Command As New ArrayList
+                    Dim retried As Boolean = False
                     ' Any exception from building, sending or reading restarts the attempt.
-                    ' There is no retry limit, so an exception that keeps recurring keeps this
-                    ' loop running. An invalid reply does not throw; it returns zeros without
+                    ' The attempt is restarted once; if the exception recurs, zeros are
+                    ' returned. An invalid reply does not throw; it returns zeros without
                     ' a retry.
                     Do
                         Try
@@ -156,6 +157,8 @@ Partial Public Class NCDLib
 
                             Return value
                         Catch
+                            If retried Then Return value
+                            retried = True
                             Debug.Print(".................................GET DESTINATION HIGH RETRY")
                         End Try
                     Loop
