@@ -313,7 +313,7 @@ Partial Public Class NCDLib
             ' data bytes plus one checksum byte.
             WriteBytesAPI(_ncd, True, {0, 3, Math.GetLSB(_BlockID), Math.GetMSB(_BlockID)})
             Dim R As Array = ReadBytesAPI(_ncd, True, 17)
-            If R IsNot Nothing Then
+            If R IsNot Nothing AndAlso R.Length >= 17 Then
                 If R.Length < 16 Then Debug.Print(CStr(R.Length))
                 ' Same checksum rule as SaveTLEEBlock: the low byte of the sum of bytes 0 to 15.
                 For I = 0 To 15
@@ -329,7 +329,7 @@ Partial Public Class NCDLib
                 End If
             End If
             ' New Byte(16) holds 17 elements, indices 0 to 16, the same shape as a good reply.
-            If R Is Nothing Then R = New Byte(16) {}
+            If R Is Nothing OrElse R.Length < 17 Then R = New Byte(16) {}
             ' On any failure the 16 data bytes come back as &HFF. If a reply arrived with a bad
             ' checksum, index 16 still holds the received checksum; with no reply it is 0.
             For I = 0 To 15

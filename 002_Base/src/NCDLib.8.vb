@@ -74,7 +74,7 @@ Partial Public Class NCDLib
             Dim F As Array = ReadBytesAPI(_ncd, True, 17)
 
 
-            If F IsNot Nothing Then
+            If F IsNot Nothing AndAlso F.Length >= 17 Then
                 If F.Length < 16 Then Debug.Print(F.Length)
 
                 For c As Integer = 0 To 15
@@ -93,6 +93,7 @@ Partial Public Class NCDLib
                 End If
 
             End If
+            If F Is Nothing OrElse F.Length < 17 Then F = New Byte(16) {}
             'initialize return data as blank
             For I As Integer = 0 To 15
                 ' 255 marks each data byte as blank; index 16 keeps the checksum byte that was
