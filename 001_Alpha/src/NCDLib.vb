@@ -181,7 +181,7 @@ Found:
                     '   Default to NO
                     Dim RetVal As Boolean = False
 
-                    If EKey.Length = 15 Then
+                    If EKey.Length = 16 Then
                         RetVal = PutAPICommand(_ncd, "KY", safe, EKey)
                     Else
                         RetVal = False
