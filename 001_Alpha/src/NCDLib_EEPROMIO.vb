@@ -9,7 +9,7 @@ Partial Public Class NCDLib
     ''' </summary>
     Public Class EEPROMIO
 
-        Const Filter As String = "NCD EEPROM FILES(*.ncd)|*.ncd|All Files(*.*)|(*.*)"
+        Const Filter As String = "NCD EEPROM FILES(*.ncd)|*.ncd|All Files(*.*)|*.*"
         Const DefaultFilename As String = "EEPROM.ncd"
 
         Public EEPROM() As Byte
@@ -54,7 +54,7 @@ Partial Public Class NCDLib
         Public Sub SaveFile(ByVal filename As String, ByVal data() As Byte)
             Try
                 ' FileMode.Create replaces an existing file of the same name.
-                Dim fstr As BinaryWriter = New BinaryWriter(File.Open(filename, FileMode.Create))
+                Using fstr As BinaryWriter = New BinaryWriter(File.Open(filename, FileMode.Create))
 
                 'NCD FILE FORMAT:
                 'MAGIC NUMBER: Int32 =1
@@ -73,6 +73,7 @@ Partial Public Class NCDLib
                 fstr.Write(CheckSum)
                 fstr.Flush()
                 fstr.Close()
+                End Using
 
                 ' This dumps the EEPROM field, not the data argument, so the two differ whenever a
                 ' caller passes another array.
@@ -101,7 +102,7 @@ Partial Public Class NCDLib
                 'DATA (number of bytes = LENGTH)
                 'CHECKSUM:   Int32 (simple sum of all bytes in the data block)
 
-                Dim fstr As BinaryReader = New BinaryReader(File.Open(filename, FileMode.Open))
+                Using fstr As BinaryReader = New BinaryReader(File.Open(filename, FileMode.Open))
                 ' The magic number is read only to step past it; its value is not compared.
                 Dim MagicNumber As Int32 = fstr.ReadInt32
                 Dim Length As Integer = fstr.ReadInt32
@@ -113,6 +114,7 @@ Partial Public Class NCDLib
                     Throw New Exception("Corrupt NCD File")
                 End If
                 fstr.Close()
+                End Using
 
             Catch ex As Exception
                 ' Every failure, including a checksum mismatch, a missing file and a short read,
@@ -145,9 +147,8 @@ Partial Public Class NCDLib
             Debug.Print("begin dump")
             For j As Integer = 0 To EEPROM.Length - 1
                 Debug.Write(Alpha.NCDLib.Math.DecToHexString(EEPROM(j)) & " ")
-                ' Breaks follow bytes 0, 16, 32 and so on, so the first line holds one byte and
-                ' each later line holds 16.
-                If j Mod 16 = 0 Then
+                ' Breaks follow bytes 15, 31, 47 and so on, so each line holds one 16-byte block.
+                If j Mod 16 = 15 Then
                     Debug.WriteLine("")
                 End If
             Next
@@ -673,7 +674,7 @@ TOCHIP2:
         ''' <summary>
         ''' Reads a numbered block and tries up to ten times. After a checksum failure DATA is set
         ''' to Nothing and reallocated on the next pass. If the retries run out, Nothing is returned
-        ''' after a checksum failure, but the partly filled array is returned after an exception.
+        ''' after a checksum failure or an exception.
         ''' </summary>
         Public Shared Function From_EEPROM_Chip(ByRef _ncd As NCDController, ByVal _blockNo As UInt16) As Byte()
             Dim result As Boolean = False
@@ -715,6 +716,7 @@ TOEEPROMCHIP2:
                 End If
             Catch
                 Debug.Print("Communication Error.")
+                DATA = Nothing
                 ErrorId = 2
             End Try
 
@@ -774,6 +776,7 @@ TOEEPROMCHIP2:
                 End If
             Catch
                 Debug.Print("Communication Error.")
+                DATA = Nothing
                 ErrorId = 2
             End Try
 
