@@ -126,6 +126,10 @@ Partial Public Class NCDLib
                 'Receive Checksum
                 Dim Checksum As Integer = _ncd.ReadByte ' Checksum byte
                 If Checksum = -1 Then Return RetData
+                Dim FrameSum As Integer = Identifier + MSB_NA + LSB_NA + RX_Options + Checksum
+                For Each b As Integer In TempAddress : FrameSum += b : Next
+                For Each b As Integer In TempData : FrameSum += b : Next
+                If (FrameSum And &HFF) <> &HFF Then Return RetData ' Checksum does not match frame
                 '///COLLECT VALID DATA TO RETURN//////////////////////////////////////////////////////////////////////////
                 Dim Address(7) As Byte
                 For i = 0 To (Address.Length - 1) Step 1
@@ -342,10 +346,10 @@ Partial Public Class NCDLib
 
                     ' Levels 0 through 4 pass this check.
                     If PowerLevel < 0 Or PowerLevel > 4 Then
-                        ' After the message box, End stops the whole application, not just this
-                        ' call, and nothing is sent.
+                        ' After the message box, the call returns with Valid False and nothing is
+                        ' sent.
                         MsgBox("Power Level Out of Range.  Valid Ranges are 1 through 4")
-                        End
+                        Return ResponseData
                     End If
 
                     For RetryCount = 1 To Retries Step 1

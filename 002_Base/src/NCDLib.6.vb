@@ -122,14 +122,17 @@ Partial Public Class NCDLib
                 If Y = -1 Then
                     Return RD
                 End If
+                Checksum += Y
                 Y = _ncd.ReadByte
                 If Y = -1 Then
                     Return RD
                 End If
+                Checksum += Y
                 Y = _ncd.ReadByte
                 If Y = -1 Then
                     Return RD
                 End If
+                Checksum += Y
 
                 TempAddr = New ArrayList
 
@@ -152,6 +155,10 @@ Partial Public Class NCDLib
                 If TempChecksum = -1 Then
                     Return RD
                 End If
+                Checksum += Z + TempChecksum
+                For Each b As Integer In Buffer : Checksum += b : Next
+                For Each b As Integer In TempAddr : Checksum += b : Next
+                If (Checksum And &HFF) <> &HFF Then Return RD ' Checksum does not match frame
 
                 'Address is the first 8 bytes
                 Dim TempAddress(7) As Byte
@@ -362,10 +369,10 @@ Partial Public Class NCDLib
                     ' The test admits levels 0 through 4 and runs before the loop, so nothing is
                     ' sent for a rejected level.
                     If PowerLevel < 0 Or PowerLevel > 4 Then
-                        ' After the message box, End stops the whole application at once, so the
-                        ' caller never receives a return value.
+                        ' After the message box, the call returns with Valid False and nothing is
+                        ' sent.
                         MsgBox("Power Level Out of Range.  Valid Ranges are 1 through 4")
-                        CompilerServices.ProjectData.EndApp()
+                        Return ResponseData
                     End If
 
 
