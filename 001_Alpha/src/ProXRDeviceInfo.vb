@@ -29,6 +29,7 @@ Public Class ProXRDeviceInfo
                 Mac = sp(1)
                 DeviceInfo = sp(3)
                 FirmwareVersion = sp(4)
+                sucess = True
             Catch
                 sucess = False
             End Try
@@ -40,6 +41,7 @@ Public Class ProXRDeviceInfo
                 Mac = sp(1)
                 DeviceInfo = sp(3)
                 FirmwareVersion = sp(4)
+                sucess = True
             Catch
                 sucess = False
             End Try
@@ -48,12 +50,13 @@ Public Class ProXRDeviceInfo
                 IP = sp(0)
                 If sp(0).Contains(":") Then
                     Port = Int32.Parse(sp(0).Split(":"c)(1))
+                    IP = sp(0).Split(":"c)(0)
                 End If
 
                 Mac = sp(1)
                 DeviceInfo = sp(2)
                 FirmwareVersion = sp(3)
-                ' Only this branch can set sucess to True, and only when a fifth field is exactly
+                ' In this branch sucess is set to True only when a fifth field is exactly
                 ' "---". Replies with fewer than five fields throw and are caught.
                 If sp(4) = "---" Then
                     sucess = True
