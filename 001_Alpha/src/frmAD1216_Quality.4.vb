@@ -221,6 +221,7 @@ Test:
         End If
         ' The form is repainted once, after all selected boards, not per channel.
         Refresh()
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Test
         EnableInterface()
     End Sub
@@ -274,6 +275,7 @@ Test:
             End If
         End If
         Refresh()
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Test
         EnableInterface()
     End Sub
@@ -360,6 +362,7 @@ Test:
             End If
         End If
         Refresh()
+        Application.DoEvents()
         If chkLoop.Checked Then GoTo Test
         EnableInterface()
     End Sub
