@@ -115,9 +115,10 @@ Partial Public Class frmAD1216_Quality
                 End If
             End If
 
-            ' The loop does not return to the message loop, so the form is repainted here after
-            ' each pass.
+            ' The loop does not return to the message loop, so the form is repainted and pending
+            ' input is processed here after each pass.
             Me.Refresh()
+            Application.DoEvents()
         Loop Until chkLoop.Checked = False
 
         EnableInterface()
