@@ -541,16 +541,18 @@ Public Class frmAD8_Port2_Quality
                                     If AD8val >= 0 Then
                                         valid = True
 
-                                        AD1.Value = AD1val
-                                        AD2.Value = AD2val
-                                        AD3.Value = AD3val
-                                        AD4.Value = AD4val
-                                        AD5.Value = AD5val
-                                        AD6.Value = AD6val
-                                        AD7.Value = AD7val
-                                        AD8.Value = AD8val
+                                        If BIT8.Checked = True Then
+                                            AD1.Value = AD1val
+                                            AD2.Value = AD2val
+                                            AD3.Value = AD3val
+                                            AD4.Value = AD4val
+                                            AD5.Value = AD5val
+                                            AD6.Value = AD6val
+                                            AD7.Value = AD7val
+                                            AD8.Value = AD8val
 
-                                        RefreshText()
+                                            RefreshText()
+                                        End If
                                     End If
                                 End If
                             End If
