@@ -503,15 +503,17 @@ Public Class frmAD8_Quality
                                 If An7 >= 0 Then
                                     If An8 >= 0 Then
                                         DataReceived = True
-                                        AD1.Value = An1
-                                        AD2.Value = An2
-                                        AD3.Value = An3
-                                        AD4.Value = An4
-                                        AD5.Value = An5
-                                        AD6.Value = An6
-                                        AD7.Value = An7
-                                        AD8.Value = An8
-                                        RefreshText()
+                                        If BIT8.Checked Then
+                                            AD1.Value = An1
+                                            AD2.Value = An2
+                                            AD3.Value = An3
+                                            AD4.Value = An4
+                                            AD5.Value = An5
+                                            AD6.Value = An6
+                                            AD7.Value = An7
+                                            AD8.Value = An8
+                                            RefreshText()
+                                        End If
                                     End If
                                 End If
                             End If

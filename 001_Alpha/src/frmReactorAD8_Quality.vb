@@ -186,15 +186,17 @@ Public Class frmReactorAD8_Quality
                                         ' Each value must not exceed the bar's Maximum (255 or
                                         ' 1023, set by the resolution buttons), or the assignment
                                         ' throws.
-                                        AD1.Value = A
-                                        AD2.Value = B
-                                        AD3.Value = C
-                                        AD4.Value = D
-                                        AD5.Value = EVal
-                                        AD6.Value = F
-                                        AD7.Value = G
-                                        AD8.Value = H
-                                        RefreshText()
+                                        If BIT8.Checked = True Then
+                                            AD1.Value = A
+                                            AD2.Value = B
+                                            AD3.Value = C
+                                            AD4.Value = D
+                                            AD5.Value = EVal
+                                            AD6.Value = F
+                                            AD7.Value = G
+                                            AD8.Value = H
+                                            RefreshText()
+                                        End If
                                     End If
                                 End If
                             End If
