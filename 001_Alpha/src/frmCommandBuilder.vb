@@ -313,7 +313,7 @@ Public Class frmCommandBuilder
 		Me.Width = 699
 
 		' Setting the length raises ValueChanged, which shows the matching number of byte boxes.
-		CommandLength.Value = Safe.Limit_Value(CommandArray(0), 0, 7)
+		CommandLength.Value = Safe.Limit_Value(CommandArray(0), 0, 8)
 		Command1.Value = CommandArray(1)
 		Command2.Value = CommandArray(2)
 		Command3.Value = CommandArray(3)
