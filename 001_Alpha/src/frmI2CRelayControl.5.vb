@@ -262,7 +262,7 @@ Partial Public Class frmI2CRelayControl
                 RelayTag8.Text = "Input 8"
             End If
 
-            ' Relays 9 to 24 are hidden because a one-relay board uses port A only.
+            ' Relays 9 to 32 are hidden because a one-relay board uses port A only.
             RelayStatus9.Enabled = False
             RelayStatus9.Visible = False
             RelayTag9.Visible = False
@@ -327,37 +327,37 @@ Partial Public Class frmI2CRelayControl
             RelayStatus24.Visible = False
             RelayTag24.Visible = False
 
-            RelayStatus17.Enabled = False
-            RelayStatus17.Visible = False
-            RelayTag17.Visible = False
+            RelayStatus25.Enabled = False
+            RelayStatus25.Visible = False
+            RelayTag25.Visible = False
 
-            RelayStatus18.Enabled = False
-            RelayStatus18.Visible = False
-            RelayTag18.Visible = False
+            RelayStatus26.Enabled = False
+            RelayStatus26.Visible = False
+            RelayTag26.Visible = False
 
-            RelayStatus19.Enabled = False
-            RelayStatus19.Visible = False
-            RelayTag19.Visible = False
+            RelayStatus27.Enabled = False
+            RelayStatus27.Visible = False
+            RelayTag27.Visible = False
 
-            RelayStatus20.Enabled = False
-            RelayStatus20.Visible = False
-            RelayTag20.Visible = False
+            RelayStatus28.Enabled = False
+            RelayStatus28.Visible = False
+            RelayTag28.Visible = False
 
-            RelayStatus21.Enabled = False
-            RelayStatus21.Visible = False
-            RelayTag21.Visible = False
+            RelayStatus29.Enabled = False
+            RelayStatus29.Visible = False
+            RelayTag29.Visible = False
 
-            RelayStatus22.Enabled = False
-            RelayStatus22.Visible = False
-            RelayTag22.Visible = False
+            RelayStatus30.Enabled = False
+            RelayStatus30.Visible = False
+            RelayTag30.Visible = False
 
-            RelayStatus23.Enabled = False
-            RelayStatus23.Visible = False
-            RelayTag23.Visible = False
+            RelayStatus31.Enabled = False
+            RelayStatus31.Visible = False
+            RelayTag31.Visible = False
 
-            RelayStatus24.Enabled = False
-            RelayStatus24.Visible = False
-            RelayTag24.Visible = False
+            RelayStatus32.Enabled = False
+            RelayStatus32.Visible = False
+            RelayTag32.Visible = False
         End If
 
         If Relay2.Checked Then
