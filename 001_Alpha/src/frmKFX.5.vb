@@ -17,6 +17,8 @@ Partial Public Class frmKFX
         ' Nothing is written unless validation passes.
         If ValidateMemoryCheck() = False Then
             MsgBox("Incorrect Data Entry")
+            StoreProgress.Visible = False
+            Timer1.Enabled = True
         Else
             ValidateMemoryCheckClear()
             ' The lock command is sent, and the mode display is refreshed, before any memory block
@@ -108,14 +110,14 @@ NextAddr:
 
         ' Byte 13 is a bit mask with one bit per Ref box. Bit 0 is Ref1 and bit 7 is Ref8, e.g. 5
         ' means Ref1 and Ref3.
-        If (Results(13) And 1) = 1 Then Ref1.Checked = True
-        If (Results(13) And 2) = 2 Then Ref2.Checked = True
-        If (Results(13) And 4) = 4 Then Ref3.Checked = True
-        If (Results(13) And 8) = 8 Then Ref4.Checked = True
-        If (Results(13) And 16) = 16 Then Ref5.Checked = True
-        If (Results(13) And 32) = 32 Then Ref6.Checked = True
-        If (Results(13) And 64) = 64 Then Ref7.Checked = True
-        If (Results(13) And 128) = 128 Then Ref8.Checked = True
+        Ref1.Checked = ((Results(13) And 1) = 1)
+        Ref2.Checked = ((Results(13) And 2) = 2)
+        Ref3.Checked = ((Results(13) And 4) = 4)
+        Ref4.Checked = ((Results(13) And 8) = 8)
+        Ref5.Checked = ((Results(13) And 16) = 16)
+        Ref6.Checked = ((Results(13) And 32) = 32)
+        Ref7.Checked = ((Results(13) And 64) = 64)
+        Ref8.Checked = ((Results(13) And 128) = 128)
 
 
     End Sub
@@ -269,20 +271,20 @@ NextAddr:
     End Sub
     ''' <summary>
     ''' This shows the last strings NCDLib sent and received. When OneWay is True, a fixed notice
-    ''' replaces the transmit text.
+    ''' replaces the receive text.
     ''' </summary>
     Sub CMD_Data(Description As String, Component As String, OneWay As Boolean)
         CMD_Description.Text = Description
-        If OneWay = False Then
-            If UsingAPI = True Then
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
-            Else
-                CMD_Transmit.Text = NCDLib.GetLastTransmitString
-            End If
+        If UsingAPI = True Then
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString
+        If OneWay = False Then
+            CMD_Receive.Text = NCDLib.GetLastReceivingString
+        Else
+            CMD_Receive.Text = "No Bytes Received from This Command"
+        End If
         CMD_Method.Text = Component
     End Sub
 
