@@ -79,17 +79,17 @@ Public Class frmLimiterConfiguration
 
                 Y += 1
             Loop Until Y >= 16
-            ' Type and resolution come from bytes 4 and 5 of the block at StartAddress + 16.
-            LimiterType.SelectedIndex = Safe.Limit_Value(MediumMemory(4), 0, 4)
-            LimiterResolution.SelectedIndex = Safe.Limit_Value(MediumMemory(5), 0, 7)
+            ' Type and resolution come from bytes 4 and 5 of the block at StartAddress.
+            LimiterType.SelectedIndex = Safe.Limit_Value(MemoryLocation(4), 0, 4)
+            LimiterResolution.SelectedIndex = Safe.Limit_Value(MemoryLocation(5), 0, 4)
 
             ' A limit is two bytes, high byte first. For example, bytes 3 and 232 give 3*256+232 =
-            ' 1000. In this method both limits come from the block at StartAddress + 16.
-            LowerLimit.Value = Safe.Limit_Value((MediumMemory(9) * 256) + MediumMemory(10), 0, MaxSensor)
-            UpperLimit.Value = Safe.Limit_Value((MediumMemory(11) * 256) + MediumMemory(12), 0, MaxSensor)
-            LowEvent.Value = Safe.Limit_Value(MediumMemory(13), 0, 16)
-            MidEvent.Value = Safe.Limit_Value(MediumMemory(14), 0, 16)
-            UpperEvent.Value = Safe.Limit_Value(MediumMemory(15), 0, 16)
+            ' 1000. In this method both limits come from the block at StartAddress.
+            LowerLimit.Value = Safe.Limit_Value((MemoryLocation(9) * 256) + MemoryLocation(10), 0, MaxSensor)
+            UpperLimit.Value = Safe.Limit_Value((MemoryLocation(11) * 256) + MemoryLocation(12), 0, MaxSensor)
+            LowEvent.Value = Safe.Limit_Value(MemoryLocation(13), 0, 16)
+            MidEvent.Value = Safe.Limit_Value(MemoryLocation(14), 0, 16)
+            UpperEvent.Value = Safe.Limit_Value(MemoryLocation(15), 0, 16)
 
             UpperLimit.Maximum = MaxSensor
             LowerLimit.Maximum = MaxSensor
@@ -121,10 +121,10 @@ Public Class frmLimiterConfiguration
         Dim MemoryLocation As Byte()
         ReDim MemoryLocation(15)
 
-        MemoryLocation = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 16, 16)
+        MemoryLocation = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
 
         If MemoryLocation IsNot Nothing Then
-            ' Bytes 0-3 of the block at StartAddress + 16 are read as the actual and last
+            ' Bytes 0-3 of the block at StartAddress are read as the actual and last
             ' readings, high byte first.
             ActualLevel.Value = Safe.Limit_Value((MemoryLocation(0) * 256) + MemoryLocation(1), 0, MaxSensor)
             LastLevel.Value = Safe.Limit_Value((MemoryLocation(2) * 256) + MemoryLocation(3), 0, MaxSensor)
@@ -139,9 +139,13 @@ Public Class frmLimiterConfiguration
         Dim Y As Integer = 0
         Do
             ' The block is built from the Data column, so bytes the form has no control for are
-            ' written back as shown, including values typed into the grid. CByte fails on an empty
-            ' cell or a value outside 0-255.
-            MemoryLocation(Y) = CByte(GetCellData(2, Y))
+            ' written back as shown, including values typed into the grid. Nothing is written if a
+            ' cell is empty or holds a value outside 0-255.
+            Try
+                MemoryLocation(Y) = CByte(GetCellData(2, Y))
+            Catch ex As Exception
+                Exit Sub
+            End Try
             Y += 1
         Loop Until Y >= 16
 
@@ -166,10 +170,10 @@ Public Class frmLimiterConfiguration
     End Sub
 
     Private Sub UpperLimit_ValueChanged(sender As Object, e As EventArgs) Handles UpperLimit.ValueChanged
-        ' Setting Value raises ValueChanged again, so this steps UpperLimit up one at a time until
-        ' it exceeds LowerLimit. With lower 255 and upper 250 it ends at 256.
+        ' This moves UpperLimit to one above LowerLimit when it does not exceed it. With lower 255
+        ' and upper 250 it ends at 256.
         If Not UpperLimit.Value > LowerLimit.Value Then
-            UpperLimit.Value = Safe.Limit_Value(CInt(UpperLimit.Value + 1), 0, MaxSensor)
+            UpperLimit.Value = Safe.Limit_Value(CInt(LowerLimit.Value + 1), 0, MaxSensor)
         End If
     End Sub
 

@@ -129,9 +129,12 @@ Public Class frmLimiterConfiguration
         'Load up the data array for sending
         For y As Integer = 0 To 15
             ' Bytes not set below (0-3 and 6-8) go back to the controller as last shown in the
-            ' Data column. A cell holding anything other than a number 0-255 fails the conversion
-            ' to Byte.
-            ArrayOfData(y) = GetCellData(2, y)
+            ' Data column. Nothing is written if a cell is empty or holds a value outside 0-255.
+            Try
+                ArrayOfData(y) = GetCellData(2, y)
+            Catch ex As Exception
+                Exit Sub
+            End Try
         Next
 
         'Set the byte values for the limits
