@@ -286,10 +286,10 @@ Partial Public Class frmNcdAdmin
             ' is shown. When it is checked, " -P" is always part of the arguments.
             If AutoProgram.Checked = True Then
                 If ProgrammerType = True Then
-                    ' Redirecting standard output requires UseShellExecute to be False; otherwise
-                    ' Start throws.
+                    ' Standard output is not redirected, because nothing here reads it and an
+                    ' unread pipe can stall or break the programmer.
                     StartInfo.UseShellExecute = False
-                    StartInfo.RedirectStandardOutput = True
+                    StartInfo.RedirectStandardOutput = False
                     ' With Programmer3 and AutoClose checked, the arguments for the R4x PRO image
                     ' become "<path>\R4x_PRO.HEX -DPIC16F628A -A66 -P -X". The path is not quoted,
                     ' so FirmwarePath must not contain spaces.
@@ -302,6 +302,7 @@ Partial Public Class frmNcdAdmin
                 End If
             End If
         Next
+        PROC.Dispose()
     End Sub
     ''' <summary>
     ''' Flashes File + ".elf" from the Enterprise folder with atprogram, once for each checked
@@ -577,7 +578,7 @@ Partial Public Class frmNcdAdmin
             If ProgrammerType = True Then
                 Debug.Print("Flashing:" + ATMELStudio)
                 StartInfo.UseShellExecute = False
-                StartInfo.RedirectStandardOutput = True
+                StartInfo.RedirectStandardOutput = False
                 StartInfo.Arguments = Config
                 StartInfo.FileName = ATMELStudio
                 StartInfo.WindowStyle = ProcessWindowStyle.Normal
@@ -586,6 +587,7 @@ Partial Public Class frmNcdAdmin
                 PROC.Start()
             End If
         Next
+        PROC.Dispose()
     End Sub
     ''' <summary>
     ''' Any change to either bound rebuilds the programmer selection.
