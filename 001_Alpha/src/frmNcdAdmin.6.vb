@@ -47,7 +47,11 @@ Partial Public Class frmNcdAdmin
                 Dim xResult As AdminInformation
 
                 ' A malformed file makes Deserialize throw, and the exception reaches the caller.
-                xResult = xmls.Deserialize(sr)
+                Try
+                    xResult = xmls.Deserialize(sr)
+                Finally
+                    sr.Close()
+                End Try
 
                 ' XmlSerializer builds a new object and cannot replace Me, so each field is copied
                 ' across; the loop below copies the rest (frmNcdAdmin.8.vb).
@@ -769,6 +773,7 @@ Partial Public Class frmNcdAdmin
         Dim g As Graphics = e.Graphics
         Dim b As SolidBrush = New SolidBrush(Color.Black)
         g.DrawImage(img, 0, 0)
+        b.Dispose()
 
     End Sub
 
@@ -777,11 +782,13 @@ Partial Public Class frmNcdAdmin
         ' size below is in hundredths of an inch: 150 x 100 is 1.5 x 1 inch. PrintPage draws the
         ' image at its own resolution from the corner, so only the top-left 1.5 x 1 inch of the
         ' bitmap lands on the label.
+        If img IsNot Nothing Then img.Dispose()
         img = New System.Drawing.Bitmap(900, 600)
         img.SetResolution(400, 400)
         Dim g As Graphics = Graphics.FromImage(img)
 
-        g.DrawString(TextEntry.Text, TextEntry.Font, New SolidBrush(Color.Black), New PointF(5, 20))
+        g.DrawString(TextEntry.Text, TextEntry.Font, Brushes.Black, New PointF(5, 20))
+        g.Dispose()
 
 
         ' Page size is set on both the printer defaults and the document defaults, with zero
@@ -800,11 +807,13 @@ Partial Public Class frmNcdAdmin
     End Sub
 
     Private Sub Print2_Click(sender As System.Object, e As System.EventArgs) Handles Print2.Click
+        If img IsNot Nothing Then img.Dispose()
         img = New System.Drawing.Bitmap(900, 600)
         img.SetResolution(400, 400)
         Dim g As Graphics = Graphics.FromImage(img)
 
-        g.DrawString(TextEntry2.Text, TextEntry2.Font, New SolidBrush(Color.Black), New PointF(10, 20))
+        g.DrawString(TextEntry2.Text, TextEntry2.Font, Brushes.Black, New PointF(10, 20))
+        g.Dispose()
 
 
         Dim custompaper As New PaperSize("First custom size", 150, 100)
@@ -823,11 +832,13 @@ Partial Public Class frmNcdAdmin
     End Sub
 
     Private Sub Print3_Click(sender As System.Object, e As System.EventArgs) Handles Print3.Click
+        If img IsNot Nothing Then img.Dispose()
         img = New System.Drawing.Bitmap(900, 600)
         img.SetResolution(400, 400)
         Dim g As Graphics = Graphics.FromImage(img)
 
-        g.DrawString(TextEntry3.Text, TextEntry3.Font, New SolidBrush(Color.Black), New PointF(60, 20))
+        g.DrawString(TextEntry3.Text, TextEntry3.Font, Brushes.Black, New PointF(60, 20))
+        g.Dispose()
 
 
         Dim custompaper As New PaperSize("First custom size", 150, 100)
@@ -846,11 +857,13 @@ Partial Public Class frmNcdAdmin
     End Sub
 
     Private Sub Print4_Click(sender As System.Object, e As System.EventArgs) Handles Print4.Click
+        If img IsNot Nothing Then img.Dispose()
         img = New System.Drawing.Bitmap(900, 600)
         img.SetResolution(400, 400)
         Dim g As Graphics = Graphics.FromImage(img)
 
-        g.DrawString(TextEntry4.Text, TextEntry4.Font, New SolidBrush(Color.Black), New PointF(0, 10))
+        g.DrawString(TextEntry4.Text, TextEntry4.Font, Brushes.Black, New PointF(0, 10))
+        g.Dispose()
 
 
         Dim custompaper As New PaperSize("First custom size", 150, 100)
@@ -878,11 +891,13 @@ Partial Public Class frmNcdAdmin
             txtLabel.Text = sender.Text
         End If
 
+        If img IsNot Nothing Then img.Dispose()
         img = New System.Drawing.Bitmap(900, 600)
         img.SetResolution(400, 400)
         Dim g As Graphics = Graphics.FromImage(img)
 
-        g.DrawString(txtLabel.Text, txtLabel.Font, New SolidBrush(Color.Black), New PointF(0, 20))
+        g.DrawString(txtLabel.Text, txtLabel.Font, Brushes.Black, New PointF(0, 20))
+        g.Dispose()
 
         Dim custompaper As New PaperSize("First custom size", 150, 100)
         PrintDocument1.PrinterSettings.DefaultPageSettings.PaperSize = custompaper
