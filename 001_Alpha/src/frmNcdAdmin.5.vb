@@ -39,7 +39,7 @@ Partial Public Class frmNcdAdmin
 	End Sub
 
 	Private Sub PR3318_Click(sender As System.Object, e As System.EventArgs) Handles PR3318.Click 'Hardware I2C
-		ProgramME(FirmwarePath & "PR33-17_HW-I2C.hex -DPIC12F1840")
+		ProgramME(FirmwarePath & "PR33-18_HW-I2C.hex -DPIC12F1840")
 	End Sub
 
 #End Region

@@ -349,7 +349,7 @@ Partial Public Class frmNcdAdmin2
     End Sub
 
     Private Sub PR3318_Click(sender As Object, e As EventArgs) Handles PR3318.Click
-        ProgramME(FirmwarePath & "PR33-17_HW-I2C.hex -DPIC12F1840")
+        ProgramME(FirmwarePath & "PR33-18_HW-I2C.hex -DPIC12F1840")
     End Sub
 
     Private Sub MirCC1x_WiFi_Push_Click_1(sender As Object, e As EventArgs)
