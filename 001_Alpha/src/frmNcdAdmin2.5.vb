@@ -241,6 +241,7 @@ Partial Public Class frmNcdAdmin2
         Dim graphics As Graphics = e.Graphics
         Dim fillBrush = New SolidBrush(Color.Black)
         graphics.DrawImage(img, 0, 0)
+        fillBrush.Dispose()
     End Sub
 
     Private Sub Print3_Click(sender As Object, e As EventArgs) Handles Print3.Click
@@ -258,12 +259,16 @@ Partial Public Class frmNcdAdmin2
         xPaperSize = 900
         ' At 400 dpi, 900 x 600 pixels measures 2.25 x 1.5 inches. DrawImage at 0,0 in PrintPage
         ' sizes the image by this resolution.
+        If img IsNot Nothing Then img.Dispose()
         img = New Bitmap(xPaperSize, yPaperSize)
         'Gets or sets the resolution of the bitmap, in dots per inch, in the horizontal and vertical directions. 
         img.SetResolution(400, 400)
         Dim myg As Graphics = Graphics.FromImage(img)
         ' The offset of 60, 20 pixels is 0.15 x 0.05 inch at 400 dpi.
-        myg.DrawString(QuickPrintBox.Text, QuickPrintBox.Font, New SolidBrush(Color.Black), New PointF(60, 20))
+        Using textBrush As New SolidBrush(Color.Black)
+            myg.DrawString(QuickPrintBox.Text, QuickPrintBox.Font, textBrush, New PointF(60, 20))
+        End Using
+        myg.Dispose()
         ' PaperSize is in hundredths of an inch, so 150 x 100 is a label 1.5 inches wide and 1
         ' inch tall.
         Dim PaperSize As New Printing.PaperSize("First custom size", 150, 100)

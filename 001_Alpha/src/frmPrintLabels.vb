@@ -27,7 +27,10 @@ Public Class frmPrintLabels
     Private Sub Labels_PrintPage(sender As Object, e As PrintPageEventArgs) Handles Labels.PrintPage
         Dim Img As New Bitmap(900, 600)
         Img.SetResolution(400, 400)
-        Graphics.FromImage(Img).DrawString(LabelText.Text, LabelText.Font, Brushes.Black, New PointF(60, 20))
+        Dim G As Graphics = Graphics.FromImage(Img)
+        G.DrawString(LabelText.Text, LabelText.Font, Brushes.Black, New PointF(60, 20))
+        G.Dispose()
         e.Graphics.DrawImage(Img, 0, 0)
+        Img.Dispose()
     End Sub
 End Class
