@@ -137,27 +137,27 @@ Badcomm:
             ' give 5000, shown as 5 Amps with a bar value of 50.
             Dim chan2 As Integer = ACCurrents(0) * 65536 + ACCurrents(1) * 256 + ACCurrents(2)
             ACC1.Text = (chan2 / 1000).ToString & " Amps"
-            ' A value above the bar Maximum throws, which jumps to nodata and leaves the later
-            ' channels unchanged.
-            AC1.Value = Int(chan2 / 100)
+            ' A value above the bar Maximum is held at the Maximum, so the bar pins while the
+            ' text still shows the reading.
+            AC1.Value = System.Math.Min(Int(chan2 / 100), AC1.Maximum)
             Watts1.Text = ((chan2 / 1000 * SystemVolts.Value).ToString("0.00"))
         End If
         If (ACChannels >= 2) Then
             Dim chan2 As Integer = ACCurrents(3) * 65536 + ACCurrents(4) * 256 + ACCurrents(5)
             ACC2.Text = (chan2 / 1000).ToString & " Amps"
-            AC2.Value = Int(chan2 / 100)
+            AC2.Value = System.Math.Min(Int(chan2 / 100), AC2.Maximum)
             Watts2.Text = ((chan2 / 1000 * SystemVolts.Value).ToString("0.00"))
         End If
         If (ACChannels >= 3) Then
             Dim chan2 As Integer = ACCurrents(6) * 65536 + ACCurrents(7) * 256 + ACCurrents(8)
             ACC3.Text = (chan2 / 1000).ToString & " Amps"
-            AC3.Value = Int(chan2 / 100)
+            AC3.Value = System.Math.Min(Int(chan2 / 100), AC3.Maximum)
             Watts3.Text = ((chan2 / 1000 * SystemVolts.Value).ToString("0.00"))
         End If
         If (ACChannels >= 4) Then
             Dim chan2 As Integer = ACCurrents(9) * 65536 + ACCurrents(10) * 256 + ACCurrents(11)
             ACC4.Text = (chan2 / 1000).ToString & " Amps"
-            AC4.Value = Int(chan2 / 100)
+            AC4.Value = System.Math.Min(Int(chan2 / 100), AC4.Maximum)
             Watts4.Text = ((chan2 / 1000 * SystemVolts.Value).ToString("0.00"))
         End If
 nodata:
@@ -174,27 +174,27 @@ nodata:
         Dim Overhead As Decimal
         Overhead = 0.00277777777D
         ' The sum reads the displayed text, so an empty box counts as 0 and hidden channels gain
-        ' only Overhead each 10 s tick. At 600.00 W shown, WattHours1 grows by about 600.0028.
-        WattHours1 = WattHours1 + (Val(Watts1.Text) + Overhead)
+        ' nothing each 10 s tick. At 600.00 W shown, WattHours1 grows by about 1.6667.
+        WattHours1 = WattHours1 + (Val(Watts1.Text) * Overhead)
         Dim TempWH As Decimal
         TempWH = WattHours1 / 1000
         KWH1.Text = TempWH.ToString("0.000")
         ' Cost uses the kWh rounded to three places: 1.200 kWh at 0.1039 gives 0.12.
         Cost1.Text = (Val(KWH1.Text) * Price.Value).ToString("0.00")
 
-        WattHours2 = WattHours2 + (Val(Watts2.Text) + Overhead)
+        WattHours2 = WattHours2 + (Val(Watts2.Text) * Overhead)
         Dim TempWH2 As Decimal
         TempWH2 = WattHours2 / 1000
         KWH2.Text = TempWH2.ToString("0.000")
         Cost2.Text = (Val(KWH2.Text) * Price.Value).ToString("0.00")
 
-        WattHours3 = WattHours3 + (Val(Watts3.Text) + Overhead)
+        WattHours3 = WattHours3 + (Val(Watts3.Text) * Overhead)
         Dim TempWH3 As Decimal
         TempWH3 = WattHours3 / 1000
         KWH3.Text = TempWH3.ToString("0.000")
         Cost3.Text = (Val(KWH3.Text) * Price.Value).ToString("0.00")
 
-        WattHours4 = WattHours4 + (Val(Watts4.Text) + Overhead)
+        WattHours4 = WattHours4 + (Val(Watts4.Text) * Overhead)
         Dim TempWH4 As Decimal
         TempWH4 = WattHours4 / 1000
         KWH4.Text = TempWH4.ToString("0.000")

@@ -138,8 +138,8 @@ L0:
         Dim cmd() As Byte = NCDLib.Enterprise.Device.PR53_11.ReadCurrent(NCDComponent1, 1, 4)
 
         If cmd IsNot Nothing Then
-            ' Any error here, such as a reading above a bar's Maximum, skips the remaining
-            ' channels and jumps to L0.
+            ' Any error here skips the remaining channels and jumps to L0. A reading above a bar's
+            ' Maximum is held at the Maximum, so the bar pins while the text shows the reading.
             On Error GoTo L0
             If ACChannels >= 1 Then
                 ' Each channel is a 24-bit big-endian count of milliamps. For example, bytes 0,
@@ -147,28 +147,28 @@ L0:
                 Dim Temp1 As Integer = (cmd(0) * 65536) + (cmd(1) * 256) + cmd(2)
                 Dim Volts1 As Integer = Int(Temp1 / 100)
                 ACC1.Text = (Temp1 / 1000).ToString & " Amps"
-                AC1.Value = Volts1
+                AC1.Value = System.Math.Min(Volts1, AC1.Maximum)
                 Watts1.Text = CDbl((Temp1 / 1000) * CDbl(SystemVolts.Value)).ToString("0.00")
             End If
             If ACChannels >= 2 Then
                 Dim Temp2 As Integer = (cmd(3) * 65536) + (cmd(4) * 256) + cmd(5)
                 Dim Volts2 As Integer = Int(Temp2 / 100)
                 ACC2.Text = (Temp2 / 1000).ToString & " Amps"
-                AC2.Value = Volts2
+                AC2.Value = System.Math.Min(Volts2, AC2.Maximum)
                 Watts2.Text = CDbl((Temp2 / 1000) * CDbl(SystemVolts.Value)).ToString("0.00")
             End If
             If ACChannels >= 3 Then
                 Dim Temp3 As Integer = (cmd(6) * 65536) + (cmd(7) * 256) + cmd(8)
                 Dim Volts3 As Integer = Int(Temp3 / 100)
                 ACC3.Text = (Temp3 / 1000).ToString & " Amps"
-                AC3.Value = Volts3
+                AC3.Value = System.Math.Min(Volts3, AC3.Maximum)
                 Watts3.Text = CDbl((Temp3 / 1000) * CDbl(SystemVolts.Value)).ToString("0.00")
             End If
             If ACChannels >= 4 Then
                 Dim Temp4 As Integer = (cmd(9) * 65536) + (cmd(10) * 256) + cmd(11)
                 Dim Volts4 As Integer = Int(Temp4 / 100)
                 ACC4.Text = (Temp4 / 1000).ToString & " Amps"
-                AC4.Value = Volts4
+                AC4.Value = System.Math.Min(Volts4, AC4.Maximum)
                 Watts4.Text = CDbl((Temp4 / 1000) * CDbl(SystemVolts.Value)).ToString("0.00")
             End If
         End If
