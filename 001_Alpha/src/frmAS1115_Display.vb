@@ -21,6 +21,7 @@ Public Class frmAS1115_Display
     End Sub
 
     Private Sub Brightness_Scroll(sender As Object, e As ScrollEventArgs) Handles Brightness.Scroll
+        Brightness.Value = e.NewValue
         If formloading = True Then Exit Sub
 
         If I2CBasic = True Then I2CPortGroup.Visible = False

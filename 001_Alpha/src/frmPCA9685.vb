@@ -45,6 +45,7 @@ Public Class frmPCA9685
     ''' follow the same pattern.
     ''' </summary>
     Private Sub Channel1_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel1.Scroll
+        Channel1.Value = e.NewValue
         ' The label is set before the write, so it shows the new value even if the write fails.
         C1.Text = Channel1.Value
         If Not I2CBasic Then
@@ -56,6 +57,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel2_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel2.Scroll
+        Channel2.Value = e.NewValue
         C2.Text = Channel2.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 2, Channel2.Value)
@@ -67,6 +69,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel3_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel3.Scroll
+        Channel3.Value = e.NewValue
         C3.Text = Channel3.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 3, Channel3.Value)
@@ -78,6 +81,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel4_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel4.Scroll
+        Channel4.Value = e.NewValue
         C4.Text = Channel4.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 4, Channel4.Value)
@@ -89,6 +93,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel5_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel5.Scroll
+        Channel5.Value = e.NewValue
         C5.Text = Channel5.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 5, Channel5.Value)
@@ -100,6 +105,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel6_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel6.Scroll
+        Channel6.Value = e.NewValue
         C6.Text = Channel6.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 6, Channel6.Value)
@@ -111,6 +117,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel7_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel7.Scroll
+        Channel7.Value = e.NewValue
         C7.Text = Channel7.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 7, Channel7.Value)
@@ -122,6 +129,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel8_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel8.Scroll
+        Channel8.Value = e.NewValue
         C8.Text = Channel8.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 8, Channel8.Value)
@@ -133,6 +141,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel9_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel9.Scroll
+        Channel9.Value = e.NewValue
         C9.Text = Channel9.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 9, Channel9.Value)
@@ -144,6 +153,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel10_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel10.Scroll
+        Channel10.Value = e.NewValue
         C10.Text = Channel10.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 10, Channel10.Value)
@@ -155,6 +165,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel11_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel11.Scroll
+        Channel11.Value = e.NewValue
         C11.Text = Channel11.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 11, Channel11.Value)
@@ -166,6 +177,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel12_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel12.Scroll
+        Channel12.Value = e.NewValue
         C12.Text = Channel12.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 12, Channel12.Value)
@@ -177,6 +189,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel13_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel13.Scroll
+        Channel13.Value = e.NewValue
         C13.Text = Channel13.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 13, Channel13.Value)
@@ -188,6 +201,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel14_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel14.Scroll
+        Channel14.Value = e.NewValue
         C14.Text = Channel14.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 14, Channel14.Value)
@@ -199,6 +213,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel15_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel15.Scroll
+        Channel15.Value = e.NewValue
         C15.Text = Channel15.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 15, Channel15.Value)
@@ -210,6 +225,7 @@ Public Class frmPCA9685
     End Sub
 
     Private Sub Channel16_Scroll(sender As Object, e As System.Windows.Forms.ScrollEventArgs) Handles Channel16.Scroll
+        Channel16.Value = e.NewValue
         C16.Text = Channel16.Value
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9685.SetChannel(NCDComponent1, Port.Value, Address1.Value, 16, Channel16.Value)

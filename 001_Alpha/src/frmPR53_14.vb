@@ -65,6 +65,7 @@ Public Class frmPR53_14
     ''' </summary>
     Private Sub DAC1_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC1.Scroll
         Dim LocalData As Decimal
+        DAC1.Value = e.NewValue
 
         RAW1.Text = DAC1.Value.ToString()
         LocalData = (DAC1.Value * 0.0025394871794871795)
@@ -76,6 +77,7 @@ Public Class frmPR53_14
 
     Private Sub DAC2_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC2.Scroll
         Dim LocalData As Decimal
+        DAC2.Value = e.NewValue
 
         RAW2.Text = DAC2.Value.ToString()
         LocalData = (DAC2.Value * 0.0025394871794871795)
@@ -87,6 +89,7 @@ Public Class frmPR53_14
 
     Private Sub DAC3_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC3.Scroll
         Dim LocalData As Decimal
+        DAC3.Value = e.NewValue
 
         RAW3.Text = DAC3.Value.ToString()
         LocalData = (DAC3.Value * 0.0025394871794871795)
@@ -98,6 +101,7 @@ Public Class frmPR53_14
 
     Private Sub DAC4_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC4.Scroll
         Dim LocalData As Decimal
+        DAC4.Value = e.NewValue
 
         RAW4.Text = DAC4.Value.ToString()
         LocalData = (DAC4.Value * 0.0025394871794871795)

@@ -80,6 +80,7 @@ Public Class frmPR53_25
     End Sub
 
     Private Sub DAC1_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC1.Scroll
+        DAC1.Value = e.NewValue
         RAW3.Text = DAC1.Value.ToString()
         Real3.Text = String.Format("{0:0.000}", CDec(DAC1.Value * 0.0025394871794871795)) & "V"
         Call PR53_25.SetOutputs(NCDComponent1, 1, 1, DAC1.Value)
@@ -87,6 +88,7 @@ Public Class frmPR53_25
     End Sub
 
     Private Sub DAC2_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC2.Scroll
+        DAC2.Value = e.NewValue
         RAW4.Text = DAC2.Value.ToString()
         Real4.Text = String.Format("{0:0.000}", CDec(DAC2.Value * 0.0025394871794871795)) & "V"
         Call PR53_25.SetOutputs(NCDComponent1, 2, 2, DAC2.Value)

@@ -59,6 +59,7 @@ Public Class frmPR53_33
     End Sub
 
     Private Sub DAC1_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC1.Scroll
+        DAC1.Value = e.NewValue
         RAW1.Text = DAC1.Value.ToString
         Real1.Text = String.Format("{0:0.000}", DAC1.Value * Multiplier) & "mA"
 
@@ -67,6 +68,7 @@ Public Class frmPR53_33
     End Sub
 
     Private Sub DAC2_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC2.Scroll
+        DAC2.Value = e.NewValue
         RAW2.Text = DAC2.Value.ToString
         Real2.Text = String.Format("{0:0.000}", DAC2.Value * Multiplier) & "mA"
 
@@ -75,6 +77,7 @@ Public Class frmPR53_33
     End Sub
 
     Private Sub DAC3_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC3.Scroll
+        DAC3.Value = e.NewValue
         RAW3.Text = DAC3.Value.ToString
         Real3.Text = String.Format("{0:0.000}", DAC3.Value * Multiplier) & "mA"
 
@@ -83,6 +86,7 @@ Public Class frmPR53_33
     End Sub
 
     Private Sub DAC4_Scroll(sender As Object, e As ScrollEventArgs) Handles DAC4.Scroll
+        DAC4.Value = e.NewValue
         RAW4.Text = DAC4.Value.ToString
         Real4.Text = String.Format("{0:0.000}", DAC4.Value * Multiplier) & "mA"
 

@@ -193,6 +193,7 @@ Public Class frmBinaryEditor
     End Sub
 
     Private Sub Scroll_Scroll(sender As Object, e As ScrollEventArgs) Handles Scroll.Scroll
+        Scroll.Value = e.NewValue
         ' GPIO must be updated first because PushValue reads it.
         GPIO = Scroll.Value
         Call PushValue()
