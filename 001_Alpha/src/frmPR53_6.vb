@@ -28,8 +28,8 @@ Public Class frmPR53_6
 
             If _tempdata IsNot Nothing Then
 
-                ' A reply shorter than 3 bytes leaves the previous readings on screen.
-                If _tempdata.Length < 3 Then Exit Sub
+                ' A reply shorter than 8 bytes leaves the previous readings on screen.
+                If _tempdata.Length < 8 Then Exit Sub
 
                 'Poll data
 

@@ -17,10 +17,10 @@ Public Class frmPR53_6
     Public Sub RefreshUI()
         Dim returnBytes() As Byte
         ' The reply holds two bytes per channel, channel 1 first, so indexes 0 to 7 are read
-        ' below; Nothing leaves the previous values on screen.
+        ' below; Nothing or a reply shorter than 8 bytes leaves the previous values on screen.
         returnBytes = CType(Enterprise.Device.PR53_6.ReadInputs(NCDComponent1, 1, 4, ScaleSetting), Byte())
 
-        If Not returnBytes Is Nothing Then
+        If Not returnBytes Is Nothing AndAlso returnBytes.Length >= 8 Then
             'Raw 4 data
             RAW1.Text = Enterprise.Device.PR53_6.RawValue(returnBytes(0), returnBytes(1))
             RAW2.Text = Enterprise.Device.PR53_6.RawValue(returnBytes(2), returnBytes(3))

@@ -10,10 +10,10 @@ Public Class frmPR53_7
     Public Sub RefreshUI()
         Dim data As Byte()
         ' Reads channels 1 to 4 at the current gain. Each channel comes back as two bytes, so
-        ' channel n uses data(2n-2) and data(2n-1). When Nothing comes back, the boxes and bars
-        ' keep their last readings.
+        ' channel n uses data(2n-2) and data(2n-1). When Nothing or fewer than 8 bytes come back,
+        ' the boxes and bars keep their last readings.
         data = CType(NCDLib.Enterprise.Device.PR53_7.ReadInputs(NCDComponent1, 1, 4, ScaleSetting), Byte())
-        If Not data Is Nothing Then
+        If Not data Is Nothing AndAlso data.Length >= 8 Then
             RAW1.Text = NCDLib.Enterprise.Device.PR53_7.RawValue(data(0), data(1))
             RAW2.Text = NCDLib.Enterprise.Device.PR53_7.RawValue(data(2), data(3))
             RAW3.Text = NCDLib.Enterprise.Device.PR53_7.RawValue(data(4), data(5))
