@@ -22,6 +22,7 @@ Public Class frmPR53_7
             ' Four channels at two bytes each need eight bytes; a shorter reply is skipped and the
             ' previous readings stay on screen.
             If recvBuffer.Length < 8 Then
+                GetTXRXData()
                 Exit Sub
             End If
             'Displaying raw and value  
