@@ -274,6 +274,7 @@ Public Class frmPWM8x_Quality
             Pause.Text = "Resume PWM Test"
         Else
             Pause.Text = "Pause PWM Test"
+            Timer1.Enabled = True
         End If
     End Sub
 
