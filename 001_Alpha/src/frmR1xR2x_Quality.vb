@@ -136,11 +136,16 @@ Public Class frmR1xR2x_Quality
         ' The button caption doubles as the pause flag, so this literal must match the text set in
         ' Pause_Click.
         If Pause.Text = "Resume Relay Test" Then
+            Timer1.Enabled = True
             Exit Sub
         End If
         ' Relay counts through 0..N for the selected size and wraps to 0, moving to the next bank.
         ' With 2 Relay it sends 1, 2, 0, 1, ...
         Relay += 1
+        If Relay > 8 Then
+            Relay = 0
+            AdvanceBank()
+        End If
         If Relay1.Checked = True Then
             If Relay > 1 Then
                 Relay = 0
@@ -149,6 +154,12 @@ Public Class frmR1xR2x_Quality
         End If
         If Relay2.Checked = True Then
             If Relay > 2 Then
+                Relay = 0
+                AdvanceBank()
+            End If
+        End If
+        If Relay4.Checked = True Then
+            If Relay > 4 Then
                 Relay = 0
                 AdvanceBank()
             End If

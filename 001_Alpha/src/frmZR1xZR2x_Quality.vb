@@ -141,11 +141,19 @@ Public Class frmZR1xZR2x_Quality
         ' Relay wraps past 1 for the 1-relay choice (0,1,…) and past 2 for the 2-relay choice
         ' (0,1,2,…), advancing the bank on each wrap.
         Relay = Relay + 1
+        If Relay > 8 Then
+            Relay = 0
+            AdvanceBank()
+        End If
         If Relay1.Checked = True AndAlso Relay > 1 Then
                 Relay = 0
                 AdvanceBank()
             End If
         If Relay2.Checked = True AndAlso Relay > 2 Then
+                Relay = 0
+                AdvanceBank()
+            End If
+        If Relay4.Checked = True AndAlso Relay > 4 Then
                 Relay = 0
                 AdvanceBank()
             End If
