@@ -40,6 +40,7 @@ Public Class frmR8xR4x_Quality
         If RelaysSelected = 16 Then Relay16.Checked = True
         If RelaysSelected = 24 Then Relay24.Checked = True
         If RelaysSelected = 32 Then Relay32.Checked = True
+        If RelaysSelected = 40 Then Relay40.Checked = True
         If RelaysSelected = 48 Then Relay48.Checked = True
         If RelaysSelected = 56 Then Relay56.Checked = True
         If RelaysSelected = 64 Then Relay64.Checked = True
@@ -253,30 +254,37 @@ Public Class frmR8xR4x_Quality
     ''' </summary>
     Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles Relay16.CheckedChanged
         TestBanks.Value = 2
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles Relay24.CheckedChanged
         TestBanks.Value = 3
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton3_CheckedChanged(sender As Object, e As EventArgs) Handles Relay32.CheckedChanged
         TestBanks.Value = 4
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton4_CheckedChanged(sender As Object, e As EventArgs) Handles Relay40.CheckedChanged
         TestBanks.Value = 5
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton5_CheckedChanged(sender As Object, e As EventArgs) Handles Relay48.CheckedChanged
         TestBanks.Value = 6
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton6_CheckedChanged(sender As Object, e As EventArgs) Handles Relay56.CheckedChanged
         TestBanks.Value = 7
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub RadioButton7_CheckedChanged(sender As Object, e As EventArgs) Handles Relay64.CheckedChanged
         TestBanks.Value = 8
+        GroupBox1.Enabled = True
     End Sub
 
     Private Sub Label14_Click(sender As Object, e As EventArgs) Handles Label14.Click
@@ -294,6 +302,7 @@ Public Class frmR8xR4x_Quality
             Pause.Text = "Resume Relay Test"
         Else
             Pause.Text = "Pause Relay Test"
+            Timer1.Enabled = True
         End If
     End Sub
 
