@@ -103,7 +103,7 @@ Public Class frmRelayMapSetting
         GPIO = BinaryCalculator()
         Debug.Print("OK      GPIO: " + GPIO.ToString)
 
-        typeSelected = BankDriver.SelectedText()
+        typeSelected = BankDriver.Text
 
     End Sub
     Private Sub BankDriver_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles BankDriver.SelectedIndexChanged
