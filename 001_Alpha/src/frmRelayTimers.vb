@@ -44,21 +44,21 @@ Public Class frmRelayTimers
             CellData(3, counter, NCDLib.Enterprise.ProXR.Menu.GetDescription(RowValue))
         Next
 
-        ' Each stored byte must fit its control's range (minutes 0 to 59, quarter seconds 0 to
+        ' Each stored byte is capped to its control's maximum (minutes 0 to 59, quarter seconds 0 to
         ' 239, length 0 to 8), because NumericUpDown rejects a Value outside Minimum..Maximum.
         ' Each assignment also fires RefreshUI, which rewrites the grid from the controls.
-        SetHours.Value = CInt(templist(1))
-        SetMinutes.Value = CInt(templist(2))
-        SetSeconds.Value = CInt(templist(3))
-        CommandLength.Value = CInt(templist(7))
-        Command1.Value = CInt(templist(8))
-        Command2.Value = CInt(templist(9))
-        Command3.Value = CInt(templist(10))
-        Command4.Value = CInt(templist(11))
-        Command5.Value = CInt(templist(12))
-        Command6.Value = CInt(templist(13))
-        Command7.Value = CInt(templist(14))
-        Command8.Value = CInt(templist(15))
+        SetHours.Value = System.Math.Min(CDec(templist(1)), SetHours.Maximum)
+        SetMinutes.Value = System.Math.Min(CDec(templist(2)), SetMinutes.Maximum)
+        SetSeconds.Value = System.Math.Min(CDec(templist(3)), SetSeconds.Maximum)
+        CommandLength.Value = System.Math.Min(CDec(templist(7)), CommandLength.Maximum)
+        Command1.Value = System.Math.Min(CDec(templist(8)), Command1.Maximum)
+        Command2.Value = System.Math.Min(CDec(templist(9)), Command2.Maximum)
+        Command3.Value = System.Math.Min(CDec(templist(10)), Command3.Maximum)
+        Command4.Value = System.Math.Min(CDec(templist(11)), Command4.Maximum)
+        Command5.Value = System.Math.Min(CDec(templist(12)), Command5.Maximum)
+        Command6.Value = System.Math.Min(CDec(templist(13)), Command6.Maximum)
+        Command7.Value = System.Math.Min(CDec(templist(14)), Command7.Maximum)
+        Command8.Value = System.Math.Min(CDec(templist(15)), Command8.Maximum)
 
         ' Byte 0 holds the mode flags: bit 7 (128) auto start, bit 6 (64) auto restart, bit 0 (1)
         ' pause.

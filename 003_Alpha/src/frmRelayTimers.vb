@@ -58,12 +58,12 @@ Public Class frmRelayTimers
             Loop Until J > 15
 
             ' A stored byte above a control's Maximum (59 for minutes, 239 for quarter seconds, 8
-            ' for length) makes the assignment throw.
+            ' for length) is shown as that Maximum.
             SetHours.Value = SixteenBytes(1)
-            SetMinutes.Value = SixteenBytes(2)
-            SetSeconds.Value = SixteenBytes(3)
+            SetMinutes.Value = System.Math.Min(CDec(SixteenBytes(2)), SetMinutes.Maximum)
+            SetSeconds.Value = System.Math.Min(CDec(SixteenBytes(3)), SetSeconds.Maximum)
 
-            CommandLength.Value = SixteenBytes(7)
+            CommandLength.Value = System.Math.Min(CDec(SixteenBytes(7)), CommandLength.Maximum)
 
             Command1.Value = SixteenBytes(8)
             Command2.Value = SixteenBytes(9)
