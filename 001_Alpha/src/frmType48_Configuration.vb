@@ -24,6 +24,10 @@ Public Class frmType48_Configuration
 
     Private Sub frmType48_Configuration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        ' Timer1_Tick compares against this array. Its first tick comes 3000 ms after Start, so
+        ' the array is filled by then.
+        SensorAddressArray = ConvertStringAddressToArray(SensorAddress)
+
         ' With Bypass set, the sensor is taken to be in configuration mode already and polling is
         ' skipped.
         If Bypass = False Then
@@ -36,10 +40,6 @@ Public Class frmType48_Configuration
             ConfigSettings.Visible = True
             ReadConfig()
         End If
-
-        ' Timer1_Tick compares against this array. Its first tick comes 3000 ms after Start, so
-        ' the array is filled by then.
-        SensorAddressArray = ConvertStringAddressToArray(SensorAddress)
 
         ' Until this line Broadcast_CheckedChanged returns at once, so values set during load do
         ' not rewrite the address fields.
@@ -634,9 +634,9 @@ Public Class frmType48_Configuration
                     End If
                 End If
             End If
-            ' The group is hidden whether or not the write succeeded. The Visible check above then
-            ' skips the key on a later click.
-            EncryptionGroup.Visible = False
+            ' With no key to write the group is hidden here. A failed write leaves it shown, so a
+            ' later click sends the key again.
+            If EncryptionKey.TextLength = 0 Then EncryptionGroup.Visible = False
         Else
             EncryptionGroup.Visible = False
         End If

@@ -345,8 +345,8 @@ Public Class frmSensorConfiguration
                 Me.Refresh()
             End If
         End If
-        ' A key is sent only if the text was edited and is not empty. The group is hidden after
-        ' this pass whether or not the write succeeded.
+        ' A key is sent only if the text was edited and is not empty. A failed write leaves the
+        ' group shown, so a later click sends the key again.
         If EncryptionChanged Then
             If EncryptionKey.TextLength > 0 Then
                 If (EncryptionKey.TextLength And 1) = 1 Then
@@ -379,7 +379,7 @@ Public Class frmSensorConfiguration
                     End If
                 End If
             End If
-            EncryptionGroup.Visible = False
+            If EncryptionKey.TextLength = 0 Then EncryptionGroup.Visible = False
         Else
             EncryptionGroup.Visible = False
         End If
