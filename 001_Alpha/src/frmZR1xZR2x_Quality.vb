@@ -266,6 +266,7 @@ Public Class frmZR1xZR2x_Quality
         Else
 
             Pause.Text = "Pause Relay Test"
+            Timer1.Enabled = True
         End If
     End Sub
 
