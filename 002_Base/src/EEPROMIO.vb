@@ -5,7 +5,7 @@ Imports System.Reflection
 Partial Public Class NCDLib
     Partial Public Class EEPROMIO
 
-        Private Const Filter As String = "NCD EEPROM FILES(*.ncd)|*.ncd|All Files(*.*)|(*.*)"
+        Private Const Filter As String = "NCD EEPROM FILES(*.ncd)|*.ncd|All Files(*.*)|*.*"
         Private Const DefaultFilename As String = "EEPROM.ncd"
 
         ''' <summary>
@@ -52,7 +52,7 @@ Partial Public Class NCDLib
         Public Sub SaveFile(ByVal filename As String, ByVal data As Byte())
             Try
                 '- open our file for writing...
-                Dim writer As New BinaryWriter(File.Open(filename, FileMode.Create))
+                Using writer As New BinaryWriter(File.Open(filename, FileMode.Create))
 
                 Const version As Integer = 1
                 Dim numOfBytes As Integer = data.Length
@@ -73,6 +73,7 @@ Partial Public Class NCDLib
 
                 writer.Flush()
                 writer.Close()
+                End Using
                 ' This dumps Me.EEPROM, not the data argument.
                 DumpEEPROM()
 
@@ -99,7 +100,7 @@ Partial Public Class NCDLib
 
             Try
                 '- open our file for reading...
-                Dim reader As New BinaryReader(File.Open(filename, FileMode.Open))
+                Using reader As New BinaryReader(File.Open(filename, FileMode.Open))
 
                 Dim version As Integer = reader.ReadInt32()
                 Dim numOfBytes As Integer = reader.ReadInt32()
@@ -113,6 +114,7 @@ Partial Public Class NCDLib
                 End If
 
                 reader.Close()
+                End Using
 
             Catch e As Exception
                 Throw New Exception("Corrupt NCD File")
@@ -147,7 +149,7 @@ Partial Public Class NCDLib
             Dim x As Integer = 0
             For x = 0 To Me.EEPROM.Length - 1
                 Debug.Write(Math.DecToHexString(Me.EEPROM(x)) & " ")
-                If x Mod 16 = 0 Then Debug.WriteLine("")
+                If (x + 1) Mod 16 = 0 Then Debug.WriteLine("")
             Next
             Debug.Print("end dump")
         End Sub
