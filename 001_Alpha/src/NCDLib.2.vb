@@ -29,7 +29,7 @@ Partial Public Class NCDLib
                     Command.Add(Asc("B"))
 
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
-                    If answer.Valid Then
+                    If answer.Valid AndAlso answer.CompleteFrame(7) = 0 Then
                         ID = answer.CompleteFrame(8)
                     End If
 
@@ -55,7 +55,7 @@ Partial Public Class NCDLib
                     Command.Add(Asc("D"))
 
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
-                    If answer.Valid Then
+                    If answer.Valid AndAlso answer.CompleteFrame(7) = 0 Then
                         ' Index 8 is passed as the high byte and 9 as the low byte, the same
                         ' order SetPanID sends GetMSB and GetLSB in.
                         value = NCDLib.Math.MSBLSB(answer.CompleteFrame(8), answer.CompleteFrame(9))
@@ -83,7 +83,7 @@ Partial Public Class NCDLib
                     Command.Add(Asc("P"))
 
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
-                    If answer.Valid Then
+                    If answer.Valid AndAlso answer.CompleteFrame(7) = 0 Then
                         value = answer.CompleteFrame(8)
                     End If
                     Return value
@@ -107,7 +107,7 @@ Partial Public Class NCDLib
                     Command.Add(Asc("E"))
 
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
-                    If answer.Valid Then
+                    If answer.Valid AndAlso answer.CompleteFrame(7) = 0 Then
                         ' Only a byte of exactly 1 counts as enabled. Any other value, or no
                         ' valid reply, returns False.
                         If answer.CompleteFrame(8) = 1 Then
@@ -184,7 +184,7 @@ Partial Public Class NCDLib
                     Dim answer As ResponseData = CommandSend(_ncd, Command)
                     ' An invalid reply leaves all four bytes at zero, which looks the same as
                     ' an address that was never set.
-                    If answer.Valid Then
+                    If answer.Valid AndAlso answer.CompleteFrame(7) = 0 Then
                         value(0) = answer.CompleteFrame(8)
                         value(1) = answer.CompleteFrame(9)
                         value(2) = answer.CompleteFrame(10)
@@ -349,14 +349,19 @@ Partial Public Class NCDLib
                                     Return value
                                 End If
                             Next
-                            ' The received checksum is kept as the last byte of CompleteFrame,
-                            ' and Valid does not depend on its value.
+                            ' The received checksum is kept as the last byte of CompleteFrame;
+                            ' the type, data and checksum bytes must sum to FF.
                             Dim cs As Integer = _ncd.ReadByte
                             If cs = -1 Then
                                 Return value
                             Else
                                 response.Add(cs)
                             End If
+                            sum = 0
+                            For i = 3 To response.Count - 1
+                                sum += response(i)
+                            Next
+                            If (sum Mod 256) <> 255 Then Return value
 
                             ' CompleteFrame holds the whole reply: 0x7E at index 0, length at
                             ' 1 and 2, type at 3. The query functions read their values from
@@ -465,6 +470,11 @@ Partial Public Class NCDLib
                             Else
                                 response.Add(cs)
                             End If
+                            sum = 0
+                            For i = 3 To response.Count - 1
+                                sum += response(i)
+                            Next
+                            If (sum Mod 256) <> 255 Then Return value
 
                             Dim daddr(0 To 7) As Byte
                             For index = 0 To 7

@@ -108,7 +108,7 @@ Partial Public Class NCDLib
                     Command.Add(AscW("D"))  'Command Name
 
                     CommandSend(_ncd, Command)                                                                      'Call the send command subrutine
-                    If S3B_API.ResponseData.Valid Then                                                              'Checks for a valid response
+                    If S3B_API.ResponseData.Valid AndAlso S3B_API.ResponseData.CompleteFrame(7) = 0 Then            'Checks for a valid response
                         ' CompleteFrame(8) and (9) are the fifth and sixth bytes after the
                         ' response type at index 3. An invalid response returns 0, which cannot be
                         ' told apart from a Pan ID of 0.
@@ -130,7 +130,7 @@ Partial Public Class NCDLib
                     Command.Add(AscW("P"))  'Command Name
 
                     CommandSend(_ncd, Command)                                                                      'Call the send command subrutine
-                    If S3B_API.ResponseData.Valid Then
+                    If S3B_API.ResponseData.Valid AndAlso S3B_API.ResponseData.CompleteFrame(7) = 0 Then
                         ' Only the single byte at index 8 is taken, and an invalid response
                         ' returns 0.
                         _Preamble = S3B_API.ResponseData.CompleteFrame(8)
@@ -151,7 +151,7 @@ Partial Public Class NCDLib
                     Command.Add(AscW("E"))  'Command Name
 
                     CommandSend(_ncd, Command)                                                                      'Call the send command subrutine
-                    If S3B_API.ResponseData.Valid Then
+                    If S3B_API.ResponseData.Valid AndAlso S3B_API.ResponseData.CompleteFrame(7) = 0 Then
                         ' Only a value of exactly 1 counts as enabled. Any other value, or an
                         ' invalid response, returns False.
                         If S3B_API.ResponseData.CompleteFrame(8) = 1 Then _Encryption = True
@@ -172,7 +172,7 @@ Partial Public Class NCDLib
                     Command.Add(AscW("H"))  'Command Name
 
                     CommandSend(_ncd, Command)                                                                      'Call the send command subrutine
-                    If S3B_API.ResponseData.Valid Then                                                              'Checks for a valid response
+                    If S3B_API.ResponseData.Valid AndAlso S3B_API.ResponseData.CompleteFrame(7) = 0 Then            'Checks for a valid response
                         ' Four bytes from indices 8 to 11 are taken in order. On an invalid
                         ' response, the array comes back as four zero bytes.
                         _Address(0) = S3B_API.ResponseData.CompleteFrame(8)
@@ -196,7 +196,7 @@ Partial Public Class NCDLib
                     Command.Add(AscW("L"))  'Command Name
 
                     CommandSend(_ncd, Command)                                                                      'Call the send command subrutine
-                    If S3B_API.ResponseData.Valid Then                                                              'Checks for a valid response
+                    If S3B_API.ResponseData.Valid AndAlso S3B_API.ResponseData.CompleteFrame(7) = 0 Then            'Checks for a valid response
                         ' Same layout as GetDestinationHigh; an invalid response returns four zero
                         ' bytes.
                         _Address(0) = S3B_API.ResponseData.CompleteFrame(8)
@@ -305,6 +305,11 @@ Partial Public Class NCDLib
                         Dim check As Integer = _ncd.ReadByte
                         If check = -1 Then Return response                                                                  'Reading in the checksum
                         ByteArray.Add(check)
+                        Checksum = 0
+                        For x As Integer = 3 To ByteArray.Count - 1                                                         'The type, data and checksum bytes must sum to FF
+                            Checksum += ByteArray.Item(x)
+                        Next
+                        If (Checksum Mod 256) <> 255 Then Return response
 
                         ' The frame is the start byte, two length bytes, the type, DataSize - 1
                         ' data bytes and the checksum, which makes DataSize + 4 bytes. A DataSize
@@ -406,6 +411,11 @@ Partial Public Class NCDLib
                         Dim check As Integer = _ncd.ReadByte
                         If check = -1 Then Return response                                                              'Reading in the checksum
                         ByteArray.Add(check)
+                        Checksum = 0
+                        For x As Integer = 3 To ByteArray.Count - 1                                                     'The type, data and checksum bytes must sum to FF
+                            Checksum += ByteArray.Item(x)
+                        Next
+                        If (Checksum Mod 256) <> 255 Then Return response
 
                         ' When control reaches here, the address loop has read exactly eight
                         ' bytes, so Item(0) to Item(7) exist.
