@@ -262,6 +262,7 @@ Partial Public Class NCDLib
 
                 Catch
                     System.Diagnostics.Debug.Print("Communication Error.")
+                    _EEPROM = Nothing
                     retry = 2
                 End Try
 
@@ -321,6 +322,7 @@ Partial Public Class NCDLib
 
                 Catch
                     System.Diagnostics.Debug.Print("Communication Error.")
+                    _EEPROM = Nothing
                     retry = 2
                 End Try
 
