@@ -107,11 +107,12 @@ Partial Public Class NCDLib
             Return Nothing
         End If
         LastRecString += GetShowString(chksum)
-        ' The result has length + 1 slots. Index 0 holds the payload length and indexes 1 to
+        If ((chksumTotal + chksum) And &HFF) <> &HFF Then Return Nothing
+        ' The result has length + 1 slots. Index 0 holds the low byte of the payload length and indexes 1 to
         ' length hold the payload, so a frame with MSB 0 and LSB 16 returns 17 bytes. The
         ' checksum byte is shown in LastRecString but is not returned.
         Dim ReturnBytes(length) As Byte
-        ReturnBytes(0) = length
+        ReturnBytes(0) = CByte(length And &HFF)
         For I = 1 To length
             ReturnBytes(I) = ReadValues.Item(I)
         Next I
