@@ -143,7 +143,8 @@ Partial Public Class NCDLib
         End Function
         Public Class Device
             ''' <summary>
-            ''' Multiplies Raw by a step chosen per type and resolution, using Decimal. Type must
+            ''' Multiplies Raw by a step chosen per type and resolution and divides by the amplifier
+            ''' gain, 2 ^ Gain, using Decimal. Type must
             ''' match one of the strings exactly; any other type returns an empty string. A
             ''' Resolution outside 0..2 leaves the step at 0, so the readout is 0.
             ''' </summary>
@@ -157,7 +158,7 @@ Partial Public Class NCDLib
                     If Resolution = 2 Then NBR = 0.00068
                     ' Raw 1000 at Resolution 2 gives 1000 × 0.00068, about 0.68 mA. The text uses
                     ' the current culture's decimal separator.
-                    Dim Readout As Decimal = Decimal.Multiply(CType(Raw, Decimal), NBR)
+                    Dim Readout As Decimal = Decimal.Divide(Decimal.Multiply(CType(Raw, Decimal), NBR), CDec(2 ^ Gain))
                     Return Readout.ToString + " mA"
                 End If
                 If Type = "0-20mA" Then
@@ -165,7 +166,7 @@ Partial Public Class NCDLib
                     If Resolution = 0 Then NBR = 0.0107
                     If Resolution = 1 Then NBR = 0.0027
                     If Resolution = 2 Then NBR = 0.00068
-                    Dim Readout As Decimal = Decimal.Multiply(CType(Raw, Decimal), NBR)
+                    Dim Readout As Decimal = Decimal.Divide(Decimal.Multiply(CType(Raw, Decimal), NBR), CDec(2 ^ Gain))
                     Return Readout.ToString + " mA"
                 End If
                 If Type = "0-40mA" Then
@@ -173,7 +174,7 @@ Partial Public Class NCDLib
                     If Resolution = 0 Then NBR = 0.0216
                     If Resolution = 1 Then NBR = 0.0054
                     If Resolution = 2 Then NBR = 0.00134
-                    Dim Readout As Decimal = Decimal.Multiply(CType(Raw, Decimal), NBR)
+                    Dim Readout As Decimal = Decimal.Divide(Decimal.Multiply(CType(Raw, Decimal), NBR), CDec(2 ^ Gain))
                     Return Readout.ToString + " mA"
                 End If
                 ' The voltage types follow the same scheme: Raw 2000 at Resolution 1 on 0-5V gives
@@ -183,7 +184,7 @@ Partial Public Class NCDLib
                     If Resolution = 0 Then NBR = 0.0049
                     If Resolution = 1 Then NBR = 0.00122
                     If Resolution = 2 Then NBR = 0.00031
-                    Dim Readout As Decimal = Decimal.Multiply(CType(Raw, Decimal), NBR)
+                    Dim Readout As Decimal = Decimal.Divide(Decimal.Multiply(CType(Raw, Decimal), NBR), CDec(2 ^ Gain))
                     Return Readout.ToString + " V"
                 End If
                 If Type = "0-10V ADC" Then
@@ -191,7 +192,7 @@ Partial Public Class NCDLib
                     If Resolution = 0 Then NBR = 0.0098
                     If Resolution = 1 Then NBR = 0.00244
                     If Resolution = 2 Then NBR = 0.00061
-                    Dim Readout As Decimal = Decimal.Multiply(CType(Raw, Decimal), NBR)
+                    Dim Readout As Decimal = Decimal.Divide(Decimal.Multiply(CType(Raw, Decimal), NBR), CDec(2 ^ Gain))
                     Return Readout.ToString + " V"
                 End If
                 If Type = "0-20V ADC" Then
