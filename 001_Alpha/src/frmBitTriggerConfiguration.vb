@@ -12,6 +12,7 @@ Public Class frmBitTriggerConfiguration
     Public NCDComponent1 As NCDEnterprise.NCDController
     Public FormLoading As Boolean = True
     Public EditLine As Integer = 0
+    Private BlockRead(2) As Boolean
     Private Sub frmBitTriggerConfiguration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim x As Integer = 1
         ' The grid needs 48 rows, three blocks of 16, before FillTableA runs, because CellData
@@ -42,6 +43,7 @@ Public Class frmBitTriggerConfiguration
 
         'BitTriggers:
         TMP = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
+        BlockRead(0) = TMP IsNot Nothing
 
         Dim HexAddress As String
         Dim Y As Integer
@@ -70,6 +72,7 @@ Public Class frmBitTriggerConfiguration
 
         'Trigger Logic Evaluation
         TMP = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 16, 16)
+        BlockRead(1) = TMP IsNot Nothing
 
         If Not TMP Is Nothing Then
             For Y = 0 To 15
@@ -87,6 +90,7 @@ Public Class frmBitTriggerConfiguration
 
         'Macro Addresses
         TMP = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 32, 16)
+        BlockRead(2) = TMP IsNot Nothing
 
         If Not TMP Is Nothing Then
             For Y = 0 To 15
@@ -242,19 +246,19 @@ Public Class frmBitTriggerConfiguration
             ' Blocks that were already written stay written.
             TMP(x) = GetCellData(2, x)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, TMP)
+        If BlockRead(0) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, TMP)
 
 
         For x = 0 To 15
             TMP(x) = GetCellData(2, x + 16)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, TMP)
+        If BlockRead(1) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, TMP)
 
 
         For x = 0 To 15
             TMP(x) = GetCellData(2, x + 32)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, TMP)
+        If BlockRead(2) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, TMP)
 
         ' The grid is re-read so it shows what the device now holds.
         FillTableA()

@@ -5,6 +5,7 @@ Public Class frmBitTriggerConfiguration
 
     Public FormLoading As Boolean = True
     Public EditLine As Integer = 0
+    Private BlockRead(2) As Boolean
     Private Sub frmBitTriggerConfiguration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'each trigger will take up a number of bits in dpend upon the ir type.
         'digital single bits take 1 byte - 8 bits (0-7)
@@ -29,7 +30,9 @@ Public Class frmBitTriggerConfiguration
         Dim eepromdata(15) As Byte
 
         eepromdata = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
-        ' When a read returns Nothing, this block's 16 rows keep whatever they showed before.
+        BlockRead(0) = eepromdata IsNot Nothing
+        ' When a read returns Nothing, this block's 16 rows keep whatever they showed before, and
+        ' Save Bit Trigger does not write that block.
         If eepromdata IsNot Nothing Then
             For i = 0 To 15
                 Dim Address As Double = StartAddress.Value + i
@@ -48,6 +51,7 @@ Public Class frmBitTriggerConfiguration
         End If
 
         eepromdata = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 16, 16)
+        BlockRead(1) = eepromdata IsNot Nothing
         If eepromdata IsNot Nothing Then
             For i = 0 To 15
                 Dim Address As Double = StartAddress.Value + i + 16
@@ -61,6 +65,7 @@ Public Class frmBitTriggerConfiguration
 
         End If
         eepromdata = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 32, 16)
+        BlockRead(2) = eepromdata IsNot Nothing
         If eepromdata IsNot Nothing Then
             For i = 0 To 15
                 Dim Address As Double = StartAddress.Value + i + 32
@@ -154,9 +159,9 @@ Public Class frmBitTriggerConfiguration
                 ' The grid stays disabled until OK or Cancel, so EditLine cannot move while the
                 ' panel is open.
                 DataTable.Enabled = False
-                ' The stored byte must fall within MacroSelection's 0 to 32 range for this
-                ' assignment to be accepted.
-                MacroSelection.Value = GetCellData(2, e.RowIndex)
+                ' A stored byte above MacroSelection's maximum, such as an erased 255, is shown as
+                ' that maximum.
+                MacroSelection.Value = System.Math.Min(CDec(GetCellData(2, e.RowIndex)), MacroSelection.Maximum)
                 Panel1.Visible = True
                 EditLine = e.RowIndex
             End If
@@ -182,15 +187,15 @@ Public Class frmBitTriggerConfiguration
             ' to 255.
             eepromdata(lp) = GetCellData(2, lp)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, eepromdata)
+        If BlockRead(0) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, eepromdata)
         For lp = 0 To 15
             eepromdata(lp) = GetCellData(2, lp + 16)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, eepromdata)
+        If BlockRead(1) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, eepromdata)
         For lp = 0 To 15
             eepromdata(lp) = GetCellData(2, lp + 32)
         Next
-        NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, eepromdata)
+        If BlockRead(2) Then NCDLib.Enterprise.Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, eepromdata)
         ' Re-reading shows the bytes the device now holds rather than the edited grid values.
         FillTableA()
     End Sub

@@ -9,6 +9,7 @@ Public Class frmBitTriggerConfiguration
     Public NCDComponent1 As NCDController
     Public FormLoading As Boolean = True
     Public EditLine As Integer = 0
+    Private BlockRead(2) As Boolean
     Private Sub frmBitTriggerConfiguration_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim x As Integer = 1
         Do
@@ -30,8 +31,9 @@ Public Class frmBitTriggerConfiguration
     Public Sub FillTableA()
         Dim CountSettingsBuffer As Byte() = New Byte(15) {}
         CountSettingsBuffer = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
+        BlockRead(0) = CountSettingsBuffer IsNot Nothing
         ' When a read returns Nothing, that block's rows keep their previous contents, and a later
-        ' save writes those shown values.
+        ' save does not write that block.
         If CountSettingsBuffer IsNot Nothing Then
             For i As Integer = 0 To 15
                 ' For example, address 4629 shows as "4629-1215".
@@ -47,6 +49,7 @@ Public Class frmBitTriggerConfiguration
             Next
         End If
         CountSettingsBuffer = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 16, 16)
+        BlockRead(1) = CountSettingsBuffer IsNot Nothing
         If CountSettingsBuffer IsNot Nothing Then
             For i As Integer = 0 To 15
                 Dim Addr As Double = StartAddress.Value + i + 16
@@ -60,6 +63,7 @@ Public Class frmBitTriggerConfiguration
         End If
 
         CountSettingsBuffer = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value + 32, 16)
+        BlockRead(2) = CountSettingsBuffer IsNot Nothing
         If CountSettingsBuffer IsNot Nothing Then
             For i As Integer = 0 To 15
                 Dim Addr As Double = StartAddress.Value + i + 32
@@ -180,15 +184,15 @@ Public Class frmBitTriggerConfiguration
             ' convert to a byte from 0 to 255.
             Buffer(i) = GetCellData(2, i)
         Next
-        Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, Buffer)
+        If BlockRead(0) Then Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value, Buffer)
         For i As Integer = 0 To 15
             Buffer(i) = GetCellData(2, i + 16)
         Next
-        Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, Buffer)
+        If BlockRead(1) Then Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 16, Buffer)
         For i As Integer = 0 To 15
             Buffer(i) = GetCellData(2, i + 32)
         Next
-        Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, Buffer)
+        If BlockRead(2) Then Setup.EEPROM_Write(NCDComponent1, True, StartAddress.Value + 32, Buffer)
         ' Reads the values back so the grid shows what the device now holds.
         FillTableA()
     End Sub
