@@ -147,6 +147,7 @@ Public Class frmFRAM_Editor
     ''' Column 4 is the Edit button and column 6 the Random button. Only table A has these columns.
     ''' </summary>
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         If e.ColumnIndex = 4 Then
             If GetCellData(4, e.RowIndex) = "Edit" Then
                 Debug.Print("Button clicked")

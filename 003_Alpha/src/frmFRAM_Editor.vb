@@ -161,6 +161,7 @@ Public Class frmFRAM_Editor
     End Sub
 
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
+        If e.RowIndex < 0 Then Exit Sub
         'Buttons
         If e.ColumnIndex = 4 Then
             If GetCellData(4, e.RowIndex) = "Edit" Then
