@@ -136,16 +136,19 @@ Public Class frmLimiterConfiguration
     Private Sub SaveLimiter_Click(sender As Object, e As EventArgs) Handles SaveLimiter.Click
         Dim MemoryLocation As Byte()
         ReDim MemoryLocation(15)
+        Dim Current As Byte() = Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
         Dim Y As Integer = 0
         Do
             ' The block is built from the Data column, so bytes the form has no control for are
-            ' written back as shown, including values typed into the grid. Nothing is written if a
-            ' cell is empty or holds a value outside 0-255.
+            ' written back as shown, including values typed into the grid, except bytes 0-3, which
+            ' are taken from the device when it can be read. Nothing is written if a cell is empty
+            ' or holds a value outside 0-255.
             Try
                 MemoryLocation(Y) = CByte(GetCellData(2, Y))
             Catch ex As Exception
                 Exit Sub
             End Try
+            If Y <= 3 And Current IsNot Nothing Then MemoryLocation(Y) = Current(Y)
             Y += 1
         Loop Until Y >= 16
 

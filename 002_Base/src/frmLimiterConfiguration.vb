@@ -98,10 +98,16 @@ Public Class frmLimiterConfiguration
 
     Private Sub SaveLimiter_Click(sender As Object, e As EventArgs) Handles SaveLimiter.Click
         Dim DataArray(15) As Byte
+        Dim Current() As Byte = EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
         For x = 0 To 15
-            ' The whole block is rebuilt from the grid's Data column. Bytes not set below (0-3 and
-            ' 6-8) are written back as they were last shown.
-            DataArray(x) = GetCellData(2, x)
+            ' The whole block is rebuilt from the grid's Data column. Bytes 0-3 are taken from the
+            ' device when it can be read, and bytes 6-8 are written back as they were last shown.
+            Try
+                DataArray(x) = GetCellData(2, x)
+            Catch ex As Exception
+                Exit Sub
+            End Try
+            If x <= 3 And Current IsNot Nothing Then DataArray(x) = Current(x)
         Next
         DataArray(4) = LimiterType.SelectedIndex
         DataArray(5) = LimiterResolution.SelectedIndex
@@ -119,9 +125,9 @@ Public Class frmLimiterConfiguration
 
     Private Sub UpperLimit_ValueChanged(sender As Object, e As EventArgs) Handles UpperLimit.ValueChanged
         If UpperLimit.Value > LowerLimit.Value Then Exit Sub
-        ' Setting Value here re-enters this handler. The upper limit keeps rising by one until it
-        ' is above the lower limit.
-        UpperLimit.Value = Limit_Value(UpperLimit.Value + 1, 0, MaxSensor)
+        ' Setting Value here re-enters this handler. The upper limit is moved to one above the
+        ' lower limit.
+        UpperLimit.Value = Limit_Value(LowerLimit.Value + 1, 0, MaxSensor)
     End Sub
 
     Private Sub LowerLimit_ValueChanged(sender As Object, e As EventArgs) Handles LowerLimit.ValueChanged

@@ -125,16 +125,19 @@ Public Class frmLimiterConfiguration
     Private Sub SaveLimiter_Click(sender As Object, e As EventArgs) Handles SaveLimiter.Click
         'Save the limiter values to the EEPROM
         Dim ArrayOfData(15) As Byte
+        Dim Current() As Byte = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
 
         'Load up the data array for sending
         For y As Integer = 0 To 15
-            ' Bytes not set below (0-3 and 6-8) go back to the controller as last shown in the
-            ' Data column. Nothing is written if a cell is empty or holds a value outside 0-255.
+            ' Bytes 0-3 are taken from the controller when it can be read, and bytes 6-8 go back
+            ' as last shown in the Data column. Nothing is written if a cell is empty or holds a
+            ' value outside 0-255.
             Try
                 ArrayOfData(y) = GetCellData(2, y)
             Catch ex As Exception
                 Exit Sub
             End Try
+            If y <= 3 And Current IsNot Nothing Then ArrayOfData(y) = Current(y)
         Next
 
         'Set the byte values for the limits
@@ -158,7 +161,7 @@ Public Class frmLimiterConfiguration
     Private Sub UpperLimit_ValueChanged(sender As Object, e As EventArgs) Handles UpperLimit.ValueChanged
         'Do not allow you to put a lower limit higher than the upper limit
         If UpperLimit.Value <= LowerLimit.Value Then
-            UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt(UpperLimit.Value + 1), 0, MaxSensor)
+            UpperLimit.Value = NCDLib.Safe.Limit_Value(CInt(LowerLimit.Value + 1), 0, MaxSensor)
         End If
     End Sub
 
