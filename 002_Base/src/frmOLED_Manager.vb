@@ -84,6 +84,7 @@ Public Class frmOLED_Manager
         PColor = Pixel.R & Pixel.G & Pixel.B
         If Pixel.R = 0 Then GetImageByte = GetImageByte + 128
         Pixel = Nothing
+        bmp.Dispose()
     End Function
     Private Sub Reboot_Click(sender As Object, e As EventArgs) Handles Reboot.Click
         Enterprise.Setup.Reboot_Soft(NCDComponent1)
