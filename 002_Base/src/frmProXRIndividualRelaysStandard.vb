@@ -34,7 +34,7 @@ Public Class frmProXRIndividualRelaysStandard
     End Function
 
     Function Confirm()
-        Return NCDComponent1.ReadByte
+        Return NCDLib.ReadByteAPI(NCDComponent1, UsingAPI)
     End Function
 
     Private Sub TurnOnSelected_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles TurnOnSelected.Scroll
