@@ -89,7 +89,8 @@ Public Class frmProXRMacro
         ' The checks run from widest to narrowest range, so the last one that matches sets the
         ' column. Bank numbers go in columns 0, 3, 6 or 9, one group of 32 per column. The row is
         ' (i - 1) Mod 32, so bank 70 lands in column 6, row 5.
-        For i = 1 To AttachedBanks
+        Dim First As Integer = FirstBank()
+        For i = 1 To System.Math.Min(AttachedBanks - First + 1, 128)
             If i < 129 Then
                 Col = 9
             End If
@@ -102,7 +103,7 @@ Public Class frmProXRMacro
             If i < 33 Then
                 Col = 0
             End If
-            DataTable.Item(Col, Row).Value = i
+            DataTable.Item(Col, Row).Value = i + First - 1
             DataTable.Item(Col + 1, Row).Value = Nothing
             DataTable.Item(Col + 2, Row).Value = Nothing
             Row += 1
@@ -111,6 +112,10 @@ Public Class frmProXRMacro
             End If
         Next
     End Sub
+    Private Function FirstBank() As Integer
+        If StartBank.Enabled Then Return StartBank.Value + 1
+        Return 1
+    End Function
     Public Function GetSCAN(ByVal Addr As Integer)
         Call WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &HAF, Addr)
         Dim Val As Object = Confirm()
@@ -179,10 +184,10 @@ Public Class frmProXRMacro
         ' that overlap.
         btnReadFast.Enabled = False
 
-        ' A block of 32 is requested only when AttachedBanks reaches its upper end, so with 40
-        ' banks only banks 1 to 32 are read. Count runs across all blocks and stops the display
+        ' A block of 32 is requested when any of its banks is attached, so with 40
+        ' banks banks 1 to 40 are shown. Count runs across all blocks and stops the display
         ' once it passes AttachedBanks.
-        If Not AttachedBanks < 32 Then
+        If AttachedBanks > 0 Then
             Call WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H7C, &H0)
             Val = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             Call CMD_Data("Read Status of First 32 Banks: ", "", False)
@@ -197,7 +202,7 @@ Public Class frmProXRMacro
             Me.Refresh()
         End If
 
-        If Not AttachedBanks < 64 Then
+        If AttachedBanks > 32 Then
             Call WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H7C, &H0, &H1)
             Val = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             Call CMD_Data("Read Status of Banks 33-64: ", "", False)
@@ -211,7 +216,7 @@ Public Class frmProXRMacro
             End If
             Me.Refresh()
         End If
-        If Not AttachedBanks < 96 Then
+        If AttachedBanks > 64 Then
             Call WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H7C, &H0, &H2)
             Val = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             Call CMD_Data("Read Status of Banks 65-96: ", "", False)
@@ -225,7 +230,7 @@ Public Class frmProXRMacro
             End If
             Me.Refresh()
         End If
-        If Not AttachedBanks < 128 Then
+        If AttachedBanks > 96 Then
             Call WriteBytesAPI(NCDComponent1, UsingAPI, &HFE, &H7C, &H0, &H3)
             Val = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             Call CMD_Data("Read Status of Banks 97-128: ", "", False)
@@ -270,6 +275,8 @@ Public Class frmProXRMacro
     Public Sub DisplayBox(ByVal I As Integer, ByVal Stat As Integer)
         Dim Row As Integer
         Dim Col As Integer
+        I = I - FirstBank() + 1
+        If I < 1 Or I > 128 Then Exit Sub
         If I < 129 Then
             Col = 10
             Row = I - 97
