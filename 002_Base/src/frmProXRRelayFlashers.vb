@@ -208,6 +208,11 @@ Public Class frmProXRRelayFlashers
     End Sub
 
     Private Sub Timer1_Click(sender As Object, e As EventArgs) Handles Timer1.Click
+        If frmMain.FusionClassController = True Then
+            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, 254, 150, 50, 0, 0, 10, 1)
+        Else
+            NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, 254, 50, 50, 0, 0, 10, 1)
+        End If
         Dim status1 As Integer = CInt(Confirm())
         CMD_Data("Start Duration Timer:", "", False)
     End Sub
@@ -258,12 +263,13 @@ Public Class frmProXRRelayFlashers
             CMD_Description.Text = Description & "        NOTE: API Mode is ON, Communication Data are Shown in API Format"
         End If
         If Not OneWay Then
-            ' The receive box below is refreshed in both branches, including for OneWay commands.
+            ' The receive box is refreshed only for commands that expect a reply.
             CMD_Transmit.Text = NCDLib.GetLastTransmitString()
+            CMD_Receive.Text = NCDLib.GetLastReceivingString()
         Else
-            CMD_Transmit.Text = "No Bytes Received from This Command"
+            CMD_Transmit.Text = NCDLib.GetLastTransmitString()
+            CMD_Receive.Text = "No Bytes Received from This Command"
         End If
-        CMD_Receive.Text = NCDLib.GetLastReceivingString()
         ' Component is shown as given, and an empty string blanks the method box.
         CMD_Method.Text = Component
     End Sub
