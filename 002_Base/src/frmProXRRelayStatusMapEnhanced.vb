@@ -101,11 +101,13 @@ Public Class frmProXRRelayStatusMapEnhanced
         Dim I As Integer, j As Integer, COL As Integer
         Dim x As Integer
         I = 0
-        For x = 1 To AttachedBanks
-            If x < 129 Then COL = 9
-            If x < 97 Then COL = 6
-            If x < 65 Then COL = 3
-            If x < 33 Then COL = 0
+        Dim First As Integer = FirstBank()
+        For x = First To System.Math.Min(AttachedBanks, First + 127)
+            j = x - First + 1
+            If j < 129 Then COL = 9
+            If j < 97 Then COL = 6
+            If j < 65 Then COL = 3
+            If j < 33 Then COL = 0
             DataTable.Item(COL, I).Value = x
             DataTable.Item(COL + 1, I).Value = Nothing
             DataTable.Item(COL + 2, I).Value = Nothing
@@ -113,6 +115,11 @@ Public Class frmProXRRelayStatusMapEnhanced
             If I = 32 Then I = 0
         Next x
     End Sub
+
+    Private Function FirstBank() As Integer
+        If StartBank.Enabled Then Return StartBank.Value + 1
+        Return 1
+    End Function
 
     Function GetSCAN(ByVal Addr As Integer)
         Dim a
@@ -255,7 +262,7 @@ Public Class frmProXRRelayStatusMapEnhanced
         Debug.Print(AttachedBanks.ToString)
 
         btnReadFast.Enabled = False
-        If AttachedBanks >= 32 Then
+        If AttachedBanks > 0 Then
             ' FE 7C 00 returns banks 1 to 32. The forms with a fourth byte n return banks 32n+1 to
             ' 32n+32, placed at offsets 32, 64 and 96.
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0})
@@ -275,7 +282,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 64 Then
+        If AttachedBanks > 32 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, &H1})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 33-64: ", "", False)
@@ -291,7 +298,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 96 Then
+        If AttachedBanks > 64 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, &H2})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 65-96: ", "", False)
@@ -307,7 +314,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 128 Then
+        If AttachedBanks > 96 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H7C, &H0, &H3})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Status of Banks 97-128: ", "", False)
@@ -334,7 +341,7 @@ Public Class frmProXRRelayStatusMapEnhanced
         Counter = 0
         AttachedBanks = GetAttachedBanks()
         btnReadPowerupStatusFast.Enabled = False
-        If AttachedBanks >= 32 Then
+        If AttachedBanks > 0 Then
             ' These are the same four block reads as btnReadFast_Click, using FE 8F to read the
             ' power-up states instead of the current states.
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, &H0})
@@ -352,7 +359,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 64 Then
+        If AttachedBanks > 32 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, &H0, &H1})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 33-64: ", "", False)
@@ -368,7 +375,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 96 Then
+        If AttachedBanks > 64 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, &H0, &H2})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 65-96: ", "", False)
@@ -384,7 +391,7 @@ Public Class frmProXRRelayStatusMapEnhanced
             End If
             Me.Refresh()
         End If
-        If AttachedBanks >= 128 Then
+        If AttachedBanks > 96 Then
             WriteBytesAPI(NCDComponent1, UsingAPI, {&HFE, &H8F, &H0, &H3})
             Dim B() As Byte = ReadBytesAPI(NCDComponent1, UsingAPI, 32)
             CMD_Data("Read Powerup Status of Banks 97-100: ", "", False)
@@ -447,6 +454,8 @@ Public Class frmProXRRelayStatusMapEnhanced
 
     Sub DisplayBox(ByVal I As Integer, ByVal Stat As Integer)
         Dim COL, RW As Integer
+        I = I - FirstBank() + 1
+        If I < 1 Or I > 128 Then Exit Sub
         If I < 129 Then
             COL = 10 : RW = I - 97
         End If
