@@ -96,6 +96,10 @@ Public Class frmProXRIndividualRelays
         Dim HiNib As Integer = (ReadSelected.Value And &HFF00) / 255
         WriteBytesAPI(NCDComponent1, UsingAPI, CInt(254), CInt(44), LoNib, HiNib)
         Dim Temp As Integer = ReadByteAPI(NCDComponent1, UsingAPI)
+        If Temp = -1 Then
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         ' A zero reply means off; any other value is shown as on.
         If (Temp = 0) Then
             'OFF

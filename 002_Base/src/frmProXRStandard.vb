@@ -282,6 +282,10 @@ Public Class frmProXRStandard
 
             NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 124, SetBank.Value})
             For_Response = Confirm()
+            If For_Response = -1 Then
+                MsgBox("Unable to Communicate with Controller.")
+                Exit Sub
+            End If
             ' Bit 0 of the status byte is relay 1, up to bit 7 for relay 8. A reply of 129 (&H81)
             ' shows relays 1 and 8 ON.
             If (For_Response And &H1) = &H1 Then
@@ -753,6 +757,10 @@ Public Class frmProXRStandard
         ' is checked.
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 124, SetBank.Value})
         Dim For_Response As Integer = Confirm()
+        If For_Response = -1 Then
+            MsgBox("Unable to Communicate with Controller.")
+            Exit Sub
+        End If
         If (For_Response And &H1) = &H1 Then
             Button1.Text = "ON"
         Else

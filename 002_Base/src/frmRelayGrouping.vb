@@ -28,6 +28,10 @@ Public Class frmRelayGrouping
 			' For example, 5 (binary 00000101) shows relays 1 and 3 ON and the rest OFF.
 			WriteBytesAPI(NCDComponent1, UsingAPI, 254, 124, SetBank.Value)
 			B = Confirm()
+			If B = -1 Then
+				MsgBox("Unable to Communicate with Controller.")
+				Exit Sub
+			End If
 			If (B And 1) = 1 Then
 				Button1.Text = "ON"
 			Else
@@ -90,6 +94,10 @@ Public Class frmRelayGrouping
 	Public Sub RefreshButtons()
 		WriteBytesAPI(NCDComponent1, UsingAPI, 254, 124, SetBank.Value)
 		Dim B As Integer = Confirm()
+		If B = -1 Then
+			MsgBox("Unable to Communicate with Controller.")
+			Exit Sub
+		End If
 		If (B And 1) = 1 Then
 			Button1.Text = "ON"
 		Else
