@@ -755,6 +755,7 @@ Public Class frmProXRStandard
     Sub RefreshButtons()
         ' Always reads the bank on the slider with the bank-specific read, whether or not the box
         ' is checked.
+        If SetBank.Value = 0 Then Exit Sub
         NCDLib.WriteBytesAPI(NCDComponent1, UsingAPI, New Byte() {254, 124, SetBank.Value})
         Dim For_Response As Integer = Confirm()
         If For_Response = -1 Then

@@ -87,11 +87,13 @@ Public Class frmRelayGrouping
 		BankChange()
 	End Sub
 	''' <summary>
-	''' Re-reads the real relay state after every switch. Grouped relays follow their leader, so a
+	''' Re-reads the real relay state after every switch on a single bank. Grouped relays follow their leader, so a
 	''' single click can change several buttons. For example, Group1 at index 1 and relay 1 ON gives
 	''' status 3, and buttons 1 and 2 show ON.
 	''' </summary>
 	Public Sub RefreshButtons()
+		' A bank of 0 is shown as all banks and has no single status byte, so the read is skipped.
+		If SetBank.Value = 0 Then Exit Sub
 		WriteBytesAPI(NCDComponent1, UsingAPI, 254, 124, SetBank.Value)
 		Dim B As Integer = Confirm()
 		If B = -1 Then
