@@ -459,6 +459,7 @@ Public Class frmRelayTimers
             Command7.Value = CInt(temp.CommandArray(7))
             Command8.Value = CInt(temp.CommandArray(8))
         End If
+        temp.Dispose()
     End Sub
 
     Private Sub TimerNumber_ValueChanged(sender As Object, e As EventArgs) Handles TimerNumber.ValueChanged

@@ -46,23 +46,23 @@ Public Class frmRelayTimers
 
         ' Each assignment below fires that control's change handler, and those handlers run
         ' RefreshUI even while FormLoading is True. The table is therefore rewritten from the
-        ' controls, and command bytes past the stored length show as 0. Every stored byte must fit
-        ' its control's range (hours 0-255, minutes 0-59, quarter seconds 0-239, length 0-8), or
-        ' the assignment throws.
+        ' controls, and command bytes past the stored length show as 0. A stored byte above its
+        ' control's range (hours 0-255, minutes 0-59, quarter seconds 0-239, length 0-8) is shown
+        ' as that control's maximum.
         SetHours.Value = CInt(Data(1))
-        SetMinutes.Value = CInt(Data(2))
-        SetSeconds.Value = CInt(Data(3))
+        SetMinutes.Value = System.Math.Min(CInt(Data(2)), SetMinutes.Maximum)
+        SetSeconds.Value = System.Math.Min(CInt(Data(3)), SetSeconds.Maximum)
 
-        CommandLength.Value = CInt(Data(7))
+        CommandLength.Value = System.Math.Min(CInt(Data(7)), CommandLength.Maximum)
 
-        Command1.Value = CInt(Data(8))
-        Command2.Value = CInt(Data(9))
-        Command3.Value = CInt(Data(10))
-        Command4.Value = CInt(Data(11))
-        Command5.Value = CInt(Data(12))
-        Command6.Value = CInt(Data(13))
-        Command7.Value = CInt(Data(14))
-        Command8.Value = CInt(Data(15))
+        Command1.Value = System.Math.Min(CInt(Data(8)), Command1.Maximum)
+        Command2.Value = System.Math.Min(CInt(Data(9)), Command2.Maximum)
+        Command3.Value = System.Math.Min(CInt(Data(10)), Command3.Maximum)
+        Command4.Value = System.Math.Min(CInt(Data(11)), Command4.Maximum)
+        Command5.Value = System.Math.Min(CInt(Data(12)), Command5.Maximum)
+        Command6.Value = System.Math.Min(CInt(Data(13)), Command6.Maximum)
+        Command7.Value = System.Math.Min(CInt(Data(14)), Command7.Maximum)
+        Command8.Value = System.Math.Min(CInt(Data(15)), Command8.Maximum)
 
         'Byte0-Timer Options
         Dim Byte0 As Byte = Data(0)
@@ -462,6 +462,7 @@ Public Class frmRelayTimers
             Command7.Value = Form.CommandArray(7)
             Command8.Value = Form.CommandArray(8)
         End If
+        Form.Dispose()
     End Sub
 
     Private Sub TimerNumber_ValueChanged(sender As Object, e As EventArgs) Handles TimerNumber.ValueChanged

@@ -481,6 +481,7 @@ Public Class frmRelayTimers
             Command7.Value = CF.CommandArray(7)
             Command8.Value = CF.CommandArray(8)
         End If
+        CF.Dispose()
 
     End Sub
 
