@@ -173,6 +173,7 @@ Public Class frmSensorViewer
                 MyForm.SensorNodeID = CByte(NodeID)
                 MyForm.NCDComponent1 = Me.NCDComponent1
                 MyForm.ShowDialog()
+                MyForm.Dispose()
                 'restore modem parameters
                 S3B_API.ModemConfiguration.SetPanID(NCDComponent1, CInt(SetPanID.Value))
                 S3B_API.ModemConfiguration.QueCommand(NCDComponent1)
@@ -190,6 +191,7 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
 
                 End If
                 If SensorType = 2 Then  '2
@@ -197,6 +199,7 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
 
                 End If
                 If SensorType = 3 Then '3
@@ -204,30 +207,35 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 4 Then '4
                     Dim MyForm As New frmType4_Thermocouple
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 5 Then '5
                     Dim MyForm As New frmType5_GyroMagnetoAcellero
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 6 Then '6
                     Dim MyForm As New frmType6_TemperaturePressure
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 7 Then '7
                     Dim MyForm As New frmType7_ImpactDetection
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
 
                 If SensorType = 8 Then '8
@@ -235,12 +243,14 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 9 Then '9
                     Dim MyForm As New frmType9_Proximity
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
 
                 If SensorType = 10 Then '10
@@ -248,6 +258,7 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
 
                 If SensorType = 13 Then '13
@@ -255,36 +266,42 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 24 Then '24
                     Dim MyForm As New frmType24_ActivityDetection
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 25 Then '25
                     Dim MyForm As New frmType25_AssetMonitoring
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 35 Then '35
                     Dim MyForm As New frmType35_32BitCounter
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 36 Then '36
                     Dim MyForm As New frmType36_Dual16BitCounter
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 If SensorType = 37 Then '37
                     Dim MyForm As New frmType37_7ChPushNotificationADC
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
 
 
@@ -293,6 +310,7 @@ Public Class frmSensorViewer
                     MyForm.SensorAddress = Address
                     MyForm.NCDComponent1 = Me.NCDComponent1
                     MyForm.ShowDialog()
+                    MyForm.Dispose()
                 End If
                 Timer1.Start()
             End If

@@ -165,6 +165,7 @@ Public Class frmSensorViewer
                 frm.SensorNodeID = NodeID
                 frm.NCDComponent1 = Me.NCDComponent1
                 frm.ShowDialog()
+                frm.Dispose()
 
                 NCDLib.Wireless.S3B_API.ModemConfiguration.SetPanID(NCDComponent1, SetPanID.Value)
                 NCDLib.Wireless.S3B_API.ModemConfiguration.QueCommand(NCDComponent1)
@@ -182,6 +183,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 2 Then
@@ -190,6 +192,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 3 Then
@@ -198,6 +201,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 4 Then
@@ -206,6 +210,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 5 Then
@@ -214,6 +219,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 6 Then
@@ -222,6 +228,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 7 Then
@@ -230,6 +237,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 8 Then
@@ -238,6 +246,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 9 Then
@@ -246,6 +255,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 10 Then
@@ -253,6 +263,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 13 Then
@@ -261,6 +272,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 24 Then
@@ -269,6 +281,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 25 Then
@@ -277,6 +290,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 35 Then
@@ -285,6 +299,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 36 Then
@@ -293,6 +308,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 37 Then
@@ -300,6 +316,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
 
                 If SensorType = 40 Then
@@ -308,6 +325,7 @@ Public Class frmSensorViewer
                     frm.SensorAddress = Address
                     frm.NCDComponent1 = Me.NCDComponent1
                     frm.ShowDialog()
+                    frm.Dispose()
                 End If
                 Timer1.Start()
             End If
