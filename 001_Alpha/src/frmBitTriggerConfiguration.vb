@@ -207,7 +207,7 @@ Public Class frmBitTriggerConfiguration
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
 
 
-        If e.ColumnIndex = 3 Then
+        If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
             If GetCellData(3, e.RowIndex) = "Edit" Then
                 ' The grid stays disabled while the panel is open, so EditLine cannot change
                 ' before Ok or Cancel.

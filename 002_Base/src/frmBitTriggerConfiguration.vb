@@ -152,7 +152,7 @@ Public Class frmBitTriggerConfiguration
     End Sub
 
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
-        If e.ColumnIndex = 3 Then
+        If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
             ' Rows without the "Edit" text have an empty button cell, so clicks on them are
             ' ignored.
             If GetCellData(3, e.RowIndex) = "Edit" Then
