@@ -35,6 +35,7 @@ Public Class frmMacros
         Me.Enabled = False
         Reading.Visible = True
         Dim ByteResults(16) As Byte
+        SaveMacro.Enabled = True
 
         Debug.Print("Recall: " & StartAddress.Value.ToString)
         Reading.Text = "Reading 1/4"
@@ -44,7 +45,8 @@ Public Class frmMacros
         ' eight bytes. Block k starts at StartAddress + 16*k.
         ByteResults = NCDLib.Enterprise.Setup.EEPROM_Read(NCDComponent1, True, StartAddress.Value, 16)
 
-        ' When a read returns Nothing, these two rows keep whatever they showed before.
+        ' When a read returns Nothing, these two rows keep whatever they showed before, and saving
+        ' stays off until a later fill reads every block.
         If ByteResults IsNot Nothing Then
             CellData(0, 0, "1")
             CellData(1, 0, NCDLib.Math.DecToHexString(ByteResults(0)))
@@ -67,6 +69,8 @@ Public Class frmMacros
             CellData(7, 1, NCDLib.Math.DecToHexString(ByteResults(14)))
             CellData(8, 1, NCDLib.Math.DecToHexString(ByteResults(15)))
             CellData(9, 1, "Edit Command")
+        Else
+            SaveMacro.Enabled = False
         End If
 
         ''Second buffered read
@@ -97,6 +101,8 @@ Public Class frmMacros
             CellData(7, 3, NCDLib.Math.DecToHexString(ByteResults(14)))
             CellData(8, 3, NCDLib.Math.DecToHexString(ByteResults(15)))
             CellData(9, 3, "Edit Command")
+        Else
+            SaveMacro.Enabled = False
         End If
 
 
@@ -128,6 +134,8 @@ Public Class frmMacros
             CellData(7, 5, NCDLib.Math.DecToHexString(ByteResults(14)))
             CellData(8, 5, NCDLib.Math.DecToHexString(ByteResults(15)))
             CellData(9, 5, "Edit Command")
+        Else
+            SaveMacro.Enabled = False
         End If
 
 
@@ -159,6 +167,8 @@ Public Class frmMacros
             CellData(7, 7, NCDLib.Math.DecToHexString(ByteResults(14)))
             CellData(8, 7, NCDLib.Math.DecToHexString(ByteResults(15)))
             CellData(9, 7, "Edit Command")
+        Else
+            SaveMacro.Enabled = False
         End If
 
 
@@ -207,7 +217,7 @@ Public Class frmMacros
     ''' Column 9 is the EDIT button column. Its text is set only when a read has filled that row.
     ''' </summary>
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
-        If e.ColumnIndex = 9 Then
+        If e.ColumnIndex = 9 AndAlso e.RowIndex >= 0 Then
             If GetCellData(9, e.RowIndex) = "Edit Command" Then
                 Debug.Print("Button clicked")
                 Dim frm = New frmCommandBuilder
