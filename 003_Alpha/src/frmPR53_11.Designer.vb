@@ -414,7 +414,7 @@
         'AC3
         '
         Me.AC3.Location = New System.Drawing.Point(38, 95)
-        Me.AC3.Maximum = 600
+        Me.AC3.Maximum = 6000
         Me.AC3.Name = "AC3"
         Me.AC3.Size = New System.Drawing.Size(504, 20)
         Me.AC3.Style = System.Windows.Forms.ProgressBarStyle.Continuous
