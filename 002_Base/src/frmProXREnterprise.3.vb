@@ -141,6 +141,7 @@ Partial Public Class frmProXREnterprise
         Dim relayStatusForm As New frmRelayStatusMap
         relayStatusForm.NCDComponent1 = NCDComponent1
         relayStatusForm.ShowDialog()
+        relayStatusForm.Dispose()
     End Sub
 
 
@@ -148,6 +149,7 @@ Partial Public Class frmProXREnterprise
         Dim timerControl As New frmRelayTimers
         timerControl.NCDComponent1 = NCDComponent1
         timerControl.ShowDialog()
+        timerControl.Dispose()
     End Sub
 
     Private Sub Pulse1_Click(sender As Object, e As EventArgs) Handles Pulse1.Click
@@ -237,6 +239,7 @@ Partial Public Class frmProXREnterprise
 
         macrosForm.NCDComponent1 = NCDComponent1
         macrosForm.ShowDialog()
+        macrosForm.Dispose()
     End Sub
 
 
@@ -551,12 +554,14 @@ Partial Public Class frmProXREnterprise
         Dim counterConfig As New frmCounters
         counterConfig.NCDComponent1 = NCDComponent1
         counterConfig.ShowDialog()
+        counterConfig.Dispose()
     End Sub
 
     Private Sub LimiterConfiguration_Click(sender As Object, e As EventArgs) Handles LimiterConfiguration.Click
         Dim limiterConfig As New frmLimiterConfiguration
         limiterConfig.NCDComponent1 = NCDComponent1
         limiterConfig.ShowDialog()
+        limiterConfig.Dispose()
     End Sub
 
 End Class

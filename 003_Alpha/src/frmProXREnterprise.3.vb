@@ -135,11 +135,13 @@ Partial Public Class frmProXREnterprise
         Dim LocalWindow As New frmRelayStatusMap
         LocalWindow.NCDComponent1 = NCDComponent1
         LocalWindow.ShowDialog()
+        LocalWindow.Dispose()
     End Sub
     Private Sub Timers_Click(sender As Object, e As EventArgs) Handles Timers.Click
         Dim LocalWindow As New frmRelayTimers
         LocalWindow.NCDComponent1 = NCDComponent1
         LocalWindow.ShowDialog()
+        LocalWindow.Dispose()
     End Sub
 
     'Pulse Relay Handling
@@ -230,6 +232,7 @@ Partial Public Class frmProXREnterprise
         Dim LocalWindow As New frmMacros
         LocalWindow.NCDComponent1 = NCDComponent1
         LocalWindow.ShowDialog()
+        LocalWindow.Dispose()
     End Sub
 
     Private Sub Randomize_Click(sender As Object, e As EventArgs) Handles Randomize.Click
@@ -533,12 +536,14 @@ Partial Public Class frmProXREnterprise
         Dim LocalWindow As New frmCounters
         LocalWindow.NCDComponent1 = NCDComponent1
         LocalWindow.ShowDialog()
+        LocalWindow.Dispose()
     End Sub
 
     Private Sub LimiterConfiguration_Click(sender As Object, e As EventArgs) Handles LimiterConfiguration.Click
         Dim LocalWindow As New frmLimiterConfiguration
         LocalWindow.NCDComponent1 = NCDComponent1
         LocalWindow.ShowDialog()
+        LocalWindow.Dispose()
     End Sub
 
 End Class
