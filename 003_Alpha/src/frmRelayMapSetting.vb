@@ -55,7 +55,7 @@ Public Class frmRelayMapSetting
         ' GPIO.
         GPIO = BinaryCalculator()
         Debug.Print("OK      GPIO: " + GPIO.ToString)
-        typeSelected = BankDriver.SelectedText
+        typeSelected = BankDriver.Text
 
 
     End Sub
