@@ -37,6 +37,15 @@ Public Class ControlPanelsTests
     End Sub
 
     <Fact>
+    Public Sub StoreReturnsTheControllersSingleReplyByte()
+        ' The screen's Store writes the configuration and the key through Alpha's Setup; each write has one reply (55).
+        Dim Cfg As Byte() = Setup.GetConfiguration(Ncd)
+        Assert.Equal(&H55, CInt(Alpha.NCDLib.Enterprise.Setup.PutConfiguration(Ncd, Cfg)))
+        Assert.Equal(&H55, CInt(Alpha.NCDLib.Enterprise.Setup.PutEncryption(Ncd, New Byte(16) {})))
+        Assert.Equal(&H55, CInt(Setup.PutConfiguration(Ncd, Cfg)))
+    End Sub
+
+    <Fact>
     Public Sub ChangedSpeedIsStoredAndReadBack()
         Using F = Opened()
             CType(Part(F, "I2C_Speed_A1"), NumericUpDown).Value = 7
