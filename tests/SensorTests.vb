@@ -16,6 +16,7 @@ Public Class SensorTests
     <InlineData("frmType2_2ChannelPushNotification Input1=1 Input2=0", "frmType3_2ChannelADC ADC1=512 Voltage1=1.65", "frmType37_7ChPushNotificationADC AllInputs=5 IN3=1 IN2=0 ADC2=256")>
     <InlineData("frmType5_GyroMagnetoAcellero Celsius=22°", "frmType7_ImpactDetection X1=1 Z=9", "frmType8_Vibration RMSX=0.01 MINZ=0.0005 Celsius=26°",
                 "frmType24_ActivityDetection Acceleration_Zg=1000 Celsius=23°", "frmType25_AssetMonitoring Node_ID=25", "frmType40_VibrationV2 RMSZ=0.03 Celsius=27°")>
+    <InlineData("frmType5_GyroMagnetoAcellero Acceleration_Zg=1 Magneto_Xdps=0.00256 Gyro_Z=0.00048")>
     <InlineData("frmType9_Proximity Proximity=1200 Lux=100", "frmType10_LightSensing Lux=350", "frmType13_CurrentMonitoring Amps=5.25 Milliamps=5250")>
     <InlineData("frmType35_32BitCounter Counter=123456", "frmType36_Dual16BitCounter Counter1=100 Counter2=200")>
     Public Sub ViewsShowTheirSensorsReadings(ParamArray Views As String())
