@@ -58,6 +58,31 @@ Public Class AdminTests
         Assert.Equal({"/fw/R4x_PRO.HEX -DPIC16F628A -A64 -P -X", "/fw/R4x_PRO.HEX -DPIC16F628A -A66 -P -X"}, IO.File.ReadAllLines(Args).OrderBy(Function(L) L))
     End Sub
 
+    ''' <summary>The PR33-18 button of both programmers flashes the PR33-18 image, not the PR33-17 one.</summary>
+    <Fact>
+    Public Sub PR3318ButtonFlashesThePR3318Image()
+        Dim Dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "meprog-" & Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(Dir)
+        Dim Script As String = IO.Path.Combine(Dir, "meProg")
+        IO.File.WriteAllText(Script, "#!/bin/sh" & vbLf & "echo ""$*"" >> """ & Dir & "/args""" & vbLf)
+        Process.Start("chmod", "+x " & Script).WaitForExit()
+        For Each F As Form In {New Admin(), New Alpha.frmNcdAdmin2()}
+            Using F
+                F.GetType().GetField("ProgrammerPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(F, Script)
+                CType(Part(F, "Programmer1"), CheckBox).Checked = True
+                CType(Part(F, "AutoProgram"), CheckBox).Checked = True
+                RaiseClick(Part(F, "PR3318"))
+            End Using
+        Next
+        Dim Args As String = IO.Path.Combine(Dir, "args")
+        For Wait As Integer = 1 To 50
+            If IO.File.Exists(Args) AndAlso IO.File.ReadAllLines(Args).Length = 2 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal(2, IO.File.ReadAllLines(Args).Length)
+        Assert.All(IO.File.ReadAllLines(Args), Sub(L) Assert.Contains("PR33-18_HW-I2C.hex -DPIC12F1840", L))
+    End Sub
+
     <Fact>
     Public Sub EachTestListEntryLaunchesItsTest()
         Dim Expected As New Dictionary(Of String, String) From {
