@@ -33,6 +33,28 @@ Public Class QualityTests
         End Using
     End Sub
 
+    ''' <summary>AD1216 looping reads (8 and 12-bit, B and C): unchecking Loop while they run ends them.</summary>
+    <Fact>
+    Public Sub AD1216LoopingReadsEndWhenLoopIsUnchecked()
+        Using D As New Device(), F As New Alpha.frmAD1216_Quality With {.NCDComponent1 = D.Controller}
+            F.Show()
+            Dim Looping As CheckBox = CType(Part(F, "chkLoop"), CheckBox)
+            Dim Passes As Integer
+            ' Each pass repaints the form; a read that never sees the click is ended here after 20 passes.
+            AddHandler F.Paint, Sub()
+                                    Passes += 1
+                                    If Passes >= 20 Then Looping.Checked = False
+                                End Sub
+            For Each Read As String In {"BIT8B", "BIT12B", "BIT8C", "BIT12C"}
+                Passes = 0
+                Looping.Checked = True
+                F.BeginInvoke(Sub() Looping.Checked = False)
+                RaiseClick(Part(F, Read))
+                Assert.InRange(Passes, 1, 19)
+            Next
+        End Using
+    End Sub
+
     ''' <summary>ProXR, Fusion, Taralist and Reactor series share one rule: the 2-way test answered in run and in program mode.</summary>
     <Fact>
     Public Sub RelaySeriesJumperTestPassesOnceAnsweredInRunAndProgramMode()
