@@ -55,6 +55,48 @@ Public Class QualityTests
         End Using
     End Sub
 
+    ''' <summary>Low cost relay tests with 4 relays: the step wraps after relay 4, so the sixth tick switches relay 1 again.</summary>
+    <Fact>
+    Public Sub LowCostRelayTestsStepThroughTheRelaysAgain()
+        For Each F As Object In {New Alpha.frmR1xR2x_Quality(), New Alpha.frmZR1xZR2x_Quality()}
+            Dim Out As IO.TextWriter = Console.Out
+            Dim Log As New IO.StringWriter()
+            Using D As New Device()
+                F.NCDComponent1 = D.Controller
+                F.RelaysSelected = 4
+                F.Show()
+                Console.SetOut(Log)
+                Try
+                    For I = 1 To 6
+                        Tick(F)
+                    Next
+                    Threading.Thread.Sleep(500)
+                Finally
+                    Console.SetOut(Out)
+                    F.Dispose()
+                End Try
+            End Using
+            Assert.Equal(2, Log.ToString().Split({vbLf}, StringSplitOptions.None).Count(Function(L) L.Contains("<- FE 06 01 ")))
+        Next
+    End Sub
+
+    ''' <summary>Relay and PWM tests: a tick while paused stops the timer, and Resume starts it again.</summary>
+    <Fact>
+    Public Sub RelayTestsRunAgainAfterResume()
+        Using D As New Device()
+            For Each F As Form In {New Alpha.frmR1xR2x_Quality(), New Alpha.frmZR1xZR2x_Quality(), New Alpha.frmR8xR4x_Quality(), New Alpha.frmPWM8x_Quality()}
+                Using F
+                    CObj(F).NCDComponent1 = D.Controller
+                    F.Show()
+                    RaiseClick(Part(F, "Pause"))
+                    Tick(F)
+                    RaiseClick(Part(F, "Pause"))
+                    Assert.True(CType(Part(F, "Timer1"), System.Windows.Forms.Timer).Enabled, F.Name)
+                End Using
+            Next
+        End Using
+    End Sub
+
     ''' <summary>ProXR, Fusion, Taralist and Reactor series share one rule: the 2-way test answered in run and in program mode.</summary>
     <Fact>
     Public Sub RelaySeriesJumperTestPassesOnceAnsweredInRunAndProgramMode()
