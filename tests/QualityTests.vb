@@ -38,6 +38,7 @@ Public Class QualityTests
     Public Sub AD1216LoopingReadsEndWhenLoopIsUnchecked()
         Using D As New Device(), F As New Alpha.frmAD1216_Quality With {.NCDComponent1 = D.Controller}
             F.Show()
+            CType(Part(F, "Timer1"), System.Windows.Forms.Timer).Enabled = False
             Dim Looping As CheckBox = CType(Part(F, "chkLoop"), CheckBox)
             Dim Passes As Integer
             ' Each pass repaints the form; a read that never sees the click is ended here after 20 passes.
