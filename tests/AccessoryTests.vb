@@ -44,6 +44,17 @@ Public Class AccessoryTests
         Assert.Equal("14 mA", AlphaLib.Enterprise.Device.PR53_7.RealValue(&H27, &H10, 0))
     End Sub
 
+    ''' <summary>A calibration whose two bytes add up past 255 is written with its checksum (low byte of MSB + LSB + 2 * channel).</summary>
+    <Fact>
+    Public Sub AcCurrentCalibrationWritesValuesWhoseBytesAddPast255()
+        Using F As New Alpha.ACCurrentCalibration With {.NCDComponent1 = Ncd, .ACChannels = 6, .DeviceAddress = &H54}
+            CType(Part(F, "CAL6"), NumericUpDown).Value = &HF0F0
+            Handle(F, "WriteButton_Click")
+            Assert.True(F.Enabled)
+            Assert.Equal(New Byte() {&HF0, &HF0, &HEC}, Chip.Transfer(Ncd, 0, &H2A, 3, 150)) ' channel 6's MSB, LSB, checksum
+        End Using
+    End Sub
+
     <Fact>
     Public Sub Pr53_9ScreenShowsVoltsAtItsScale()
         Using F As New Alpha.frmPR53_9 With {.NCDComponent1 = Ncd}
