@@ -79,6 +79,21 @@ Public Class AccessoryTests
         End Using
     End Sub
 
+    ''' <summary>An output slider shows and sends the value it is scrolled to (a scroll bar raises Scroll before it takes that value).</summary>
+    <Fact>
+    Public Sub Pr53OutputSlidersSendTheValueScrolledTo()
+        Using F As New Alpha.frmPR53_14 With {.NCDComponent1 = Ncd}
+            RunMethod(Part(F, "DAC2"), "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 2048))
+            Assert.Equal("2048", Part(F, "RAW2").Text)
+            Assert.Equal("53 14 2 2 8 0 ", AlphaLib.GetLastTransmitString())
+        End Using
+        Using F As New Alpha.frmPR53_25 With {.NCDComponent1 = Ncd}
+            RunMethod(Part(F, "DAC1"), "OnScroll", New ScrollEventArgs(ScrollEventType.ThumbPosition, 4000))
+            Assert.Equal("4000", Part(F, "RAW3").Text)
+            Assert.Equal("53 25 1 1 15 160 ", AlphaLib.GetLastTransmitString())
+        End Using
+    End Sub
+
     ' Controller diagnostics and number counters ----------------------------------------------
 
     <Fact>
