@@ -55,6 +55,23 @@ Public Class KfxTests
         End Using
     End Sub
 
+    ''' <summary>A read clears the Ref boxes whose bit the stored mask (settings byte 13) lacks, so a store writes that mask back.</summary>
+    <Fact>
+    Public Sub ReadMemoryClearsRefBoxesTheStoredMaskLacks()
+        Using D As New Device()
+            Alpha.NCDLib.WriteBytesAPI(D.Controller, True, 254, 54, 176, 1, 0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 200, 4)
+            Assert.Equal(&H55, Alpha.NCDLib.ReadByteAPI(D.Controller, True))
+            Using Kfx As New frmKFX With {.NCDComponent1 = D.Controller}
+                Kfx.BuildArrays()
+                Part(Kfx, "Ref1").Checked = True
+                Part(Kfx, "Ref8").Checked = True
+                Kfx.ReadMemory()
+                Assert.True(Part(Kfx, "Ref3").Checked)
+                Assert.False(Part(Kfx, "Ref1").Checked Or Part(Kfx, "Ref8").Checked)
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Scratchpad byte 9 = 10 marks a board limited to RAW: opening the form locks the protocol choice.</summary>
     <Fact>
     Public Sub RawOnlyBoardLocksTheProtocolOnOpen()
