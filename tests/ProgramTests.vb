@@ -157,6 +157,23 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub LimiterSaveKeepsTheFedReadingAndAnUpperLimitFarBelowTheLowerOneIsRaised()
+        Using F As New frmLimiterConfiguration With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "SetLimiter"), NumericUpDown).Value = 5
+            CType(Part(F, "TestFeedActual"), NumericUpDown).Value = 500
+            Handle(F, "FeedActual_Click")
+            Handle(F, "SaveLimiter_Click")
+            Assert.Equal(New Byte() {1, 244}, CType(Base.NCDLib.Enterprise.Setup.EEPROM_Read(Dev.Controller, True, 3152, 2), Byte()))
+            CType(Part(F, "LimiterType"), ComboBox).SelectedIndex = 2
+            CType(Part(F, "LimiterResolution"), ComboBox).SelectedIndex = 4
+            CType(Part(F, "LowerLimit"), NumericUpDown).Value = 60000
+            CType(Part(F, "UpperLimit"), NumericUpDown).Value = 100
+            Assert.Equal(60001D, CType(Part(F, "UpperLimit"), NumericUpDown).Value)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job11_BitTriggerMacroIsStoredAndReadBack()
         Using F As New frmBitTriggerConfiguration With {.NCDComponent1 = Dev.Controller}
             F.Show()
@@ -165,6 +182,18 @@ Public Class ProgramTests
             F.CellData(2, 5, "0")
             F.FillTableA()
             Assert.Equal("9", F.GetCellData(2, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BitTriggerEditOpensOnAnErasedMacroByte()
+        Base.NCDLib.Enterprise.Setup.EEPROM_Write(Dev.Controller, True, 4784, Enumerable.Repeat(CByte(255), 16).ToArray)
+        Using F As New frmBitTriggerConfiguration With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "SetLimiter"), NumericUpDown).Value = 4
+            Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(3, 20))
+            Assert.True(CType(Part(F, "Panel1"), Panel).Visible)
+            Assert.Equal(32D, CType(Part(F, "MacroSelection"), NumericUpDown).Value)
         End Using
     End Sub
 
@@ -214,6 +243,17 @@ Public Class ProgramTests
             F.CellData(2, 2, "30")
             Handle(F, "SaveExecute_Click")
             Assert.Equal("30", F.GetCellData(2, 5))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RelayTimerShowsAnErasedTimerBlock()
+        Base.NCDLib.Enterprise.Setup.EEPROM_Write(Dev.Controller, True, &H470, Enumerable.Repeat(CByte(255), 16).ToArray)
+        Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            CType(Part(F, "SetTimer"), NumericUpDown).Value = 7
+            Assert.Equal(59D, CType(Part(F, "SetMinutes"), NumericUpDown).Value)
+            Assert.Equal(8D, CType(Part(F, "CommandLength"), NumericUpDown).Value)
         End Using
     End Sub
 
