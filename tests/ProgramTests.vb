@@ -236,6 +236,19 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
+    Public Sub Job13_17_HeaderClicksOfTheButtonColumnsAreIgnored()
+        Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(9, -1))
+        End Using
+        Using F As New frmFRAM_Editor With {.NCDComponent1 = Dev.Controller}
+            F.Show()
+            Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(4, -1))
+            Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(6, -1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Job14_RelayTimerIsStoredAndReadBack()
         Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
             F.Show()
