@@ -1,4 +1,0 @@
-Partial Class frmI2CBasicConfiguration
-    Inherits System.Windows.Forms.Form
-
-End Class

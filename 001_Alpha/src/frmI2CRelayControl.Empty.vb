@@ -1,4 +1,0 @@
-Partial Class frmI2CRelayControl
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class frmProXREnterprise
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmControlPanels
-    Inherits System.Windows.Forms.Form
-
-End Class
