@@ -519,7 +519,7 @@ NextAddr:
         Changes_Not_Stored_Timer.Enabled = True
     End Sub
 
-    Private Sub Label39_Click(sender As Object, e As EventArgs) Handles Label32.Click
+    Private Sub Label39_Click(sender As Object, e As EventArgs)
 
     End Sub
 

@@ -54,7 +54,7 @@ Partial Public Class frmNcdAdmin
                 End Try
 
                 ' XmlSerializer builds a new object and cannot replace Me, so each field is copied
-                ' across; the loop below copies the rest (frmNcdAdmin.8.vb).
+                ' across; the loop below copies the rest (frmNcdAdmin.AdminInformationForAdmin2.vb).
                 FirmwarePath = xResult.FirmwarePath
                 ProgrammerPath = xResult.ProgrammerPath
                 ComPorts = xResult.ComPorts

@@ -7,7 +7,7 @@ Partial Public Class frmNcdAdmin2
     Private ATMELStudio As String = "C:\Program Files (x86)\Atmel\Studio\7.0\atbackend\atprogram.exe"
 
     ''' <summary>
-    ''' The product buttons that frmNcdAdmin.3/.4 handle: the image under FirmwarePath with its " -D" CPU, and the
+    ''' The product buttons that frmNcdAdmin handles: the image under FirmwarePath with its " -D" CPU, and the
     ''' test they select (-1: the selection stays).
     ''' </summary>
     Private Shared ReadOnly Products As New Dictionary(Of String, String()) From {

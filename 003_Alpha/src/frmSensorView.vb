@@ -2,7 +2,7 @@
 ''' The view of one wireless sensor, opened by frmSensorViewer's "View" column. Every three seconds
 ''' it reads one frame for SensorAddress and, only when the frame is valid, shows the node fields
 ''' and the shared fields of its type's TypeData class, one label pair per field. Frames are decoded by
-''' Base's library (002 NCDLib.5.vb), whose TypeData classes these are.
+''' Base's library, whose TypeData classes these are.
 ''' </summary>
 Public MustInherit Class frmSensorView
     Inherits Form
