@@ -1,7 +1,7 @@
 Imports BaseLib = Base.NCDLib
 Imports Menu = Base.NCDLib.Enterprise.ProXR.Menu
 
-''' <summary>The library rules mended for issue 4, and the memory map's labels.</summary>
+''' <summary>Rules of the controller library, and the memory map's labels.</summary>
 Public Class LibraryTests
 
     <Fact>

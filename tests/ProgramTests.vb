@@ -1,5 +1,5 @@
 ''' <summary>
-''' The program's jobs 1-4, 6-8, 10-15 and 17-20, run on its own screens against the controller stand-in:
+''' The program's jobs, run on its own screens against the controller stand-in:
 ''' frmMain is started as the program starts it, the other screens are created as frmMain creates them and their
 ''' event handlers are run as a click or change would run them.
 ''' </summary>
@@ -54,7 +54,7 @@ Public Class ProgramTests
     End Function
 
     <Fact>
-    Public Sub Job01_StartConnectsWithTheLastSettings()
+    Public Sub StartConnectsWithTheLastSettings()
         Dim Ncd As NCDController = Part(Main(), "NcdComponent1")
         Assert.True(Ncd.IsOpen)
         Assert.Equal(Dev.Server.Port, Ncd.Port)
@@ -62,7 +62,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job02_ReadListsTheHardwareAndPanelsOfTheIdentity()
+    Public Sub ReadListsTheHardwareAndPanelsOfTheIdentity()
         Dim F = Main()
         Handle(F, "Read_Click")
         Assert.Equal(4, F.TotalI2CPorts)
@@ -73,7 +73,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job02_EveryEntryOpensItsScreen()
+    Public Sub EveryEntryOpensItsScreen()
         Dim List As ListBox = Part(Main(), "Controller")
         Dim Opened As New List(Of String)
         For I = 0 To List.Items.Count - 1
@@ -87,7 +87,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job03_04_PR53_6And7ShowTheirOwnBoardsInputs()
+    Public Sub PR53_6And7ShowTheirOwnBoardsInputs()
         Using Six As New frmPR53_6 With {.NCDComponent1 = Dev.Controller}, Seven As New frmPR53_7 With {.NCDComponent1 = Dev.Controller}
             Six.RefreshUI()
             Seven.RefreshUI()
@@ -97,7 +97,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job06_PR53_11KeepsReadingTheCurrents()
+    Public Sub PR53_11KeepsReadingTheCurrents()
         Using F As New frmPR53_11 With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Tick(F)
@@ -107,7 +107,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job07_ProXREnterpriseSwitchesARelayAndShowsIt()
+    Public Sub ProXREnterpriseSwitchesARelayAndShowsIt()
         Using F As New frmProXREnterprise With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Assert.False(F.FormLoading)
@@ -120,7 +120,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job08_RelayStatusMapShowsTheRelaysOfThePort()
+    Public Sub RelayStatusMapShowsTheRelaysOfThePort()
         Using F As New frmProXREnterprise With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Handle(F, "On3_Click")
@@ -132,7 +132,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job10_LimiterKeepsMacroEventsAbove16()
+    Public Sub LimiterKeepsMacroEventsAbove16()
         Using F As New frmLimiterConfiguration With {.NCDComponent1 = Dev.Controller}
             F.Show()
             CType(Part(F, "SetLimiter"), NumericUpDown).Value = 2
@@ -174,7 +174,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job11_BitTriggerMacroIsStoredAndReadBack()
+    Public Sub BitTriggerMacroIsStoredAndReadBack()
         Using F As New frmBitTriggerConfiguration With {.NCDComponent1 = Dev.Controller}
             F.Show()
             F.CellData(2, 5, "9")
@@ -198,7 +198,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job12_MacroLineIsStoredAndReadBack()
+    Public Sub MacroLineIsStoredAndReadBack()
         Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
             F.Show()
             CType(Part(F, "Macro"), NumericUpDown).Value = 20
@@ -210,7 +210,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job13_CommandBuilderBuildsARelayCommand()
+    Public Sub CommandBuilderBuildsARelayCommand()
         Using F As New frmCommandBuilder
             F.Show()
             CType(Part(F, "I2CPort"), ListBox).SelectedIndex = 2
@@ -224,7 +224,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job13_GenerateIsOffOnAnEmptyMacroLine()
+    Public Sub GenerateIsOffOnAnEmptyMacroLine()
         Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
             F.Show()
             OpenFrom(Of frmCommandBuilder)(Sub() Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(9, 0)),
@@ -236,7 +236,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job13_17_HeaderClicksOfTheButtonColumnsAreIgnored()
+    Public Sub HeaderClicksOfTheButtonColumnsAreIgnored()
         Using F As New frmMacros With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Handle(F, "DataTable_CellContentClick", New DataGridViewCellEventArgs(9, -1))
@@ -249,7 +249,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job14_RelayTimerIsStoredAndReadBack()
+    Public Sub RelayTimerIsStoredAndReadBack()
         Using F As New frmRelayTimers With {.NCDComponent1 = Dev.Controller}
             F.Show()
             CType(Part(F, "SetTimer"), NumericUpDown).Value = 3
@@ -271,7 +271,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job15_OLEDManagerSendsAndStoresBothPictures()
+    Public Sub OLEDManagerSendsAndStoresBothPictures()
         Using F As New frmOLED_Manager With {.NCDComponent1 = Dev.Controller}
             F.Show()
             Handle(F, "SendImage_Click")
@@ -281,7 +281,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job17_FRAMEditorEditsOneByteBitwise()
+    Public Sub FRAMEditorEditsOneByteBitwise()
         Using F As New frmFRAM_Editor With {.NCDComponent1 = Dev.Controller}
             F.Show()
             CType(Part(F, "StartAddress"), NumericUpDown).Value = 4096
@@ -296,7 +296,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job18_BusScanListsTheDevicesAndTheDriversWrittenAndDeepScanAddsRows()
+    Public Sub BusScanListsTheDevicesAndTheDriversWrittenAndDeepScanAddsRows()
         Main()
         Using F As New I2CBusScanner With {.NCDComponent1 = Dev.Controller}
             F.Show()
@@ -322,7 +322,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job19_PortSelectorSelectsAndReadsThePort()
+    Public Sub PortSelectorSelectsAndReadsThePort()
         Using F As New frmI2CChannelSelector With {.NCDComponent1 = Dev.Controller}
             F.Show()
             CType(Part(F, "Port"), NumericUpDown).Value = 3
@@ -333,7 +333,7 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub Job20_E3CPanelShowsTheDeviceNumberAndTheReplyToAnEnable()
+    Public Sub E3CPanelShowsTheDeviceNumberAndTheReplyToAnEnable()
         Dim Number = Main().E3CDeviceNumber.ToString
         Using F As New frmE3CControlPanel With {.NCDComponent1 = Dev.Controller}
             F.Show()
