@@ -15,7 +15,7 @@ Namespace ControllerStandIn
         Private ReadOnly Listener As TcpListener
         Private ReadOnly Clients As New List(Of Socket)
         Friend ReadOnly Modem As Boolean
-        Friend ReadOnly Dev As Device
+        Friend ReadOnly Device As Device
         Friend Running As Boolean
         ''' <summary>Seconds between the sensor frames of modem mode (tests shorten it).</summary>
         Public PushSeconds As Double = 3
@@ -24,7 +24,7 @@ Namespace ControllerStandIn
         Public Sub New(port As Integer, modem As Boolean)
             Listener = New TcpListener(IPAddress.Loopback, port)
             Me.Modem = modem
-            Dev = New Device(Path.Combine(Path.GetDirectoryName(GetType(Server).Assembly.Location), "standin-data.txt"))
+            Device = New Device(Path.Combine(Path.GetDirectoryName(GetType(Server).Assembly.Location), "standin-data.txt"))
         End Sub
 
         Public ReadOnly Property Port As Integer
@@ -36,7 +36,7 @@ Namespace ControllerStandIn
         ''' <summary>The eight 10-bit A/D inputs the stand-in reports (FE 96..A7); tests set them.</summary>
         Public ReadOnly Property AD As Integer()
             Get
-                Return Dev.Values("ad")
+                Return Device.Values("ad")
             End Get
         End Property
 
@@ -87,45 +87,45 @@ Namespace ControllerStandIn
     ''' <summary>One client connection: reads framed and raw requests and writes the replies.</summary>
     Friend Class Session
         Private ReadOnly Owner As Server
-        Private ReadOnly S As Socket
+        Private ReadOnly Connection As Socket
         Private ReadOnly Request As New List(Of Byte)
         Private LastIn As DateTime = DateTime.Now
         Private LastPush As DateTime = DateTime.MinValue
 
-        Public Sub New(Owner As Server, S As Socket)
+        Public Sub New(Owner As Server, Connection As Socket)
             Me.Owner = Owner
-            Me.S = S
+            Me.Connection = Connection
         End Sub
 
         Public Sub Run()
             Try
                 Do
                     Request.Clear()
-                    Dim B As Integer = Rd(-1)
+                    Dim B As Integer = NextByte(-1)
                     If B = &HAA Then ApiFrame() Else Raw(B)
                 Loop
             Catch ex As Exception
                 ' The client closed the connection or the stand-in was stopped.
             End Try
-            S.Close()
+            Connection.Close()
             Server.Log("Client gone")
         End Sub
 
-        ''' <summary>Next byte, or -1 after Ms milliseconds of silence; Ms &lt; 0 waits (and sends sensor frames in modem mode).</summary>
-        Private Function Rd(Ms As Integer) As Integer
+        ''' <summary>Next byte, or -1 after TimeoutMs milliseconds of silence; TimeoutMs &lt; 0 waits (and sends sensor frames in modem mode).</summary>
+        Private Function NextByte(TimeoutMs As Integer) As Integer
             Dim Start As Integer = Environment.TickCount
             Do
-                If S.Poll(20000, SelectMode.SelectRead) Then
+                If Connection.Poll(20000, SelectMode.SelectRead) Then
                     Dim One(0) As Byte
-                    If S.Receive(One) = 0 Then Throw New IOException("closed")
+                    If Connection.Receive(One) = 0 Then Throw New IOException("closed")
                     Request.Add(One(0))
                     LastIn = DateTime.Now
                     Return One(0)
                 End If
                 If Not Owner.Running Then Throw New IOException("stopped")
-                If Ms < 0 Then
+                If TimeoutMs < 0 Then
                     Idle()
-                ElseIf Environment.TickCount - Start >= Ms Then
+                ElseIf Environment.TickCount - Start >= TimeoutMs Then
                     Return -1
                 End If
             Loop
@@ -135,26 +135,26 @@ Namespace ControllerStandIn
             If Not Owner.Modem Then Exit Sub
             If (DateTime.Now - LastIn).TotalSeconds < 2 OrElse (DateTime.Now - LastPush).TotalSeconds < Owner.PushSeconds Then Exit Sub
             LastPush = DateTime.Now
-            Dim Frame As Byte() = Owner.Dev.NextSensorFrame()
+            Dim Frame As Byte() = Owner.Device.NextSensorFrame()
             If Frame IsNot Nothing Then Send(Frame, "sensor frame")
         End Sub
 
         Private Sub ApiFrame()
-            Dim Count As Integer = Rd(500)
+            Dim Count As Integer = NextByte(500)
             If Count < 0 Then
                 Answer(Nothing, "incomplete frame")
                 Exit Sub
             End If
             Dim Payload(Count - 1) As Byte
             For I = 0 To Count - 1
-                Dim B As Integer = Rd(500)
+                Dim B As Integer = NextByte(500)
                 If B < 0 Then
                     Answer(Nothing, "incomplete frame")
                     Exit Sub
                 End If
                 Payload(I) = B
             Next
-            Dim Cks As Integer = Rd(500)
+            Dim Cks As Integer = NextByte(500)
             If Cks <> ((&HAA + Count + Payload.Sum(Function(X) CInt(X))) And &HFF) Then
                 Answer(Nothing, "bad checksum, dropped")
                 Exit Sub
@@ -164,7 +164,7 @@ Namespace ControllerStandIn
                 Exit Sub
             End If
             Dim Note As String = ""
-            Dim Reply As Byte() = Owner.Dev.Api(Payload, Note)
+            Dim Reply As Byte() = Owner.Device.Api(Payload, Note)
             If Reply Is Nothing Then
                 Answer(Nothing, "API" & Note)
             Else
@@ -178,32 +178,32 @@ Namespace ControllerStandIn
         Private Sub Raw(B As Integer)
             Select Case B
                 Case &HFE, 0
-                    Dim Length As Integer = RawLength(B, Rd(300))
+                    Dim Length As Integer = RawLength(B, NextByte(300))
                     If Length = 0 Then
                         Drain()
                         Answer(Nothing, "raw, not known to the stand-in")
                         Exit Sub
                     End If
                     Do While Request.Count < Length
-                        If Rd(500) < 0 Then
+                        If NextByte(500) < 0 Then
                             Answer(Nothing, "raw, incomplete")
                             Exit Sub
                         End If
                     Loop
-                    Answer(Owner.Dev.Raw(Request.ToArray), "raw")
+                    Answer(Owner.Device.Raw(Request.ToArray), "raw")
                 Case &H7E
-                    Dim Length As Integer = Rd(300) * 256 + Rd(300)
+                    Dim Length As Integer = NextByte(300) * 256 + NextByte(300)
                     For I = 0 To Length
-                        If Rd(500) < 0 Then
+                        If NextByte(500) < 0 Then
                             Answer(Nothing, "radio frame, incomplete")
                             Exit Sub
                         End If
                     Next
-                    Answer(Owner.Dev.Radio(Request.Skip(3).Take(Length).ToArray), "radio frame")
+                    Answer(Owner.Device.Radio(Request.Skip(3).Take(Length).ToArray), "radio frame")
                 Case &H2B, &H41
                     ' Modem command mode text: "+++" (no CR) and AT lines ending in CR are answered "OK" CR.
                     Do While Request.Last <> 13 AndAlso Not (B = &H2B AndAlso Request.Count = 3)
-                        If Rd(1500) < 0 Then Exit Do
+                        If NextByte(1500) < 0 Then Exit Do
                     Loop
                     Answer(Text.Encoding.ASCII.GetBytes("OK" & vbCr), "modem text")
                 Case Else
@@ -227,7 +227,7 @@ Namespace ControllerStandIn
 
         ''' <summary>Takes whatever else arrives without a pause, so the bytes of an unknown command are not read as commands.</summary>
         Private Sub Drain()
-            Do While Rd(60) >= 0
+            Do While NextByte(60) >= 0
             Loop
         End Sub
 
@@ -241,8 +241,8 @@ Namespace ControllerStandIn
         End Sub
 
         Private Sub Send(Bytes As Byte(), Note As String)
-            SyncLock S
-                S.Send(Bytes)
+            SyncLock Connection
+                Connection.Send(Bytes)
             End SyncLock
             Server.Log("-> " & Server.Hex(Bytes) & "   (" & Note & ")")
         End Sub
