@@ -117,7 +117,7 @@ Partial Public Class NCDLib
 
                 'Currently reading response header.
                 Y = _ncd.ReadByte
-                ' The three header bytes are read and discarded; each must still arrive or the
+                ' The three header bytes count only toward the checksum; each must still arrive or the
                 ' frame is invalid.
                 If Y = -1 Then
                     Return RD
@@ -150,7 +150,8 @@ Partial Public Class NCDLib
                 Next
 
                 ' The trailing checksum byte is read so the whole frame is consumed and the next
-                ' Receive starts after it; a missing byte still makes the frame invalid.
+                ' Receive starts after it; a missing byte, or a checksum that does not bring the
+                ' bytes after the length to FF, makes the frame invalid.
                 TempChecksum = _ncd.ReadByte
                 If TempChecksum = -1 Then
                     Return RD
