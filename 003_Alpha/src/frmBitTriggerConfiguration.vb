@@ -154,13 +154,11 @@ Public Class frmBitTriggerConfiguration
     Private Sub DataTable_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataTable.CellContentClick
         If e.ColumnIndex = 3 AndAlso e.RowIndex >= 0 Then
             If GetCellData(3, e.RowIndex) = "Edit" Then
-                Dim Stored As Decimal = GetCellData(2, e.RowIndex)
-                If Stored > MacroSelection.Maximum Then Stored = MacroSelection.Maximum
                 ' Locks the grid while the panel is open, so EditLine cannot change before OK or
                 ' Cancel.
                 DataTable.Enabled = False
                 ' MacroSelection accepts only 0 to 32, so a stored value above 32 is shown as 32.
-                MacroSelection.Value = Stored
+                MacroSelection.Value = System.Math.Min(CDec(GetCellData(2, e.RowIndex)), MacroSelection.Maximum)
                 Panel1.Visible = True
                 EditLine = e.RowIndex
             End If
