@@ -35,6 +35,17 @@ Public Class AccessoryTests
         Assert.Equal(CByte(3), Chip.Transfer(Ncd, 0, &H40, 1, &HFE)(0))
     End Sub
 
+    ''' <summary>frmPCA9634 on the basic bus drives the 8-channel chip: channel 3's PWM register (04) takes the slider's top 8 bits.</summary>
+    <Fact>
+    Public Sub Pca9634ScreenOnTheBasicBusSetsTheChannelsPwmRegister()
+        Using F As New Alpha.frmPCA9634 With {.NCDComponent1 = Ncd, .I2CBasic = True}
+            CType(Part(F, "Address1"), NumericUpDown).Value = &H20
+            CType(Part(F, "Channel3"), HScrollBar).Value = 4095
+            RunMethod(F, "Channel3_Scroll", Nothing, New ScrollEventArgs(ScrollEventType.EndScroll, 4095))
+            Assert.Equal(CByte(&HFF), Chip.Transfer(Ncd, 0, &H20, 1, 4)(0))
+        End Using
+    End Sub
+
     ' PR53 boards -----------------------------------------------------------------------------
 
     <Fact>

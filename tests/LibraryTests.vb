@@ -59,6 +59,23 @@ Public Class LibraryTests
             Assert.NotNull(OnlySensor(D, &H25))
             Assert.Equal(1.65D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type37.Voltage1)
             Assert.Equal(0.825D, BaseLib.Wireless.S3B_API.SensorData.TypeData.Type37.Voltage2)
+            ' The program's own wireless library keeps them in its own Type37 fields too.
+            Dim Until As Date = Now.AddSeconds(10)
+            Do Until Alpha.NCDLib.Wireless.S3B_API.SensorDataCapture(D.Controller, "0013A200-41000025").Valid OrElse Now > Until
+            Loop
+            Assert.Equal(1.65D, Alpha.NCDLib.Wireless.S3B_API.SensorData.TypeData.Type37.Voltage1)
+        End Using
+    End Sub
+
+    ''' <summary>A sensor's calibration and change-detection reads keep the five bytes of its reply.</summary>
+    <Fact>
+    Public Sub CalibrationAndChangeDetectionReadsKeepTheReplysBytes()
+        Using D As New Device(True)
+            Dim Address As Byte() = {0, &H13, &HA2, 0, &H41, 0, 0, &H19}
+            BaseLib.Wireless.S3B_API.SensorConfiguration.GetCalibration(D.Controller, Address, 3)
+            Assert.True(BaseLib.Wireless.S3B_API.SensorConfiguration.ResponseData.Valid)
+            BaseLib.Wireless.S3B_API.SensorConfiguration.GetChangeDetection(D.Controller, Address, 3)
+            Assert.True(BaseLib.Wireless.S3B_API.SensorConfiguration.ResponseData.Valid)
         End Using
     End Sub
 

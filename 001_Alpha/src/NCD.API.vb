@@ -880,8 +880,8 @@ Partial Public Class NCDLib
                                     SensorData.TypeData.Type37.IN7 = _IN7
                                     SensorData.TypeData.Type37.ADC1 = Math.MSBLSB(TempFullSensorPacket(1), TempFullSensorPacket(2))
                                     SensorData.TypeData.Type37.ADC2 = Math.MSBLSB(TempFullSensorPacket(3), TempFullSensorPacket(4))
-                                    SensorData.TypeData.Type3.Voltage1 = Math.MSBLSB(TempFullSensorPacket(1), TempFullSensorPacket(2)) * 0.00322265625
-                                    SensorData.TypeData.Type3.Voltage2 = Math.MSBLSB(TempFullSensorPacket(3), TempFullSensorPacket(4)) * 0.00322265625
+                                    SensorData.TypeData.Type37.Voltage1 = Math.MSBLSB(TempFullSensorPacket(1), TempFullSensorPacket(2)) * 0.00322265625
+                                    SensorData.TypeData.Type37.Voltage2 = Math.MSBLSB(TempFullSensorPacket(3), TempFullSensorPacket(4)) * 0.00322265625
 
                                 Case 39 '"RTD Temperature Sensor"
                                     RtnData.Description = "RTD Temperature Sensor"
@@ -1001,13 +1001,12 @@ Partial Public Class NCDLib
                                     SensorData.TypeData.Type47.Roll = Math.ToSigned16(TempFullSensorPacket(0), TempFullSensorPacket(1)) / 100
                                     SensorData.TypeData.Type47.Pitch = Math.ToSigned16(TempFullSensorPacket(2), TempFullSensorPacket(3)) / 100
                                 Case 48 '"16-Bit 1-Channel 4-20mA"
-                                    ' Same decode and the same Type45 fields as type 45. A frame
-                                    ' of either type overwrites the values of the other.
+                                    ' Same decode as type 45, kept in Type48's own fields.
                                     RtnData.Description = "16-Bit 1-Channel 4-20mA"
                                     RtnData.SensorReadings = "ADC 1: " + Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)).ToString + "  Current 1: " + (Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)) * 0.00069343).ToString
-                                    'Type45
-                                    SensorData.TypeData.Type45.ADC1 = CInt(Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)))
-                                    SensorData.TypeData.Type45.Current1 = Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)) * 0.00069343
+                                    'Type48
+                                    SensorData.TypeData.Type48.ADC1 = CInt(Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)))
+                                    SensorData.TypeData.Type48.Current1 = Math.MSBLSB(TempFullSensorPacket(0), TempFullSensorPacket(1)) * 0.00069343
                                 Case 50 '"Predictive Maintenance Sensor"
                                     RtnData.Description = "Predictive Maintenance Sensor"
                                     ' The vibration block matches type 8 in bytes 0 to 28. A
@@ -1303,7 +1302,7 @@ Partial Public Class NCDLib
                                     ' per-axis layout shifted by 45. The frame needs 91 sensor
                                     ' bytes, which means a 100-byte payload and a length of 112.
                                     SensorData.TypeData.Type81.ModeOfOperation = TempFullSensorPacket(0)
-                                    SensorData.TypeData.Type80.Data_Rate = TempFullSensorPacket(1)
+                                    SensorData.TypeData.Type81.Data_Rate = TempFullSensorPacket(1)
                                     Dim _DegC As Decimal = Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)) / 100
                                     SensorData.TypeData.Type81.Celsius = Math.TemperatureDegrees(_DegC.ToString)
                                     SensorData.TypeData.Type81.Fahrenheit = Math.TemperatureFahrenheit(_DegC)
@@ -1328,7 +1327,7 @@ Partial Public Class NCDLib
                                     SensorData.TypeData.Type81.FRQ_1PK_Z = Math.MSBLSB(TempFullSensorPacket(40), TempFullSensorPacket(41)) / 100
                                     SensorData.TypeData.Type81.FRQ_2PK_Z = Math.MSBLSB(TempFullSensorPacket(42), TempFullSensorPacket(43)) / 100
                                     SensorData.TypeData.Type81.FRQ_3PK_Z = Math.MSBLSB(TempFullSensorPacket(44), TempFullSensorPacket(45)) / 100
-                                    SensorData.TypeData.Type80.Data_Rate = TempFullSensorPacket(46)
+                                    SensorData.TypeData.Type81.Data_Rate2 = TempFullSensorPacket(46)
                                     Dim _DegC2 As Decimal = Math.MSBLSB(TempFullSensorPacket(47), TempFullSensorPacket(48)) / 100
                                     SensorData.TypeData.Type81.Celsius2 = Math.TemperatureDegrees(_DegC2.ToString)
                                     SensorData.TypeData.Type81.Fahrenheit2 = Math.TemperatureFahrenheit(_DegC2)
@@ -1369,8 +1368,8 @@ Partial Public Class NCDLib
                                 ' hold a signed 32-bit thermocouple value in hundredths. Bytes 8
                                 ' to 11 hold a 32-bit current in thousandths.
                                 Case 82
-                                    SensorData.TypeData.Type80.ModeOfOperation = TempFullSensorPacket(0)
-                                    SensorData.TypeData.Type80.Data_Rate = TempFullSensorPacket(1)
+                                    SensorData.TypeData.Type82.ModeOfOperation = TempFullSensorPacket(0)
+                                    SensorData.TypeData.Type82.Data_Rate = TempFullSensorPacket(1)
                                     Dim _DegC As Decimal = Math.MSBLSB(TempFullSensorPacket(2), TempFullSensorPacket(3)) / 100
                                     SensorData.TypeData.Type82.Celsius = Math.TemperatureDegrees(_DegC.ToString)
                                     SensorData.TypeData.Type82.Fahrenheit = Math.TemperatureFahrenheit(_DegC)

@@ -168,6 +168,15 @@ Partial Public Class NCDLib
                 End Sub
             End Class
 
+            Public Class PCA9634
+                Public Shared Sub Setup(ByRef ncdObj As NCDController, Address As Integer, Frequency As Integer)
+                    Enterprise.Hardware.I2C.Chip.PCA9634.Setup(ncdObj, 0, Address, Frequency)
+                End Sub
+                Public Shared Sub SetChannel(ByRef ncdObj As NCDController, Address As Integer, Channel As Integer, Value As Integer)
+                    Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(ncdObj, 0, Address, Channel, Value)
+                End Sub
+            End Class
+
             Public Class PCA9685
                 Public Shared Sub Setup(ByRef ncdObj As NCDController, Address As Integer, Frequency As Integer)
                     Enterprise.Hardware.I2C.Chip.PCA9685.Setup(ncdObj, 0, Address, Frequency)

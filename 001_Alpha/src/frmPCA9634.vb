@@ -25,7 +25,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.Setup(NCDComponent1, Port.Value, Address1.Value, Frequency.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.Setup(NCDComponent1, Address1.Value, Frequency.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.Setup(NCDComponent1, Address1.Value, Frequency.Value)
         End If
         GetTXRXData()
 
@@ -41,7 +41,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 1, Channel1.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 1, Channel1.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 1, Channel1.Value)
         End If
         GetTXRXData()
     End Sub
@@ -51,7 +51,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 2, Channel2.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 2, Channel2.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 2, Channel2.Value)
         End If
         GetTXRXData()
     End Sub
@@ -61,7 +61,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 3, Channel3.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 3, Channel3.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 3, Channel3.Value)
         End If
         GetTXRXData()
     End Sub
@@ -71,7 +71,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 4, Channel4.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 4, Channel4.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 4, Channel4.Value)
         End If
         GetTXRXData()
     End Sub
@@ -81,7 +81,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 5, Channel5.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 5, Channel5.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 5, Channel5.Value)
         End If
         GetTXRXData()
     End Sub
@@ -91,7 +91,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 6, Channel6.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 6, Channel6.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 6, Channel6.Value)
         End If
         GetTXRXData()
     End Sub
@@ -101,7 +101,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 7, Channel7.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 7, Channel7.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 7, Channel7.Value)
         End If
         GetTXRXData()
     End Sub
@@ -111,7 +111,7 @@ Public Class frmPCA9634
         If Not I2CBasic Then
             NCDLib.Enterprise.Hardware.I2C.Chip.PCA9634.SetChannel(NCDComponent1, Port.Value, Address1.Value, 8, Channel8.Value)
         Else
-            NCDLib.I2CBasic.Chip.PCA9685.SetChannel(NCDComponent1, Address1.Value, 8, Channel8.Value)
+            NCDLib.I2CBasic.Chip.PCA9634.SetChannel(NCDComponent1, Address1.Value, 8, Channel8.Value)
         End If
         GetTXRXData()
     End Sub

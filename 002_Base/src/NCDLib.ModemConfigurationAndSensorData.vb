@@ -73,8 +73,8 @@ Partial Public Class NCDLib
                     Public Shared PowerLevel As Integer
                     Public Shared DestinationAddress(7) As Byte
                     Public Shared Valid As Boolean = False
-                    Public Shared ChangeDetection(5) As System.Array
-                    Public Shared Calibration(5) As System.Array
+                    Public Shared ChangeDetection(5) As Byte
+                    Public Shared Calibration(5) As Byte
                 End Class
             End Class
 
