@@ -67,7 +67,7 @@ Public Class LibraryTests
         End Using
     End Sub
 
-    ''' <summary>A sensor's calibration and change-detection reads keep the five bytes of its reply.</summary>
+    ''' <summary>A sensor's calibration and change-detection reads store the bytes of a valid reply without failing.</summary>
     <Fact>
     Public Sub CalibrationAndChangeDetectionReadsKeepTheReplysBytes()
         Using D As New Device(True)
